@@ -1,0 +1,54 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HCGD4 As System.Windows.Forms.RichTextBox
+    Friend WithEvents HCGD3 As System.Windows.Forms.RichTextBox
+    Friend WithEvents HCGD2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents HCGD1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents PictureBox164 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox163 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox162 As System.Windows.Forms.PictureBox
+    Friend WithEvents posts As System.Windows.Forms.Label
+    Friend WithEvents pre As System.Windows.Forms.Label
+    Friend WithEvents HCG28 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG27 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG26 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG25 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG24 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG23 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG22 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG21 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG20 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG19 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG18 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG17 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG16 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG15 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG14 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG13 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG12 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG11 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG10 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG9 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG8 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG7 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG6 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG5 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG4 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG3 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG2 As System.Windows.Forms.PictureBox
+    Friend WithEvents HCG1 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH28 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH27 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH26 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH25 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH24 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH23 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH22 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH21 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH20 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH19 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH18 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH17 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH16 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents FSH15 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH14 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH13 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH12 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH11 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH10 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH9 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH8 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH7 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH6 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH5 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH4 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH3 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH2 As System.Windows.Forms.PictureBox
+    Friend WithEvents FSH1 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG28 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG27 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG26 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG25 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG24 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG23 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG22 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG21 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG20 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG19 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG18 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG17 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG16 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG15 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG14 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG13 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG12 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG11 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG10 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG9 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG8 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG7 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG6 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG5 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG4 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG3 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG2 As System.Windows.Forms.PictureBox
+    Friend WithEvents HMG1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GAN28 As System.Windows.Forms.PictureBox
+    Friend WithEvents GAN27 As System.Windows.Forms.PictureBox
+    Friend WithEvents GAN26 As System.Windows.Forms.PictureBox
+    Friend WithEvents GAN25 As System.Windows.Forms.PictureBox
+End Class

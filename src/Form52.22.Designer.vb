@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GAN24 As PictureBox
+    Friend WithEvents GAN23 As PictureBox
+    Friend WithEvents GAN22 As PictureBox
+    Friend WithEvents GAN21 As PictureBox
+    Friend WithEvents GAN20 As PictureBox
+    Friend WithEvents GAN19 As PictureBox
+    Friend WithEvents GAN18 As PictureBox
+    Friend WithEvents GAN17 As PictureBox
+    Friend WithEvents GAN16 As PictureBox
+    Friend WithEvents GAN15 As PictureBox
+    Friend WithEvents GAN14 As PictureBox
+    Friend WithEvents GAN13 As PictureBox
+    Friend WithEvents GAN12 As PictureBox
+    Friend WithEvents GAN11 As PictureBox
+    Friend WithEvents GAN10 As PictureBox
+    Friend WithEvents GAN9 As PictureBox
+    Friend WithEvents GAN8 As PictureBox
+    Friend WithEvents GAN7 As PictureBox
+    Friend WithEvents GAN6 As PictureBox
+    Friend WithEvents GAN5 As PictureBox
+    Friend WithEvents GAN4 As PictureBox
+    Friend WithEvents GAN3 As PictureBox
+    Friend WithEvents GAN2 As PictureBox
+    Friend WithEvents GAN1 As PictureBox
+    Friend WithEvents GA28 As PictureBox
+    Friend WithEvents GA27 As PictureBox
+    Friend WithEvents GA26 As PictureBox
+    Friend WithEvents GA25 As PictureBox
+    Friend WithEvents GA24 As PictureBox
+    Friend WithEvents GA23 As PictureBox
+    Friend WithEvents GA22 As PictureBox
+    Friend WithEvents GA21 As PictureBox
+    Friend WithEvents GA20 As PictureBox
+    Friend WithEvents GA19 As PictureBox
+    Friend WithEvents GA18 As PictureBox
+    Friend WithEvents GA17 As PictureBox
+    Friend WithEvents GA16 As PictureBox
+    Friend WithEvents GA15 As PictureBox
+    Friend WithEvents GA14 As PictureBox
+    Friend WithEvents GA13 As PictureBox
+    Friend WithEvents GA12 As PictureBox
+    Friend WithEvents GA11 As PictureBox
+    Friend WithEvents GA10 As PictureBox
+    Friend WithEvents GA9 As PictureBox
+    Friend WithEvents GA8 As PictureBox
+    Friend WithEvents GA7 As PictureBox
+    Friend WithEvents GA6 As PictureBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label601 As Label
+    Friend WithEvents Label602 As Label
+    Friend WithEvents Label603 As Label
+    Friend WithEvents Label604 As Label
+    Friend WithEvents Label605 As Label
+    Friend WithEvents Label606 As Label
+    Friend WithEvents Label607 As Label
+    Friend WithEvents Label608 As Label
+    Friend WithEvents Label609 As Label
+    Friend WithEvents Label610 As Label
+    Friend WithEvents Label611 As Label
+    Friend WithEvents Label612 As Label
+    Friend WithEvents Label613 As Label
+    Friend WithEvents Label614 As Label
+    Friend WithEvents Label615 As Label
+    Friend WithEvents Label616 As Label
+    Friend WithEvents Label617 As Label
+    Friend WithEvents Label618 As Label
+    Friend WithEvents Label619 As Label
+    Friend WithEvents Label620 As Label
+    Friend WithEvents Label621 As Label
+    Friend WithEvents Label622 As Label
+    Friend WithEvents Label623 As Label
+    Friend WithEvents Label624 As Label
+    Friend WithEvents Label625 As Label
+    Friend WithEvents Label626 As Label
+    Friend WithEvents Label627 As Label
+    Friend WithEvents Label628 As Label
+    Friend WithEvents Label629 As Label
+    Friend WithEvents Label630 As Label
+    Friend WithEvents Label631 As Label
+    Friend WithEvents Label632 As Label
+    Friend WithEvents Label633 As Label
+    Friend WithEvents Label634 As Label
+    Friend WithEvents Label635 As Label
+    Friend WithEvents Label636 As Label
+    Friend WithEvents Label637 As Label
+    Friend WithEvents Label638 As Label
+    Friend WithEvents Label639 As Label
+    Friend WithEvents Label640 As Label
+    Friend WithEvents Label641 As Label
+    Friend WithEvents Label642 As Label
+    Friend WithEvents Label643 As Label
+    Friend WithEvents Label644 As Label
+    Friend WithEvents Label645 As Label
+    Friend WithEvents Label646 As Label
+    Friend WithEvents Label647 As Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label648 As Label
+    Friend WithEvents Label649 As Label
+    Friend WithEvents Label650 As Label
+    Friend WithEvents Label651 As Label
+    Friend WithEvents Label652 As Label
+    Friend WithEvents Label653 As Label
+    Friend WithEvents Label654 As Label
+    Friend WithEvents Label655 As Label
+    Friend WithEvents Label656 As Label
+    Friend WithEvents Label657 As Label
+    Friend WithEvents Label658 As Label
+    Friend WithEvents Label659 As Label
+    Friend WithEvents Label660 As Label
+    Friend WithEvents Label661 As Label
+    Friend WithEvents Label662 As Label
+    Friend WithEvents Label663 As Label
+    Friend WithEvents Label664 As Label
+    Friend WithEvents Label665 As Label
+    Friend WithEvents Label442 As Label
+    Friend WithEvents Label443 As Label
+    Friend WithEvents Label444 As Label
+    Friend WithEvents Label445 As Label
+    Friend WithEvents Label446 As Label
+    Friend WithEvents Label447 As Label
+    Friend WithEvents Label448 As Label
+    Friend WithEvents Label449 As Label
+    Friend WithEvents Label450 As Label
+    Friend WithEvents Label451 As Label
+    Friend WithEvents Label452 As Label
+    Friend WithEvents Label453 As Label
+    Friend WithEvents Label454 As Label
+    Friend WithEvents Label455 As Label
+    Friend WithEvents Label456 As Label
+    Friend WithEvents Label457 As Label
+    Friend WithEvents Label458 As Label
+    Friend WithEvents Label459 As Label
+    Friend WithEvents Label460 As Label
+    Friend WithEvents Label461 As Label
+    Friend WithEvents Label462 As Label
+    Friend WithEvents Label463 As Label
+    Friend WithEvents Label464 As Label
+    Friend WithEvents Label465 As Label
+    Friend WithEvents Label466 As Label
+    Friend WithEvents Label467 As Label
+    Friend WithEvents Label468 As Label
+    Friend WithEvents Label469 As Label
+    Friend WithEvents Label470 As Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label471 As Label
+    Friend WithEvents Label472 As Label
+    Friend WithEvents Label473 As Label
+    Friend WithEvents Label474 As Label
+    Friend WithEvents Label475 As Label
+    Friend WithEvents Label476 As Label
+    Friend WithEvents Label477 As Label
+    Friend WithEvents Label478 As Label
+    Friend WithEvents Label479 As Label
+    Friend WithEvents Label480 As Label
+    Friend WithEvents Label481 As Label
+    Friend WithEvents Label482 As Label
+    Friend WithEvents Label483 As Label
+    Friend WithEvents Label484 As Label
+    Friend WithEvents Label485 As Label
+    Friend WithEvents Label486 As Label
+    Friend WithEvents Label487 As Label
+    Friend WithEvents Label488 As Label
+    Friend WithEvents Label489 As Label
+    Friend WithEvents Label490 As Label
+    Friend WithEvents Label491 As Label
+    Friend WithEvents Label492 As Label
+    Friend WithEvents Label493 As Label
+    Friend WithEvents Label494 As Label
+    Friend WithEvents Label495 As Label
+    Friend WithEvents Label496 As Label
+    Friend WithEvents Label497 As Label
+    Friend WithEvents Label498 As Label
+    Friend WithEvents Label499 As Label
+    Friend WithEvents Label500 As Label
+    Friend WithEvents Label501 As Label
+    Friend WithEvents Label502 As Label
+    Friend WithEvents Label503 As Label
+    Friend WithEvents Label504 As Label
+    Friend WithEvents Label505 As Label
+    Friend WithEvents Label506 As Label
+    Friend WithEvents Label507 As Label
+    Friend WithEvents Label508 As Label
+    Friend WithEvents Label509 As Label
+    Friend WithEvents Label510 As Label
+    Friend WithEvents Label511 As Label
+    Friend WithEvents Label512 As Label
+    Friend WithEvents Label513 As Label
+    Friend WithEvents Label514 As Label
+    Friend WithEvents Label515 As Label
+    Friend WithEvents Label516 As Label
+    Friend WithEvents Label517 As Label
+End Class

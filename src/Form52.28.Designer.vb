@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label518 As System.Windows.Forms.Label
+    Friend WithEvents Label519 As System.Windows.Forms.Label
+    Friend WithEvents Label520 As System.Windows.Forms.Label
+    Friend WithEvents Label521 As System.Windows.Forms.Label
+    Friend WithEvents Label522 As System.Windows.Forms.Label
+    Friend WithEvents Label523 As System.Windows.Forms.Label
+    Friend WithEvents Label524 As System.Windows.Forms.Label
+    Friend WithEvents Label525 As System.Windows.Forms.Label
+    Friend WithEvents Label526 As System.Windows.Forms.Label
+    Friend WithEvents Label527 As System.Windows.Forms.Label
+    Friend WithEvents Label528 As System.Windows.Forms.Label
+    Friend WithEvents Label529 As System.Windows.Forms.Label
+    Friend WithEvents Label530 As System.Windows.Forms.Label
+    Friend WithEvents Label531 As System.Windows.Forms.Label
+    Friend WithEvents Label532 As System.Windows.Forms.Label
+    Friend WithEvents Label533 As System.Windows.Forms.Label
+    Friend WithEvents Label534 As System.Windows.Forms.Label
+    Friend WithEvents Label535 As System.Windows.Forms.Label
+    Friend WithEvents Label536 As System.Windows.Forms.Label
+    Friend WithEvents Label537 As System.Windows.Forms.Label
+    Friend WithEvents Label538 As System.Windows.Forms.Label
+    Friend WithEvents Label539 As System.Windows.Forms.Label
+    Friend WithEvents Label540 As System.Windows.Forms.Label
+    Friend WithEvents Label541 As System.Windows.Forms.Label
+    Friend WithEvents Label542 As System.Windows.Forms.Label
+    Friend WithEvents Label543 As System.Windows.Forms.Label
+    Friend WithEvents Label544 As System.Windows.Forms.Label
+    Friend WithEvents Label545 As System.Windows.Forms.Label
+    Friend WithEvents Label546 As System.Windows.Forms.Label
+    Friend WithEvents Label547 As System.Windows.Forms.Label
+    Friend WithEvents Label548 As System.Windows.Forms.Label
+    Friend WithEvents Label549 As System.Windows.Forms.Label
+    Friend WithEvents Label550 As System.Windows.Forms.Label
+    Friend WithEvents Label551 As System.Windows.Forms.Label
+    Friend WithEvents Label552 As System.Windows.Forms.Label
+    Friend WithEvents Label553 As System.Windows.Forms.Label
+    Friend WithEvents Label554 As System.Windows.Forms.Label
+    Friend WithEvents Label555 As System.Windows.Forms.Label
+    Friend WithEvents Label556 As System.Windows.Forms.Label
+    Friend WithEvents Label557 As System.Windows.Forms.Label
+    Friend WithEvents Label558 As System.Windows.Forms.Label
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents Label560 As System.Windows.Forms.Label
+    Friend WithEvents Label561 As System.Windows.Forms.Label
+    Friend WithEvents Label562 As System.Windows.Forms.Label
+    Friend WithEvents Label563 As System.Windows.Forms.Label
+    Friend WithEvents Label564 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label565 As System.Windows.Forms.Label
+    Friend WithEvents Label566 As System.Windows.Forms.Label
+    Friend WithEvents Label567 As System.Windows.Forms.Label
+    Friend WithEvents Label568 As System.Windows.Forms.Label
+    Friend WithEvents Label569 As System.Windows.Forms.Label
+    Friend WithEvents Label570 As System.Windows.Forms.Label
+    Friend WithEvents Label571 As System.Windows.Forms.Label
+    Friend WithEvents Label572 As System.Windows.Forms.Label
+    Friend WithEvents Label573 As System.Windows.Forms.Label
+    Friend WithEvents Label574 As System.Windows.Forms.Label
+    Friend WithEvents Label575 As System.Windows.Forms.Label
+    Friend WithEvents Label576 As System.Windows.Forms.Label
+    Friend WithEvents Label577 As System.Windows.Forms.Label
+    Friend WithEvents Label578 As System.Windows.Forms.Label
+    Friend WithEvents Label579 As System.Windows.Forms.Label
+    Friend WithEvents Label580 As System.Windows.Forms.Label
+    Friend WithEvents Label581 As System.Windows.Forms.Label
+    Friend WithEvents Label358 As System.Windows.Forms.Label
+    Friend WithEvents Label359 As System.Windows.Forms.Label
+    Friend WithEvents Label360 As System.Windows.Forms.Label
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents Label363 As System.Windows.Forms.Label
+    Friend WithEvents Label364 As System.Windows.Forms.Label
+    Friend WithEvents Label365 As System.Windows.Forms.Label
+    Friend WithEvents Label366 As System.Windows.Forms.Label
+    Friend WithEvents Label367 As System.Windows.Forms.Label
+    Friend WithEvents Label368 As System.Windows.Forms.Label
+    Friend WithEvents Label369 As System.Windows.Forms.Label
+    Friend WithEvents Label370 As System.Windows.Forms.Label
+    Friend WithEvents Label371 As System.Windows.Forms.Label
+    Friend WithEvents Label372 As System.Windows.Forms.Label
+    Friend WithEvents Label373 As System.Windows.Forms.Label
+    Friend WithEvents Label374 As System.Windows.Forms.Label
+    Friend WithEvents Label375 As System.Windows.Forms.Label
+    Friend WithEvents Label376 As System.Windows.Forms.Label
+    Friend WithEvents Label377 As System.Windows.Forms.Label
+    Friend WithEvents Label378 As System.Windows.Forms.Label
+    Friend WithEvents Label379 As System.Windows.Forms.Label
+    Friend WithEvents Label380 As System.Windows.Forms.Label
+    Friend WithEvents Label381 As System.Windows.Forms.Label
+    Friend WithEvents Label382 As System.Windows.Forms.Label
+    Friend WithEvents Label383 As System.Windows.Forms.Label
+    Friend WithEvents Label384 As System.Windows.Forms.Label
+    Friend WithEvents Label385 As System.Windows.Forms.Label
+    Friend WithEvents Label386 As System.Windows.Forms.Label
+    Friend WithEvents Label387 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label388 As System.Windows.Forms.Label
+    Friend WithEvents Label389 As System.Windows.Forms.Label
+    Friend WithEvents Label390 As System.Windows.Forms.Label
+    Friend WithEvents Label391 As System.Windows.Forms.Label
+    Friend WithEvents Label392 As System.Windows.Forms.Label
+    Friend WithEvents Label393 As System.Windows.Forms.Label
+    Friend WithEvents Label394 As System.Windows.Forms.Label
+    Friend WithEvents Label395 As System.Windows.Forms.Label
+    Friend WithEvents Label396 As System.Windows.Forms.Label
+    Friend WithEvents Label397 As System.Windows.Forms.Label
+    Friend WithEvents Label398 As System.Windows.Forms.Label
+    Friend WithEvents Label399 As System.Windows.Forms.Label
+    Friend WithEvents Label400 As System.Windows.Forms.Label
+    Friend WithEvents Label401 As System.Windows.Forms.Label
+    Friend WithEvents Label402 As System.Windows.Forms.Label
+    Friend WithEvents Label403 As System.Windows.Forms.Label
+    Friend WithEvents Label404 As System.Windows.Forms.Label
+    Friend WithEvents Label405 As System.Windows.Forms.Label
+    Friend WithEvents Label406 As System.Windows.Forms.Label
+    Friend WithEvents Label407 As System.Windows.Forms.Label
+    Friend WithEvents Label408 As System.Windows.Forms.Label
+    Friend WithEvents Label409 As System.Windows.Forms.Label
+    Friend WithEvents Label410 As System.Windows.Forms.Label
+    Friend WithEvents Label411 As System.Windows.Forms.Label
+    Friend WithEvents Label412 As System.Windows.Forms.Label
+    Friend WithEvents Label413 As System.Windows.Forms.Label
+    Friend WithEvents Label414 As System.Windows.Forms.Label
+    Friend WithEvents Label415 As System.Windows.Forms.Label
+    Friend WithEvents Label416 As System.Windows.Forms.Label
+    Friend WithEvents Label417 As System.Windows.Forms.Label
+    Friend WithEvents Label418 As System.Windows.Forms.Label
+    Friend WithEvents Label419 As System.Windows.Forms.Label
+    Friend WithEvents Label420 As System.Windows.Forms.Label
+    Friend WithEvents Label421 As System.Windows.Forms.Label
+    Friend WithEvents Label422 As System.Windows.Forms.Label
+    Friend WithEvents Label423 As System.Windows.Forms.Label
+    Friend WithEvents Label424 As System.Windows.Forms.Label
+    Friend WithEvents Label425 As System.Windows.Forms.Label
+    Friend WithEvents Label426 As System.Windows.Forms.Label
+    Friend WithEvents Label427 As System.Windows.Forms.Label
+    Friend WithEvents Label428 As System.Windows.Forms.Label
+    Friend WithEvents Label429 As System.Windows.Forms.Label
+    Friend WithEvents Label430 As System.Windows.Forms.Label
+    Friend WithEvents Label431 As System.Windows.Forms.Label
+    Friend WithEvents Label432 As System.Windows.Forms.Label
+    Friend WithEvents Label433 As System.Windows.Forms.Label
+    Friend WithEvents Label434 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label435 As Label
+    Friend WithEvents Label436 As Label
+    Friend WithEvents Label437 As Label
+    Friend WithEvents Label438 As Label
+    Friend WithEvents Label439 As Label
+    Friend WithEvents Label440 As Label
+    Friend WithEvents Label441 As Label
+    Friend WithEvents Label310 As Label
+    Friend WithEvents Label311 As Label
+    Friend WithEvents Label312 As Label
+    Friend WithEvents Label313 As Label
+    Friend WithEvents Label314 As Label
+    Friend WithEvents Label315 As Label
+    Friend WithEvents Label316 As Label
+    Friend WithEvents Label317 As Label
+    Friend WithEvents Label318 As Label
+    Friend WithEvents Label319 As Label
+    Friend WithEvents Label320 As Label
+    Friend WithEvents Label321 As Label
+    Friend WithEvents Label322 As Label
+    Friend WithEvents Label323 As Label
+    Friend WithEvents Label324 As Label
+    Friend WithEvents Label325 As Label
+    Friend WithEvents Label326 As Label
+    Friend WithEvents Label327 As Label
+    Friend WithEvents Label328 As Label
+    Friend WithEvents Label329 As Label
+    Friend WithEvents Label330 As Label
+    Friend WithEvents Label331 As Label
+    Friend WithEvents Label332 As Label
+    Friend WithEvents Label333 As Label
+    Friend WithEvents Label334 As Label
+    Friend WithEvents Label335 As Label
+    Friend WithEvents Label336 As Label
+    Friend WithEvents Label337 As Label
+    Friend WithEvents Label338 As Label
+    Friend WithEvents Label339 As Label
+    Friend WithEvents Label340 As Label
+    Friend WithEvents Label341 As Label
+    Friend WithEvents Label342 As Label
+    Friend WithEvents Label343 As Label
+    Friend WithEvents Label344 As Label
+    Friend WithEvents Label345 As Label
+    Friend WithEvents Label346 As Label
+    Friend WithEvents Label347 As Label
+    Friend WithEvents Label348 As Label
+    Friend WithEvents Label349 As Label
+End Class

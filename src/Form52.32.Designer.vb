@@ -1,0 +1,51 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label350 As Label
+    Friend WithEvents Label351 As Label
+    Friend WithEvents Label352 As Label
+    Friend WithEvents Label353 As Label
+    Friend WithEvents Label354 As Label
+    Friend WithEvents Label355 As Label
+    Friend WithEvents Label356 As Label
+    Friend WithEvents Label357 As Label
+    Friend WithEvents Label277 As Label
+    Friend WithEvents Label278 As Label
+    Friend WithEvents Label279 As Label
+    Friend WithEvents Label280 As Label
+    Friend WithEvents Label281 As Label
+    Friend WithEvents Label282 As Label
+    Friend WithEvents Label283 As Label
+    Friend WithEvents Label284 As Label
+    Friend WithEvents Label285 As Label
+    Friend WithEvents Label286 As Label
+    Friend WithEvents Label287 As Label
+    Friend WithEvents Label288 As Label
+    Friend WithEvents Label289 As Label
+    Friend WithEvents Label290 As Label
+    Friend WithEvents Label291 As Label
+    Friend WithEvents Label292 As Label
+    Friend WithEvents Label293 As Label
+    Friend WithEvents Label294 As Label
+    Friend WithEvents Label295 As Label
+    Friend WithEvents Label296 As Label
+    Friend WithEvents Label297 As Label
+    Friend WithEvents Label298 As Label
+    Friend WithEvents Label299 As Label
+    Friend WithEvents Label300 As Label
+    Friend WithEvents Label302 As Label
+    Friend WithEvents Label303 As Label
+    Friend WithEvents Label304 As Label
+    Friend WithEvents Label305 As Label
+    Friend WithEvents Label306 As Label
+    Friend WithEvents Label307 As Label
+    Friend WithEvents Label308 As Label
+    Friend WithEvents Label309 As Label
+    Friend WithEvents Label261 As Label
+    Friend WithEvents Label262 As Label
+    Friend WithEvents Label263 As Label
+    Friend WithEvents Label264 As Label
+    Friend WithEvents Label265 As Label
+    Friend WithEvents Label266 As Label
+    Friend WithEvents Label267 As Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown50 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown53 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown54 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown57 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown58 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown61 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown62 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown65 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown161 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown162 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown163 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown164 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown165 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label777 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown156 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown157 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown158 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown159 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown160 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label776 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown151 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown152 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown153 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown154 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown155 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label775 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown146 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown147 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown148 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown149 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown150 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label774 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown141 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown142 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown143 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown144 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown145 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label773 As System.Windows.Forms.Label
+    Friend WithEvents Label741 As System.Windows.Forms.Label
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown29 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form52
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown199 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown200 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown201 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown202 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label768 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown203 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown204 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown205 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown206 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown207 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label795 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown208 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown209 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown210 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown211 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown212 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label796 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown213 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown214 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown215 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown216 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown217 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label797 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown218 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown219 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown220 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown221 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown222 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label798 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown223 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown224 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown225 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown226 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown227 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown228 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown229 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown230 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown231 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown232 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown233 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown234 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown235 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label799 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown236 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label800 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown237 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label801 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+End Class
