@@ -6,7 +6,7 @@ Partial Public Class Form13
     ''' adds an English dosing line and then an Arabic patient line to RichTextBox1. Items are read
     ''' by position, so the printed order follows the list order.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Index of the item being written. It starts at the first item, and the loop leaves it
         ' equal to the last index so the block after the loop can reuse it.
         Dim i As Integer = 0

@@ -499,7 +499,7 @@ err_:
         ' The file removed is the one named by the current clinic number. If the user cancels the
         ' confirmation, this overload throws, and so does a missing file. Both are caught by the
         ' handler and ignored, leaving the file in place while the preview is already cleared.
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\US" & CN.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile("C:\IVF_images\US" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -511,7 +511,7 @@ err_:
         PictureBox16.Width = 492
         PictureBox16.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\SIS" & CN.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile("C:\IVF_images\SIS" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -523,7 +523,7 @@ err_:
         PictureBox17.Width = 492
         PictureBox17.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Lap" & CN.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Lap" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -535,7 +535,7 @@ err_:
         PictureBox18.Width = 492
         PictureBox18.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Hyst" & CN.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Hyst" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -547,7 +547,7 @@ err_:
         PictureBox19.Width = 492
         PictureBox19.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Other" & CN.Text, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Other" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 

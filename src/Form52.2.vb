@@ -4,7 +4,7 @@ Partial Public Class Form52
     ''' <summary>
     ''' Named screen positions for this form. Only "BottomRight" is added here.
     ''' </summary>
-    Private Corners As Dictionary(Of String, System.Drawing.Point)
+    Private Corners As New Dictionary(Of String, System.Drawing.Point)
 
     Private Declare Function EnableMenuItem Lib "user32.dll" (ByVal hMenu As IntPtr, ByVal uIDEnableItem As Integer, ByVal uEnable As Integer) As Integer
 
