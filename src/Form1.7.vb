@@ -94,14 +94,14 @@ Partial Public Class Form1
             End If
         End If
         Dim Path As String
-        Path = "C:\Amb_gy"
+        Path = DataFolder.Root & "Amb_gy"
         ' SaveFile does not create folders, so the folder has to exist before the save.
         If Not Directory.Exists(Path) Then
             Directory.CreateDirectory(Path)
         End If
         ' SaveFile with only a path writes RTF rather than plain lines, and it replaces any
         ' existing fav.lst.
-        Me.RichTextBox1.SaveFile("c:\Amb_gy\fav.lst")
+        Me.RichTextBox1.SaveFile(DataFolder.Root & "Amb_gy\fav.lst", RichTextBoxStreamType.RichText)
         Me.PictureBox31.Enabled = False
 
     End Sub
@@ -170,11 +170,11 @@ Partial Public Class Form1
             End If
         End If
         Dim Path As String
-        Path = "C:\Amb_gy"
+        Path = DataFolder.Root & "Amb_gy"
         If Not Directory.Exists(Path) Then
             Directory.CreateDirectory(Path)
         End If
-        Me.RichTextBox1.SaveFile("c:\Amb_gy\fav.lst")
+        Me.RichTextBox1.SaveFile(DataFolder.Root & "Amb_gy\fav.lst", RichTextBoxStreamType.RichText)
     End Sub
 
     Private Sub PictureBox32_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox32.MouseDown
@@ -196,11 +196,11 @@ Partial Public Class Form1
         ' Saving empty text leaves fav.lst empty rather than deleting it.
         Me.RichTextBox1.Text = ""
         Dim Path As String
-        Path = "C:\Amb_gy"
+        Path = DataFolder.Root & "Amb_gy"
         If Not Directory.Exists(Path) Then
             Directory.CreateDirectory(Path)
         End If
-        Me.RichTextBox1.SaveFile("c:\Amb_gy\fav.lst")
+        Me.RichTextBox1.SaveFile(DataFolder.Root & "Amb_gy\fav.lst", RichTextBoxStreamType.RichText)
 
     End Sub
 
@@ -223,11 +223,11 @@ Partial Public Class Form1
         ' The file is overwritten with only the selected favourite, not the whole list.
         Me.RichTextBox1.Text = Me.fav.Text
         Dim Path As String
-        Path = "C:\Amb_gy"
+        Path = DataFolder.Root & "Amb_gy"
         If Not Directory.Exists(Path) Then
             Directory.CreateDirectory(Path)
         End If
-        Me.RichTextBox1.SaveFile("c:\Amb_gy\fav.lst")
+        Me.RichTextBox1.SaveFile(DataFolder.Root & "Amb_gy\fav.lst", RichTextBoxStreamType.RichText)
     End Sub
 
 #End Region

@@ -3,7 +3,7 @@ Imports System.IO
 Public Class Form12
     Private Sub Form12_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
 
-        Dim source As String = "C:\IVF_Pcalendar\"
+        Dim source As String = DataFolder.Root & "IVF_Pcalendar\"
         ' SaveFile fails when the folder is missing.
         If Not System.IO.Directory.Exists(source) Then
             System.IO.Directory.CreateDirectory(source)
@@ -11,7 +11,7 @@ Public Class Form12
 
         ' Saved only under a real case number, replacing that case's earlier file; "N/A" saves
         ' nothing.
-        If Form52.CN.Text <> "N/A" Then PaCal.SaveFile("C:\IVF_Pcalendar\" & Form52.CN.Text)
+        If Form52.CN.Text <> "N/A" Then PaCal.SaveFile(DataFolder.Root & "IVF_Pcalendar\" & Form52.CN.Text, RichTextBoxStreamType.RichText)
 
     End Sub
 
@@ -26,13 +26,13 @@ Public Class Form12
 
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim source As String = "C:\IVF_Print\"
+        Dim source As String = DataFolder.Root & "IVF_Print\"
         If Not System.IO.Directory.Exists(source) Then
             System.IO.Directory.CreateDirectory(source)
         End If
 
         ' Each print overwrites print2.rtf, so only the latest copy is kept.
-        PaCal.SaveFile("C:\IVF_Print\print2.rtf")
+        PaCal.SaveFile(DataFolder.Root & "IVF_Print\print2.rtf", RichTextBoxStreamType.RichText)
 
         ' choice waits 3 seconds, then write.exe prints the file. cmd runs separately, so the
         ' message below shows without waiting for or checking the print.
@@ -42,12 +42,12 @@ Public Class Form12
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
 
-        Dim source As String = "C:\IVF_Print\"
+        Dim source As String = DataFolder.Root & "IVF_Print\"
         If Not System.IO.Directory.Exists(source) Then
             System.IO.Directory.CreateDirectory(source)
         End If
 
-        Tcal.SaveFile("C:\IVF_Print\print1.rtf")
+        Tcal.SaveFile(DataFolder.Root & "IVF_Print\print1.rtf", RichTextBoxStreamType.RichText)
 
         Process.Start("cmd.exe", "/C choice /C Y /N /D Y /T 3 & write.exe /p C:\IVF_Print\print1.rtf")
         MessageBox.Show("Calendar printed. The Rx is also saved as: [C:\IVF_Print\print1.rtf], and can be opened and printed again if needed", "Print", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -3,7 +3,7 @@ Partial Public Class Form15
 
     Friend WithEvents TextBox3 As TextBox
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Dim x As Integer
         Dim y As Integer
         Dim z As Integer = 0
@@ -18,7 +18,7 @@ Partial Public Class Form15
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Application.Exit()
     End Sub
 

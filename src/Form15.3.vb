@@ -11,7 +11,7 @@ Partial Public Class Form15
     ''' above that line reset and fields below it still holding old values. The template load and
     ''' the final cycle reset are among the lines that would be skipped.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         ' Both the name and the case number must be non-empty, or the click does nothing and shows
         ' no message. A value of only spaces passes this test. And evaluates both sides, which is
         ' harmless here because neither side has side effects.

@@ -8,7 +8,7 @@ Partial Public Class Form15
     ''' Label3 records the outcome: "No" unless both fields are filled, then "Yes" once Form52 has
     ''' been opened and filled.
     ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Label3.Text = "No"
         If TextBox1.Text <> "" And TextBox3.Text <> "" Then
 
@@ -36,7 +36,7 @@ Partial Public Class Form15
     Private Sub Form15_Closed(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs)
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Form52.Show()
         Me.Hide()
     End Sub
@@ -44,7 +44,7 @@ Partial Public Class Form15
     ''' <summary>
     ''' Unlike Button10, this leaves this form visible.
     ''' </summary>
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         Form52.Show()
     End Sub
 End Class

@@ -17,10 +17,10 @@ Partial Public Class Form52
         customs.Text = ""
         ' When customP is missing, every protocol control keeps its designer default and customs
         ' stays empty.
-        If File.Exists("C:\IVF_general\customP") Then
+        If File.Exists(DataFolder.Root & "IVF_general\customP") Then
             ' LoadFile with only a path reads RTF, so customP must be saved as RTF rather than
             ' plain text.
-            customs.LoadFile("C:\IVF_general\customP")
+            customs.LoadFile(DataFolder.Root & "IVF_general\customP")
             If customs.Lines(0) = "1" Then
                 Me.RadioButton7.Checked = True
             Else
@@ -373,7 +373,7 @@ Partial Public Class Form52
         End If
         ' Summaries are grouped into one folder per cycle number, and the folder is created on
         ' first save.
-        Dim mycyclefolder As String = "C:\IVF_summary\cycle" & cycle.Value
+        Dim mycyclefolder As String = DataFolder.Root & "IVF_summary\cycle" & cycle.Value
         If Not System.IO.Directory.Exists(mycyclefolder) Then
             System.IO.Directory.CreateDirectory(mycyclefolder)
         End If
@@ -381,7 +381,7 @@ Partial Public Class Form52
         ' no extension and holds RTF. Saving again for the same cycle and CN overwrites the
         ' earlier file.
         If Not CN.Text = "N/A" Then
-            RichTextBox27.SaveFile("C:\IVF_summary\cycle" & cycle.Value & "\" & CN.Text)
+            RichTextBox27.SaveFile(DataFolder.Root & "IVF_summary\cycle" & cycle.Value & "\" & CN.Text, RichTextBoxStreamType.RichText)
         End If
     End Sub
 

@@ -144,14 +144,14 @@ Partial Public Class Form52
 
         Dim fpath As String
         ' The folder is created first because SaveFile needs the target directory to exist.
-        fpath = "C:\IVF_general\"
+        fpath = DataFolder.Root & "IVF_general\"
         If Not System.IO.Directory.Exists(fpath) Then
             System.IO.Directory.CreateDirectory(fpath)
         End If
 
         ' SaveFile with only a path writes RTF, not plain text, so the file must be read back as
         ' RTF. The file has no extension, and any earlier file at this path is replaced.
-        customs.SaveFile("C:\IVF_general\customP")
+        customs.SaveFile(DataFolder.Root & "IVF_general\customP", RichTextBoxStreamType.RichText)
         ' These two boxes on Form15 are emptied before it opens, so values from an earlier use do
         ' not show.
         Form15.TextBox1.Text = ""
@@ -184,7 +184,7 @@ Partial Public Class Form52
         Dim pat As String
 
 
-        pat = "C:\IVF_images\"
+        pat = DataFolder.Root & "IVF_images\"
         If Not System.IO.Directory.Exists(pat) Then
             System.IO.Directory.CreateDirectory(pat)
         End If
@@ -198,7 +198,7 @@ Partial Public Class Form52
 
             ' The copy gets a kind prefix and no extension. For example, clinic number 1234 gives
             ' C:\IVF_images\US1234. That allows one file per image kind per clinic number.
-            cc = "C:\IVF_images\US" & CN.Text
+            cc = DataFolder.Root & "IVF_images\US" & CN.Text
             ' File.Copy without an overwrite flag throws if the target already exists. A second
             ' ultrasound for the same number therefore ends in the error message.
             System.IO.File.Copy(a, cc)
@@ -335,14 +335,14 @@ err_:
         Dim pat As String
 
 
-        pat = "C:\IVF_images\"
+        pat = DataFolder.Root & "IVF_images\"
         If Not System.IO.Directory.Exists(pat) Then
             System.IO.Directory.CreateDirectory(pat)
         End If
 
         If Not CN.Text = "N/A" Then
             PictureBox16.Load(OpenFileDialog2.FileName)
-            cc = "C:\IVF_images\SIS" & CN.Text
+            cc = DataFolder.Root & "IVF_images\SIS" & CN.Text
             System.IO.File.Copy(a, cc)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
@@ -366,14 +366,14 @@ err_:
         Dim pat As String
 
 
-        pat = "C:\IVF_images\"
+        pat = DataFolder.Root & "IVF_images\"
         If Not System.IO.Directory.Exists(pat) Then
             System.IO.Directory.CreateDirectory(pat)
         End If
 
         If Not CN.Text = "N/A" Then
             PictureBox17.Load(OpenFileDialog3.FileName)
-            cc = "C:\IVF_images\Lap" & CN.Text
+            cc = DataFolder.Root & "IVF_images\Lap" & CN.Text
             System.IO.File.Copy(a, cc)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
@@ -397,14 +397,14 @@ err_:
         Dim pat As String
 
 
-        pat = "C:\IVF_images\"
+        pat = DataFolder.Root & "IVF_images\"
         If Not System.IO.Directory.Exists(pat) Then
             System.IO.Directory.CreateDirectory(pat)
         End If
 
         If Not CN.Text = "N/A" Then
             PictureBox18.Load(OpenFileDialog4.FileName)
-            cc = "C:\IVF_images\Hyst" & CN.Text
+            cc = DataFolder.Root & "IVF_images\Hyst" & CN.Text
             System.IO.File.Copy(a, cc)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
@@ -428,14 +428,14 @@ err_:
         Dim pat As String
 
 
-        pat = "C:\IVF_images\"
+        pat = DataFolder.Root & "IVF_images\"
         If Not System.IO.Directory.Exists(pat) Then
             System.IO.Directory.CreateDirectory(pat)
         End If
 
         If Not CN.Text = "N/A" Then
             PictureBox19.Load(OpenFileDialog5.FileName)
-            cc = "C:\IVF_images\Other" & CN.Text
+            cc = DataFolder.Root & "IVF_images\Other" & CN.Text
             System.IO.File.Copy(a, cc)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
@@ -499,7 +499,7 @@ err_:
         ' The file removed is the one named by the current clinic number. If the user cancels the
         ' confirmation, this overload throws, and so does a missing file. Both are caught by the
         ' handler and ignored, leaving the file in place while the preview is already cleared.
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\US" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile(DataFolder.Root & "IVF_images\US" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -511,7 +511,7 @@ err_:
         PictureBox16.Width = 492
         PictureBox16.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\SIS" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile(DataFolder.Root & "IVF_images\SIS" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -523,7 +523,7 @@ err_:
         PictureBox17.Width = 492
         PictureBox17.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Lap" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile(DataFolder.Root & "IVF_images\Lap" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -535,7 +535,7 @@ err_:
         PictureBox18.Width = 492
         PictureBox18.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Hyst" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile(DataFolder.Root & "IVF_images\Hyst" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 
@@ -547,7 +547,7 @@ err_:
         PictureBox19.Width = 492
         PictureBox19.Height = 298
         On Error GoTo err_
-        My.Computer.FileSystem.DeleteFile("C:\IVF_images\Other" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        My.Computer.FileSystem.DeleteFile(DataFolder.Root & "IVF_images\Other" & CN.Text, Global.Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Global.Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 err_:
     End Sub
 

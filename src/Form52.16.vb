@@ -13,12 +13,12 @@ Partial Public Class Form52
         ' folder is C:\IVF_protocols\cycle3\ and the file name is CN.Text as typed. When this file
         ' is absent nothing on the form is cleared, so the previous cycle's markers and doses stay
         ' on screen.
-        If System.IO.File.Exists("C:\IVF_protocols\cycle" & cycle.Value & "\" & CN.Text) Then
+        If System.IO.File.Exists(DataFolder.Root & "IVF_protocols\cycle" & cycle.Value & "\" & CN.Text) Then
             protocols.Text = ""
             ' LoadFile with only a path expects RTF content, and a plain-text file raises an
             ' exception here. Lines then splits the loaded text, and the protocol section below
             ' reads indexes 0 to 23, so the file needs at least 24 lines or the indexing throws.
-            protocols.LoadFile("C:\IVF_protocols\cycle" & cycle.Value & "\" & CN.Text)
+            protocols.LoadFile(DataFolder.Root & "IVF_protocols\cycle" & cycle.Value & "\" & CN.Text)
             ' Each protocol line is an exact string compare, so only "1" with nothing around it
             ' checks a control; "1 " or "true" count as unchecked. Checking a RadioButton unchecks
             ' the others in the same container, so when several lines for one group hold "1", the
@@ -161,7 +161,7 @@ Partial Public Class Form52
             ' plus one. For example, HMG7 is group 2, so its status is at 112 + 12 = 124 and its
             ' dose is at 125. The file needs at least 280 lines (5 * 28 * 2), or the indexing
             ' throws partway through.
-            Medications.LoadFile("C:\IVF_meds\cycle" & cycle.Value & "\" & CN.Text)
+            Medications.LoadFile(DataFolder.Root & "IVF_meds\cycle" & cycle.Value & "\" & CN.Text)
             ' Comparing the line text with an Integer converts the text to a number, which only
             ' compiles with Option Strict Off. "0", " 0" and "0.0" all match 0. Text that is not
             ' numeric throws InvalidCastException. A status other than 0, 1 or 2 matches no

@@ -23,7 +23,7 @@ Partial Public Class Form52
         ' The path is built from the cycle value and CN.Text. For cycle 2 it is
         ' "C:\IVF_us\cycle2\" & CN.Text. LoadFile with only a path reads the file as RTF, so a
         ' plain-text file raises an error and the tick ends here.
-        ultrasound.LoadFile("C:\IVF_us\cycle" & cycle.Value & "\" & CN.Text)
+        ultrasound.LoadFile(DataFolder.Root & "IVF_us\cycle" & cycle.Value & "\" & CN.Text)
 
         Label191.Text = ultrasound.Lines(0)
         Label247.Text = ultrasound.Lines(1)
@@ -537,7 +537,7 @@ Partial Public Class Form52
         hormones.Text = ""
         ' The hormone file sits in the same cycle folder layout and is also read as RTF. It needs
         ' at least 100 lines: 0–71 for values and 72–99 for colour flags.
-        hormones.LoadFile("C:\IVF_hormones\cycle" & cycle.Value & "\" & CN.Text)
+        hormones.LoadFile(DataFolder.Root & "IVF_hormones\cycle" & cycle.Value & "\" & CN.Text)
         E1.Text = hormones.Lines(0)
         E2.Text = hormones.Lines(1)
         E3.Text = hormones.Lines(2)
@@ -890,7 +890,7 @@ Partial Public Class Form52
 
         ' The lab file needs at least 208 lines (indexes 0–207). Every field below depends on its
         ' exact line position.
-        labs.LoadFile("C:\IVF_labs\cycle" & cycle.Value & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_labs\cycle" & cycle.Value & "\" & CN.Text)
         ' CDate parses with the current regional settings. The same saved date can read
         ' differently, or fail, on a machine with another date format. An empty line ends the
         ' tick, and so does a date outside the picker's MinDate/MaxDate.
@@ -1125,7 +1125,7 @@ Partial Public Class Form52
         ' an error here skips the sums reads below.
         nurse.Text = ""
 
-        nurse.LoadFile("C:\IVF_nurse\cycle" & cycle.Value & "\" & CN.Text)
+        nurse.LoadFile(DataFolder.Root & "IVF_nurse\cycle" & cycle.Value & "\" & CN.Text)
 
 
         ' This clears sums, but the next load goes into labs.
@@ -1134,7 +1134,7 @@ Partial Public Class Form52
         ' The sums file is loaded into labs and replaces the lab record that labs held. All lab
         ' fields must be read before this load, because after it labs.Lines indexes the sums file.
         ' The file needs at least 7 lines (indexes 0–6).
-        labs.LoadFile("C:\IVF_sums\cycle" & cycle.Value & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_sums\cycle" & cycle.Value & "\" & CN.Text)
         RichTextBox28.Text = labs.Lines(0)
         ' Like the lab date, this CDate follows the machine's regional date format. An empty or
         ' unparsable line ends the tick.
@@ -1153,7 +1153,7 @@ Partial Public Class Form52
         ' The summary file is also loaded into labs, replacing the sums content. Nothing below
         ' reads it, so after a full tick labs holds this file's content. A missing summary file
         ' ends the tick quietly, after everything above is already shown.
-        labs.LoadFile("C:\IVF_summary\cycle" & cycle.Value & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_summary\cycle" & cycle.Value & "\" & CN.Text)
 
 
         ' Needed so that a successful run does not fall into the error label. Although the handler

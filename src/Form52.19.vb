@@ -16,7 +16,7 @@ Partial Public Class Form52
         ' The path is the root folder, then the selected cycle, then CN.Text. Every store below is
         ' keyed by the same pair, so code that saves these files has to build the paths the same
         ' way.
-        protocols.LoadFile("C:\IVF_protocols\" & ListBox1.SelectedItem & "\" & CN.Text)
+        protocols.LoadFile(DataFolder.Root & "IVF_protocols\" & ListBox1.SelectedItem & "\" & CN.Text)
 
         ' The protocol file needs at least 24 lines (0–23). Each line is compared as text with
         ' "1". Anything else, including blank, " 1" or "true", leaves the control unchecked, so
@@ -149,7 +149,7 @@ Partial Public Class Form52
         End If
         Medications.Text = ""
         ' The medication store uses the same RTF read and the same path key as the protocol store.
-        Medications.LoadFile("C:\IVF_meds\" & ListBox1.SelectedItem & "\" & CN.Text)
+        Medications.LoadFile(DataFolder.Root & "IVF_meds\" & ListBox1.SelectedItem & "\" & CN.Text)
 
         ' The medication file holds 280 lines: five drugs × 28 days × 2 lines, a status then a
         ' dose. For drug block b (0 GA, 1 GAN, 2 HMG, 3 FSH, 4 HCG) and day d, the status sits at
@@ -1856,7 +1856,7 @@ Partial Public Class Form52
         ultrasound.Text = ""
         ' The ultrasound store uses the same RTF read and the same cycle and CN.Text path key as
         ' the stores above.
-        ultrasound.LoadFile("C:\IVF_us\" & ListBox1.SelectedItem & "\" & CN.Text)
+        ultrasound.LoadFile(DataFolder.Root & "IVF_us\" & ListBox1.SelectedItem & "\" & CN.Text)
 
         ' Ultrasound values are copied to labels as text without parsing, so blank or free text is
         ' accepted. Only a file shorter than 476 lines (0–475) throws. The lines run in groups of
@@ -2487,7 +2487,7 @@ Partial Public Class Form52
 
         hormones.Text = ""
         ' The hormone store uses the same RTF read and the same path key as the stores above.
-        hormones.LoadFile("C:\IVF_hormones\" & ListBox1.SelectedItem & "\" & CN.Text)
+        hormones.LoadFile(DataFolder.Root & "IVF_hormones\" & ListBox1.SelectedItem & "\" & CN.Text)
 
         E1.Text = hormones.Lines(0)
         E2.Text = hormones.Lines(1)
@@ -2865,7 +2865,7 @@ Partial Public Class Form52
 
         labs.Text = ""
         ' The labs store uses the same RTF read and the same path key as the stores above.
-        labs.LoadFile("C:\IVF_labs\" & ListBox1.SelectedItem & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_labs\" & ListBox1.SelectedItem & "\" & CN.Text)
 
 
         ' The date line is converted with the current culture's date format, so text written under
@@ -3269,12 +3269,12 @@ Partial Public Class Form52
         nurse.Text = ""
         ' The nurse and sums folders put "cycle" in front of the selected item, unlike the other
         ' stores. A selected item of 2 loads from C:\IVF_nurse\cycle2\ followed by CN.Text.
-        nurse.LoadFile("C:\IVF_nurse\cycle" & ListBox1.SelectedItem & "\" & CN.Text)
+        nurse.LoadFile(DataFolder.Root & "IVF_nurse\cycle" & ListBox1.SelectedItem & "\" & CN.Text)
 
 
         sums.Text = ""
         ' The sums store uses the same "cycle" prefix as the nurse store.
-        sums.LoadFile("C:\IVF_sums\cycle" & ListBox1.SelectedItem & "\" & CN.Text)
+        sums.LoadFile(DataFolder.Root & "IVF_sums\cycle" & ListBox1.SelectedItem & "\" & CN.Text)
 
         RichTextBox28.Text = labs.Lines(0)
         DateTimePicker3.Value = labs.Lines(1)
@@ -3288,7 +3288,7 @@ Partial Public Class Form52
 
         ' The summary store uses the bare selected item, like the first five stores, with no
         ' "cycle" prefix. It is loaded into the labs box, which already held the labs file.
-        labs.LoadFile("C:\IVF_summary\" & ListBox1.SelectedItem & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_summary\" & ListBox1.SelectedItem & "\" & CN.Text)
 
     End Sub
 End Class

@@ -154,12 +154,12 @@ Partial Public Class Form52
 
     Private Sub Button8_Click_4(sender As Object, e As EventArgs) Handles Button8.Click
         ' This folder and file path are written out three times here and must stay identical.
-        Dim tdirectory As String = "C:\IVF_general\"
+        Dim tdirectory As String = DataFolder.Root & "IVF_general\"
         If Not System.IO.Directory.Exists(tdirectory) Then
             System.IO.Directory.CreateDirectory(tdirectory)
         End If
         ' SaveFile overwrites any earlier print.rtf, so only the current report is printed.
-        RichTextBox2.SaveFile("C:\IVF_general\print.rtf")
+        RichTextBox2.SaveFile(DataFolder.Root & "IVF_general\print.rtf", RichTextBoxStreamType.RichText)
         ' choice with /D Y /T 3 waits three seconds and then answers Y by itself, so write.exe /p
         ' prints without any input. Process.Start does not wait, so the message below appears
         ' before printing ends.

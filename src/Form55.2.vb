@@ -14,7 +14,7 @@ Partial Public Class Form55
         ' This reads from a different folder and file name than Button6 writes to. Because of On
         ' Error GoTo 1, a missing or non-RTF file jumps to the label and the box keeps what it
         ' had.
-        RichTextBox2.LoadFile("c:\Amb_gy\notes\infertility." & CN.Text)
+        RichTextBox2.LoadFile(DataFolder.Root & "Amb_gy\notes\infertility." & CN.Text)
 1:
 
     End Sub
@@ -504,7 +504,7 @@ Partial Public Class Form55
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
-        Dim dir2 As String = "C:\IVF_notes\"
+        Dim dir2 As String = DataFolder.Root & "IVF_notes\"
 
         ' The folder is created on first save so SaveFile has somewhere to write.
         If Not System.IO.Directory.Exists(dir2) Then
@@ -523,10 +523,10 @@ Partial Public Class Form55
             Form52.CN.Text = CN.Text
             ' SaveFile with only a path writes RTF. The file is named just the clinic number, with
             ' no extension, and it replaces any earlier note saved under that number.
-            RichTextBox2.SaveFile("C:\IVF_notes\" & CN.Text)
+            RichTextBox2.SaveFile(DataFolder.Root & "IVF_notes\" & CN.Text, RichTextBoxStreamType.RichText)
             ' Form52 reads the file back only after it has been written, so its notes show exactly
             ' what was just saved.
-            Form52.notes.LoadFile("C:\IVF_notes\" & CN.Text)
+            Form52.notes.LoadFile(DataFolder.Root & "IVF_notes\" & CN.Text)
 
 
             Me.Close()

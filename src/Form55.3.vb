@@ -34,12 +34,12 @@ Partial Public Class Form55
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         ' SaveFile throws if the folder is missing, so it is created first.
-        Dim checkpath = "C:\IVF_general\"
+        Dim checkpath = DataFolder.Root & "IVF_general\"
         If Not System.IO.Directory.Exists(checkpath) Then
             System.IO.Directory.CreateDirectory(checkpath)
         End If
         ' Each print overwrites the same print.rtf file.
-        RichTextBox2.SaveFile("C:\IVF_general\print.rtf")
+        RichTextBox2.SaveFile(DataFolder.Root & "IVF_general\print.rtf", RichTextBoxStreamType.RichText)
         ' With choice, /T 3 /D Y waits about three seconds and then answers Y, so write.exe starts
         ' after that pause. write.exe /p prints to the default printer. Process.Start does not
         ' wait, so the message shows before printing ends.
