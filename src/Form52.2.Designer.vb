@@ -747,7 +747,7 @@ Partial Class Form52
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.Button16 = New System.Windows.Forms.Button()
         Me.Button15 = New System.Windows.Forms.Button()
-        Me.RichTextBox27 = New System.Windows.Forms.RichTextBox()
+        Me.RichTextBox27 = New IVF_core.FindRichTextBox()
         Me.PictureBox8 = New System.Windows.Forms.PictureBox()
         Me.Label244 = New System.Windows.Forms.Label()
         Me.Label245 = New System.Windows.Forms.Label()

@@ -36,7 +36,7 @@ Partial Class Form52
     Friend WithEvents TabPage14 As TabPage
     Friend WithEvents TabPage15 As TabPage
     Friend WithEvents PictureBox8 As PictureBox
-    Friend WithEvents RichTextBox27 As RichTextBox
+    Friend WithEvents RichTextBox27 As FindRichTextBox
     Friend WithEvents Button15 As Button
     Friend WithEvents Button16 As Button
     Friend WithEvents Button17 As Button

@@ -16,7 +16,7 @@ Partial Class Form55
         Me.diagnosis = New System.Windows.Forms.RichTextBox()
         Me.TabPage6 = New System.Windows.Forms.TabPage()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.RichTextBox2 = New System.Windows.Forms.RichTextBox()
+        Me.RichTextBox2 = New IVF_core.FindRichTextBox()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
         Me.Label23 = New System.Windows.Forms.Label()

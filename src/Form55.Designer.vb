@@ -14,7 +14,7 @@ Partial Class Form55
     Friend WithEvents diagnosis As RichTextBox
     Friend WithEvents TabPage6 As TabPage
     Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents RichTextBox2 As RichTextBox
+    Friend WithEvents RichTextBox2 As FindRichTextBox
     Friend WithEvents TabPage4 As TabPage
     Friend WithEvents Pelvic As RichTextBox
     Friend WithEvents Label55 As Label
