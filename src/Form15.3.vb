@@ -90,12 +90,12 @@ Partial Public Class Form15
             ' part of the chart needs its own line here.
             Form52.mocks.Text = ""
             Form52.mock.Text = ""
-            Form52.Mdate.Value = ""
+            Form52.Mdate.Value = Today
             Form52.Maccess.Text = ""
             Form52.Uorient.Text = ""
-            Form52.ulen.Value = ""
+            Form52.ulen.Value = 0
             Form52.Corient.Text = ""
-            Form52.clen.Value = ""
+            Form52.clen.Value = 0
             Form52.Madd.Text = ""
             ' The radio buttons and CheckBox5 and CheckBox4 are cleared in the order of the form,
             ' not by number. A control left out of this run keeps its last selection when the next
@@ -940,8 +940,8 @@ Partial Public Class Form15
             Form52.Label650.Text = ""
             Form52.Label641.Text = ""
             Form52.Label640.Text = ""
-            Form52.Label439.Text = ""
-            Form52.Label438.Text = ""
+            Form52.Label639.Text = ""
+            Form52.Label638.Text = ""
             Form52.Label629.Text = ""
             Form52.Label628.Text = ""
             Form52.Label627.Text = ""

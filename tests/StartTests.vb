@@ -8,11 +8,11 @@ Public Class StartTests
         Directory.CreateDirectory(DataFolder.Root & "IVF_names")
         File.WriteAllText(DataFolder.Root & "IVF_names/Alice Start", "{\rtf1 5001}")
         File.WriteAllText(DataFolder.Root & "IVF_names/Bob Start", "{\rtf1 5002}")
-        Dim start = App.Forms.Form15
-        start.Show()
-        Assert.Contains("Alice Start", start.ListBox1.Items.Cast(Of String))
-        Assert.Contains("Bob Start", start.ListBox1.Items.Cast(Of String))
-        start.Close()
+        Using start As New Form15()
+            start.Show()
+            Assert.Contains("Alice Start", start.ListBox1.Items.Cast(Of String))
+            Assert.Contains("Bob Start", start.ListBox1.Items.Cast(Of String))
+        End Using
     End Sub
 
     <Fact>
