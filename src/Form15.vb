@@ -43,6 +43,8 @@ Partial Public Class Form15
             Directory.CreateDirectory(path)
         End If
         cn.LoadFile(DataFolder.Root & "IVF_names\" & ListBox1.SelectedItem)
+        ' Mono reads the record's closing paragraph mark as a line break after the number.
+        cn.Text = cn.Text.TrimEnd(ControlChars.Lf)
         ListBox2.Items.Clear()
         Dim path1 As String
         path1 = DataFolder.Root & "IVF_protocols\"
@@ -103,6 +105,8 @@ Partial Public Class Form15
             Directory.CreateDirectory(path)
         End If
         cn.LoadFile(DataFolder.Root & "IVF_names\" & ListBox1.SelectedItem)
+        ' Mono reads the record's closing paragraph mark as a line break after the number.
+        cn.Text = cn.Text.TrimEnd(ControlChars.Lf)
         Label1.Text = cn.Text
 
         ListBox2.Items.Clear()
@@ -293,6 +297,8 @@ Partial Public Class Form15
         ' name looked up in each cycle folder. For example, a record whose text is "P001" marks
         ' cycle 3 when C:\IVF_protocols\cycle3\P001 exists.
         cn.LoadFile(DataFolder.Root & "IVF_names\" & ListBox1.SelectedItem)
+        ' Mono reads the record's closing paragraph mark as a line break after the number.
+        cn.Text = cn.Text.TrimEnd(ControlChars.Lf)
         Label1.Text = cn.Text
         ' Both lists are cleared first so cycles from the previous patient do not stay listed.
         ListBox2.Items.Clear()

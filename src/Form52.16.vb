@@ -8,7 +8,7 @@ Partial Public Class Form52
     ''' throws, the remaining controls keep their old state for that tick, and the cycle.Maximum
     ''' update at the end is skipped too.
     ''' </summary>
-    Private Sub Timer3_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
         ' Only the protocol file is checked before both loads. Example path: with cycle at 3 the
         ' folder is C:\IVF_protocols\cycle3\ and the file name is CN.Text as typed. When this file
         ' is absent nothing on the form is cleared, so the previous cycle's markers and doses stay

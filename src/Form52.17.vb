@@ -391,8 +391,8 @@ Partial Public Class Form52
 
 
         Label640.Text = ultrasound.Lines(345)
-        Label439.Text = ultrasound.Lines(346)
-        Label438.Text = ultrasound.Lines(347)
+        Label639.Text = ultrasound.Lines(346)
+        Label638.Text = ultrasound.Lines(347)
 
         Label629.Text = ultrasound.Lines(348)
         Label628.Text = ultrasound.Lines(349)
@@ -832,10 +832,10 @@ Partial Public Class Form52
             Label82.ForeColor = Color.Green
             If (Form6.NumericUpDown3.Value < 4.1) Then Label82.ForeColor = Color.Orange
             If (Form6.NumericUpDown3.Value > 8.8) Then Label82.ForeColor = Color.Maroon
-            ' Label84 is copied only when it holds real text. Empty and "N/A" leave NumericUpDown1
-            ' at its previous value.
+            ' Label84 is copied only when it holds real text. Empty and "N/A" leave Form6's
+            ' NumericUpDown1 at its previous value.
             If ((Label84.Text <> "" And Label84.Text <> "N/A")) Then
-                NumericUpDown1.Value = CDec(Label84.Text)
+                Form6.NumericUpDown1.Value = CDec(Label84.Text)
             End If
 
 

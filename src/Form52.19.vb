@@ -15,8 +15,9 @@ Partial Public Class Form52
         ' LoadFile with only a path reads the file as RTF, so a missing or non-RTF file throws.
         ' The path is the root folder, then the selected cycle, then CN.Text. Every store below is
         ' keyed by the same pair, so code that saves these files has to build the paths the same
-        ' way.
-        protocols.LoadFile(DataFolder.Root & "IVF_protocols\" & ListBox1.SelectedItem & "\" & CN.Text)
+        ' way. The items read "Cycle2" and the folders "cycle2"; LCase finds them where file names
+        ' are case-sensitive, as under Mono on Linux.
+        protocols.LoadFile(DataFolder.Root & "IVF_protocols\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
         ' The protocol file needs at least 24 lines (0–23). Each line is compared as text with
         ' "1". Anything else, including blank, " 1" or "true", leaves the control unchecked, so
@@ -149,7 +150,7 @@ Partial Public Class Form52
         End If
         Medications.Text = ""
         ' The medication store uses the same RTF read and the same path key as the protocol store.
-        Medications.LoadFile(DataFolder.Root & "IVF_meds\" & ListBox1.SelectedItem & "\" & CN.Text)
+        Medications.LoadFile(DataFolder.Root & "IVF_meds\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
         ' The medication file holds 280 lines: five drugs × 28 days × 2 lines, a status then a
         ' dose. For drug block b (0 GA, 1 GAN, 2 HMG, 3 FSH, 4 HCG) and day d, the status sits at
@@ -1856,7 +1857,7 @@ Partial Public Class Form52
         ultrasound.Text = ""
         ' The ultrasound store uses the same RTF read and the same cycle and CN.Text path key as
         ' the stores above.
-        ultrasound.LoadFile(DataFolder.Root & "IVF_us\" & ListBox1.SelectedItem & "\" & CN.Text)
+        ultrasound.LoadFile(DataFolder.Root & "IVF_us\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
         ' Ultrasound values are copied to labels as text without parsing, so blank or free text is
         ' accepted. Only a file shorter than 476 lines (0–475) throws. The lines run in groups of
@@ -2301,8 +2302,8 @@ Partial Public Class Form52
 
         Label641.Text = ultrasound.Lines(344)
         Label640.Text = ultrasound.Lines(345)
-        Label439.Text = ultrasound.Lines(346)
-        Label438.Text = ultrasound.Lines(347)
+        Label639.Text = ultrasound.Lines(346)
+        Label638.Text = ultrasound.Lines(347)
 
         Label629.Text = ultrasound.Lines(348)
         Label628.Text = ultrasound.Lines(349)
@@ -2487,7 +2488,7 @@ Partial Public Class Form52
 
         hormones.Text = ""
         ' The hormone store uses the same RTF read and the same path key as the stores above.
-        hormones.LoadFile(DataFolder.Root & "IVF_hormones\" & ListBox1.SelectedItem & "\" & CN.Text)
+        hormones.LoadFile(DataFolder.Root & "IVF_hormones\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
         E1.Text = hormones.Lines(0)
         E2.Text = hormones.Lines(1)
@@ -2801,12 +2802,12 @@ Partial Public Class Form52
                 Label82.ForeColor = Color.Maroon
             End If
 
-            ' NumericUpDown1 is updated only inside the Label82 branch. When Label82 reads "N/A",
-            ' NumericUpDown1 keeps its earlier value even if Label84 (hormone Lines(57)) holds a
+            ' Form6's NumericUpDown1 is updated only inside the Label82 branch. When Label82 reads
+            ' "N/A", it keeps its earlier value even if Label84 (hormone Lines(57)) holds a
             ' number. Blank and "N/A" are both skipped here, and any other text must convert with
-            ' CDec and fit NumericUpDown1's range.
+            ' CDec and fit Form6.NumericUpDown1's range.
             If Label84.Text <> "" And Label84.Text <> "N/A" Then
-                NumericUpDown1.Value = CDec(Label84.Text)
+                Form6.NumericUpDown1.Value = CDec(Label84.Text)
             End If
 
         End If
@@ -2865,7 +2866,7 @@ Partial Public Class Form52
 
         labs.Text = ""
         ' The labs store uses the same RTF read and the same path key as the stores above.
-        labs.LoadFile(DataFolder.Root & "IVF_labs\" & ListBox1.SelectedItem & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_labs\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
 
         ' The date line is converted with the current culture's date format, so text written under
@@ -3267,28 +3268,27 @@ Partial Public Class Form52
         End If
 
         nurse.Text = ""
-        ' The nurse and sums folders put "cycle" in front of the selected item, unlike the other
-        ' stores. A selected item of 2 loads from C:\IVF_nurse\cycle2\ followed by CN.Text.
-        nurse.LoadFile(DataFolder.Root & "IVF_nurse\cycle" & ListBox1.SelectedItem & "\" & CN.Text)
+        ' The selected item names the cycle folder, as for the other stores. An item of "Cycle2"
+        ' loads from C:\IVF_nurse\cycle2\ followed by CN.Text.
+        nurse.LoadFile(DataFolder.Root & "IVF_nurse\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
 
         sums.Text = ""
-        ' The sums store uses the same "cycle" prefix as the nurse store.
-        sums.LoadFile(DataFolder.Root & "IVF_sums\cycle" & ListBox1.SelectedItem & "\" & CN.Text)
+        sums.LoadFile(DataFolder.Root & "IVF_sums\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
-        RichTextBox28.Text = labs.Lines(0)
-        DateTimePicker3.Value = labs.Lines(1)
-        NumericUpDown17.Value = labs.Lines(2)
-        NumericUpDown16.Value = labs.Lines(3)
-        DateTimePicker4.Value = labs.Lines(4)
-        ComboBox1.Text = labs.Lines(5)
-        ComboBox2.Text = labs.Lines(6)
+        RichTextBox28.Text = sums.Lines(0)
+        DateTimePicker3.Value = sums.Lines(1)
+        NumericUpDown17.Value = sums.Lines(2)
+        NumericUpDown16.Value = sums.Lines(3)
+        DateTimePicker4.Value = sums.Lines(4)
+        ComboBox1.Text = sums.Lines(5)
+        ComboBox2.Text = sums.Lines(6)
 
         sums.Text = ""
 
         ' The summary store uses the bare selected item, like the first five stores, with no
         ' "cycle" prefix. It is loaded into the labs box, which already held the labs file.
-        labs.LoadFile(DataFolder.Root & "IVF_summary\" & ListBox1.SelectedItem & "\" & CN.Text)
+        labs.LoadFile(DataFolder.Root & "IVF_summary\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
 
     End Sub
 End Class

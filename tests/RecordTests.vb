@@ -1,0 +1,110 @@
+''' <summary>
+''' The patient's cycle record: saved by Form52's Button53, opened again by Button54 or by Button46
+''' from Form52.ListBox1, and listed by Form15.
+''' </summary>
+Public Class RecordTests
+
+    <Fact>
+    Public Sub SavedChartComesBackAndIsListed()
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = "Carol Record"
+        chart.CN.Text = "6001"
+        chart.cycle.Value = 1
+        Fill(chart, True)
+        Dim saved = Shown(chart)
+        chart.TabControl1.SelectedTab = chart.TabPage6
+        chart.Button19.PerformClick()
+        chart.Button53.PerformClick()
+
+        Dim start = App.Forms.Form15
+        start.Show()
+        start.ListBox1.SelectedItem = "Carol Record"
+        Assert.Equal({"Cycle1"}, start.ListBox2.Items.Cast(Of String))
+        start.Close()
+
+        Fill(chart, False)
+        Assert.NotEqual(saved, Shown(chart))
+        chart.Button54.PerformClick()
+        Assert.Equal(saved, Shown(chart))
+        Assert.Equal(35.5D, App.Forms.Form6.NumericUpDown1.Value)
+
+        Fill(chart, False)
+        chart.TabControl1.SelectedTab = chart.TabPage3
+        chart.ListBox1.SelectedItem = "Cycle1"
+        chart.Button46.PerformClick()
+        Assert.Equal(saved, Shown(chart))
+    End Sub
+
+    <Fact>
+    Public Sub LastLineOfEachStoreRoundTrips()
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = "Dora Record"
+        chart.CN.Text = "6002"
+        chart.cycle.Value = 1
+        chart.Label82.Text = "N/A"
+        chart.Label91.Text = "N/A"
+        chart.CheckBox4.Checked = True ' protocols line 23
+        chart.HCGD28.Text = "250" ' medications line 279
+        chart.Label694.Text = "21" ' ultrasound line 475
+        chart.E28.BackColor = Color.LightPink ' hormones line 99
+        chart.CheckBox46.Checked = True ' labs line 207
+        chart.nurse.Text = "first" & vbLf & "last"
+        chart.ComboBox2.Text = "Negative" ' sums line 6
+        chart.Button53.PerformClick()
+        chart.CheckBox4.Checked = False
+        chart.HCGD28.Text = ""
+        chart.Label694.Text = ""
+        chart.E28.BackColor = Color.White
+        chart.CheckBox46.Checked = False
+        chart.nurse.Text = ""
+        chart.ComboBox2.Text = ""
+        chart.Button54.PerformClick()
+        Assert.True(chart.CheckBox4.Checked)
+        Assert.Equal("250", chart.HCGD28.Text)
+        Assert.Equal("21", chart.Label694.Text)
+        Assert.Equal(Color.LightPink, chart.E28.BackColor)
+        Assert.True(chart.CheckBox46.Checked)
+        Assert.Equal("last", chart.nurse.Lines(1))
+        Assert.Equal("Negative", chart.ComboBox2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NothingIsSavedWhileTheClinicNumberIsNA()
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = "Nobody Record"
+        chart.CN.Text = "N/A"
+        chart.Button53.PerformClick()
+        Assert.False(File.Exists(DataFolder.Root & "IVF_names/Nobody Record"))
+        Assert.False(File.Exists(DataFolder.Root & "IVF_protocols/cycle" & chart.cycle.Value & "/N/A"))
+    End Sub
+
+    ''' <summary>
+    ''' Puts a value in every store of the chart, or other values when filled is False.
+    ''' </summary>
+    Private Shared Sub Fill(chart As Form52, filled As Boolean)
+        chart.RadioButton19.Checked = filled
+        chart.HMG7.Tag = If(filled, "red", "gray")
+        chart.HMGD7.Text = If(filled, "150", "")
+        chart.Label639.Text = If(filled, "18", "")
+        chart.P3.Text = If(filled, "1.2", "")
+        chart.E5.BackColor = If(filled, Color.LightGreen, Color.White)
+        chart.Label82.Text = If(filled, "5", "N/A")
+        chart.Label84.Text = If(filled, "35.5", "N/A")
+        chart.Label91.Text = "N/A"
+        chart.NumericUpDown130.Value = If(filled, 7, 0)
+        chart.DateTimePicker2.Value = If(filled, New Date(2024, 3, 5), New Date(2024, 1, 1))
+        chart.RichTextBox30.Text = If(filled, "grade A", "")
+        chart.nurse.Text = If(filled, "scan booked", "none")
+        chart.ComboBox2.Text = If(filled, "Positive", "")
+    End Sub
+
+    Private Shared Function Shown(chart As Form52) As String
+        Return String.Join("|", chart.RadioButton19.Checked, chart.HMG7.Tag, chart.HMGD7.Text, chart.Label639.Text,
+                           chart.P3.Text, chart.E5.BackColor, chart.Label84.Text, chart.NumericUpDown130.Value,
+                           chart.DateTimePicker2.Value, chart.RichTextBox30.Text, chart.nurse.Lines(0), chart.ComboBox2.Text)
+    End Function
+
+End Class
