@@ -9,7 +9,7 @@ Public Class RecordTests
         Dim chart = App.Forms.Form52
         chart.Show()
         chart.names.Text = "Carol Record"
-        chart.CN.Text = "6001"
+        chart.CN.Text = "7001"
         chart.cycle.Value = 1
         Fill(chart, True)
         Dim saved = Shown(chart)
@@ -17,11 +17,11 @@ Public Class RecordTests
         chart.Button19.PerformClick()
         chart.Button53.PerformClick()
 
-        Dim start = App.Forms.Form15
-        start.Show()
-        start.ListBox1.SelectedItem = "Carol Record"
-        Assert.Equal({"Cycle1"}, start.ListBox2.Items.Cast(Of String))
-        start.Close()
+        Using start As New Form15()
+            start.Show()
+            start.ListBox1.SelectedItem = "Carol Record"
+            Assert.Equal({"Cycle1"}, start.ListBox2.Items.Cast(Of String))
+        End Using
 
         Fill(chart, False)
         Assert.NotEqual(saved, Shown(chart))
@@ -41,7 +41,7 @@ Public Class RecordTests
         Dim chart = App.Forms.Form52
         chart.Show()
         chart.names.Text = "Dora Record"
-        chart.CN.Text = "6002"
+        chart.CN.Text = "7002"
         chart.cycle.Value = 1
         chart.Label82.Text = "N/A"
         chart.Label91.Text = "N/A"
