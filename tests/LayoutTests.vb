@@ -6,14 +6,7 @@ Public Class LayoutTests
     <Fact>
     Public Sub ChartOpensWithEveryControlInsideItsParentAndNoSiblingsOverlapping()
         Dim chart = App.Forms.Form52
-        ' The chart's Load reads summary.rtf from the working folder, as the program is started.
-        Dim here = Environment.CurrentDirectory
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
-        Try
-            chart.Show()
-        Finally
-            Environment.CurrentDirectory = here
-        End Try
+        chart.Show()
         Dim faults As New List(Of String)
         Dim parents As New Queue(Of Control)({chart})
         Do While parents.Count > 0
