@@ -11,10 +11,9 @@ Partial Public Class Form55
 
         On Error GoTo 1
 
-        ' This reads from a different folder and file name than Button6 writes to. Because of On
-        ' Error GoTo 1, a missing or non-RTF file jumps to the label and the box keeps what it
-        ' had.
-        RichTextBox2.LoadFile(DataFolder.Root & "Amb_gy\notes\infertility." & CN.Text)
+        ' This reads the note Button6 saved under the clinic number. Because of On Error GoTo 1,
+        ' a missing or non-RTF file jumps to the label and the box keeps what it had.
+        RichTextBox2.LoadFile(DataFolder.Root & "IVF_notes\" & CN.Text)
 1:
 
     End Sub
@@ -514,7 +513,7 @@ Partial Public Class Form55
         ' An empty clinic number only shows the error. The test below then skips the save, so
         ' nothing is written and the form stays open.
         If CN.Text = "" Then
-            MsgBox("There is no clinic number provided. Please enter clinic number and then save. If the patient is new to the clinic, please click the blue button beside (clinic number) to generate a new number", MsgBoxStyle.OkOnly, MessageBoxIcon.Error)
+            MsgBox("There is no clinic number provided. Please enter clinic number and then save. If the patient is new to the clinic, please click the blue button beside (clinic number) to generate a new number", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "Clinic number")
         End If
         If Not CN.Text = "" Then
 
@@ -585,7 +584,7 @@ Partial Public Class Form55
 
     End Sub
 
-    Private Sub Form55_Load(sender As Object, e As EventArgs)
+    Private Sub Form55_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The relative path is resolved against the process's current working directory, not the
         ' program's folder.

@@ -869,7 +869,6 @@ Partial Public Class Form55
                 RichTextBox2.Find("(*24*HAS/HAS NO*24*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*24*HAS/HAS NO*24*)", counter) + 1
 
-                ' POF fills both (*24*...) and (*25*...), so those two always read the same.
                 If POF.Checked = True Then
                     RichTextBox2.SelectedText = "has"
                 End If
@@ -888,11 +887,11 @@ Partial Public Class Form55
                 RichTextBox2.Find("(*25*HAS/HAS NO*25*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*25*HAS/HAS NO*25*)", counter) + 1
 
-                If POF.Checked = True Then
+                If CheckBox52.Checked = True Then
                     RichTextBox2.SelectedText = "has"
                 End If
 
-                If POF.Checked = False Then
+                If CheckBox52.Checked = False Then
                     RichTextBox2.SelectedText = "has no"
                 End If
             End While
@@ -1362,9 +1361,8 @@ Partial Public Class Form55
                 RichTextBox2.Find("(*14*CURRENTLY/NOT SEXUALLY ACTIVE*14*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*14*CURRENTLY/NOT SEXUALLY ACTIVE*14*)", counter) + 1
 
-                ' sexual drives both this sentence and the dyspareunia sentence below, through the
-                ' same "yes"/"no"/"" branches. Any other value leaves both placeholders in the
-                ' text.
+                ' Only "yes", "no" and "" are handled. Any other value leaves the placeholder in
+                ' the text. The dyspareunia sentence below follows the same pattern with ComboBox7.
                 If sexual.Text = "yes" Then
                     RichTextBox2.SelectedText = "She is currently sexually active."
                 End If
@@ -1387,13 +1385,13 @@ Partial Public Class Form55
                 counter = RichTextBox2.Text.IndexOf("(*15*REPORTS/DECLINES DYSPAREUNIA*15*)", counter) + 1
 
 
-                If sexual.Text = "yes" Then
+                If ComboBox7.Text = "yes" Then
                     RichTextBox2.SelectedText = "She reports dyspareunia"
                 End If
-                If sexual.Text = "no" Then
+                If ComboBox7.Text = "no" Then
                     RichTextBox2.SelectedText = "She declines dyspareunia"
                 End If
-                If sexual.Text = "" Then
+                If ComboBox7.Text = "" Then
                     RichTextBox2.SelectedText = ""
                 End If
             End While
@@ -1886,13 +1884,11 @@ Partial Public Class Form55
                 RichTextBox2.Find("**HSG**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**HSG**", counter) + 1
 
-                ' CheckBox29 gates both the lipid profile and this HSG result, so both are either
-                ' shown or both written as "Not available".
-                If CheckBox29.Checked = True Then
+                If CheckBox61.Checked = True Then
                     RichTextBox2.SelectedText = HSG.Text
                 End If
 
-                If CheckBox29.Checked = False Then
+                If CheckBox61.Checked = False Then
                     RichTextBox2.SelectedText = "Not available"
                 End If
 
