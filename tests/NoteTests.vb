@@ -52,6 +52,7 @@ Public Class NoteTests
         Next
     End Sub
 
+    ''' <summary>Checks or clears every check box on the note's pages.</summary>
     Private Shared Sub SetBoxes(parent As Control, checked As Boolean)
         For Each c As Control In parent.Controls
             If TypeOf c Is CheckBox Then DirectCast(c, CheckBox).Checked = checked
