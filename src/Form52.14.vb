@@ -199,9 +199,8 @@ Partial Public Class Form52
             ' The copy gets a kind prefix and no extension. For example, clinic number 1234 gives
             ' C:\IVF_images\US1234. That allows one file per image kind per clinic number.
             cc = DataFolder.Root & "IVF_images\US" & CN.Text
-            ' File.Copy without an overwrite flag throws if the target already exists. A second
-            ' ultrasound for the same number therefore ends in the error message.
-            System.IO.File.Copy(a, cc)
+            ' A second ultrasound for the same number replaces the stored copy.
+            System.IO.File.Copy(a, cc, True)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
         End If
@@ -343,7 +342,7 @@ err_:
         If Not CN.Text = "N/A" Then
             PictureBox16.Load(OpenFileDialog2.FileName)
             cc = DataFolder.Root & "IVF_images\SIS" & CN.Text
-            System.IO.File.Copy(a, cc)
+            System.IO.File.Copy(a, cc, True)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
         End If
@@ -374,7 +373,7 @@ err_:
         If Not CN.Text = "N/A" Then
             PictureBox17.Load(OpenFileDialog3.FileName)
             cc = DataFolder.Root & "IVF_images\Lap" & CN.Text
-            System.IO.File.Copy(a, cc)
+            System.IO.File.Copy(a, cc, True)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
         End If
@@ -405,7 +404,7 @@ err_:
         If Not CN.Text = "N/A" Then
             PictureBox18.Load(OpenFileDialog4.FileName)
             cc = DataFolder.Root & "IVF_images\Hyst" & CN.Text
-            System.IO.File.Copy(a, cc)
+            System.IO.File.Copy(a, cc, True)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
         End If
@@ -436,7 +435,7 @@ err_:
         If Not CN.Text = "N/A" Then
             PictureBox19.Load(OpenFileDialog5.FileName)
             cc = DataFolder.Root & "IVF_images\Other" & CN.Text
-            System.IO.File.Copy(a, cc)
+            System.IO.File.Copy(a, cc, True)
 
         Else : MsgBox("Clinic number should be provided first", , "Warning")
         End If

@@ -117,20 +117,19 @@ Partial Public Class Form52
             End If
             Label810.Text = Label810.Text & "4-cell: "
 
-            ' Only nonzero grades are written, and no separator is added between grades or stages.
-            ' A 4-cell total with A=2, C=1 and Day 3 ticked gives "Day 3 4-cell: Grade A: 2Grade
-            ' C: 1".
+            ' Only nonzero grades are written, each ending with ". ". A 4-cell total with A=2, C=1
+            ' and Day 3 ticked gives "Day 3 4-cell: Grade A: 2. Grade C: 1. ".
             If NumericUpDown234.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown234.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown234.Value & ". "
             End If
             If NumericUpDown231.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown231.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown231.Value & ". "
             End If
             If NumericUpDown228.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown228.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown228.Value & ". "
             End If
             If NumericUpDown225.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown225.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown225.Value & ". "
             End If
 
         End If
@@ -153,16 +152,16 @@ Partial Public Class Form52
 
             ' The 6-cell grades A to D are read from counters 201, 200, 199 and 198.
             If NumericUpDown201.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown201.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown201.Value & ". "
             End If
             If NumericUpDown200.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown200.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown200.Value & ". "
             End If
             If NumericUpDown199.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown199.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown199.Value & ". "
             End If
             If NumericUpDown198.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown198.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown198.Value & ". "
             End If
 
         End If
@@ -183,16 +182,16 @@ Partial Public Class Form52
             Label810.Text = Label810.Text & "8-cell: "
 
             If NumericUpDown233.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown233.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown233.Value & ". "
             End If
             If NumericUpDown230.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown230.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown230.Value & ". "
             End If
             If NumericUpDown227.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown227.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown227.Value & ". "
             End If
             If NumericUpDown224.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown224.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown224.Value & ". "
             End If
 
         End If
@@ -214,16 +213,16 @@ Partial Public Class Form52
             Label810.Text = Label810.Text & "10-cell: "
 
             If NumericUpDown206.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown206.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown206.Value & ". "
             End If
             If NumericUpDown205.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown205.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown205.Value & ". "
             End If
             If NumericUpDown204.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown204.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown204.Value & ". "
             End If
             If NumericUpDown203.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown203.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown203.Value & ". "
             End If
 
         End If
@@ -244,16 +243,16 @@ Partial Public Class Form52
             Label810.Text = Label810.Text & "12-cell: "
 
             If NumericUpDown211.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown211.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown211.Value & ". "
             End If
             If NumericUpDown210.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown210.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown210.Value & ". "
             End If
             If NumericUpDown209.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown209.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown209.Value & ". "
             End If
             If NumericUpDown208.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown208.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown208.Value & ". "
             End If
 
         End If
@@ -274,16 +273,16 @@ Partial Public Class Form52
             Label810.Text = Label810.Text & "14-cell: "
 
             If NumericUpDown216.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown216.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown216.Value & ". "
             End If
             If NumericUpDown215.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown215.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown215.Value & ". "
             End If
             If NumericUpDown214.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown214.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown214.Value & ". "
             End If
             If NumericUpDown213.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown213.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown213.Value & ". "
             End If
 
         End If
@@ -304,16 +303,16 @@ Partial Public Class Form52
             Label810.Text = Label810.Text & "Morula: "
 
             If NumericUpDown221.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown221.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown221.Value & ". "
             End If
             If NumericUpDown220.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown220.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown220.Value & ". "
             End If
             If NumericUpDown219.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown219.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown219.Value & ". "
             End If
             If NumericUpDown218.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown218.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown218.Value & ". "
             End If
 
         End If
@@ -334,16 +333,16 @@ Partial Public Class Form52
             Label810.Text = Label810.Text & "Blastocyst: "
 
             If NumericUpDown232.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown232.Value
+                Label810.Text = Label810.Text & "Grade A: " & NumericUpDown232.Value & ". "
             End If
             If NumericUpDown229.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown229.Value
+                Label810.Text = Label810.Text & "Grade B: " & NumericUpDown229.Value & ". "
             End If
             If NumericUpDown226.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown226.Value
+                Label810.Text = Label810.Text & "Grade C: " & NumericUpDown226.Value & ". "
             End If
             If NumericUpDown223.Value <> 0 Then
-                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown223.Value
+                Label810.Text = Label810.Text & "Grade D: " & NumericUpDown223.Value & ". "
             End If
 
         End If

@@ -57,7 +57,7 @@ Partial Public Class Form52
     End Sub
 
     ''' <summary>
-    ''' This uses the same mapping as ComboBox5, so a changed value must be changed in all three
+    ''' This uses the same mapping as ComboBox5, so a changed value must be changed in all five
     ''' tables.
     ''' </summary>
     Private Sub ComboBox6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox6.SelectedIndexChanged
@@ -143,6 +143,99 @@ Partial Public Class Form52
         If ComboBox7.Text = "200%" Then
             NumericUpDown113.Value = 600
             NumericUpDown112.Value = 1000
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The same mapping for the ultrasound image: ComboBox4 sets NumericUpDown104 (height) and 105
+    ''' (width).
+    ''' </summary>
+    Private Sub ComboBox4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox4.SelectedIndexChanged
+        If ComboBox4.Text = "20%" Then
+            NumericUpDown104.Value = 60
+            NumericUpDown105.Value = 100
+        End If
+        If ComboBox4.Text = "40%" Then
+            NumericUpDown104.Value = 120
+            NumericUpDown105.Value = 200
+        End If
+        If ComboBox4.Text = "60%" Then
+            NumericUpDown104.Value = 180
+            NumericUpDown105.Value = 300
+        End If
+        If ComboBox4.Text = "80%" Then
+            NumericUpDown104.Value = 240
+            NumericUpDown105.Value = 400
+        End If
+        If ComboBox4.Text = "100%" Then
+            NumericUpDown104.Value = 300
+            NumericUpDown105.Value = 500
+        End If
+        If ComboBox4.Text = "120%" Then
+            NumericUpDown104.Value = 360
+            NumericUpDown105.Value = 600
+        End If
+        If ComboBox4.Text = "140%" Then
+            NumericUpDown104.Value = 420
+            NumericUpDown105.Value = 700
+        End If
+        If ComboBox4.Text = "160%" Then
+            NumericUpDown104.Value = 480
+            NumericUpDown105.Value = 800
+        End If
+        If ComboBox4.Text = "180%" Then
+            NumericUpDown104.Value = 540
+            NumericUpDown105.Value = 900
+        End If
+        If ComboBox4.Text = "200%" Then
+            NumericUpDown104.Value = 600
+            NumericUpDown105.Value = 1000
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The same mapping for the SIS image: ComboBox3 sets NumericUpDown107 (height) and 106 (width).
+    ''' </summary>
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+        If ComboBox3.Text = "20%" Then
+            NumericUpDown107.Value = 60
+            NumericUpDown106.Value = 100
+        End If
+        If ComboBox3.Text = "40%" Then
+            NumericUpDown107.Value = 120
+            NumericUpDown106.Value = 200
+        End If
+        If ComboBox3.Text = "60%" Then
+            NumericUpDown107.Value = 180
+            NumericUpDown106.Value = 300
+        End If
+        If ComboBox3.Text = "80%" Then
+            NumericUpDown107.Value = 240
+            NumericUpDown106.Value = 400
+        End If
+        If ComboBox3.Text = "100%" Then
+            NumericUpDown107.Value = 300
+            NumericUpDown106.Value = 500
+        End If
+        If ComboBox3.Text = "120%" Then
+            NumericUpDown107.Value = 360
+            NumericUpDown106.Value = 600
+        End If
+        If ComboBox3.Text = "140%" Then
+            NumericUpDown107.Value = 420
+            NumericUpDown106.Value = 700
+        End If
+        If ComboBox3.Text = "160%" Then
+            NumericUpDown107.Value = 480
+            NumericUpDown106.Value = 800
+        End If
+        If ComboBox3.Text = "180%" Then
+            NumericUpDown107.Value = 540
+            NumericUpDown106.Value = 900
+        End If
+        If ComboBox3.Text = "200%" Then
+            NumericUpDown107.Value = 600
+            NumericUpDown106.Value = 1000
         End If
     End Sub
 
