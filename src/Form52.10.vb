@@ -39,7 +39,7 @@ Partial Public Class Form52
     ''' "ET-5" has two, and "22-5" has two digits. Anything reading this text should take everything
     ''' before the hyphen as the column.
     ''' </summary>
-    Private Sub Label689_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label689_DoubleClick(sender As Object, e As EventArgs) Handles Label689.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-5"
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-6"
     End Sub
 
-    Private Sub Label688_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label688_DoubleClick(sender As Object, e As EventArgs) Handles Label688.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-6"
     End Sub
@@ -194,7 +194,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-7"
     End Sub
 
-    Private Sub Label687_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label687_DoubleClick(sender As Object, e As EventArgs) Handles Label687.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-7"
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class Form52
     ''' Column C in row 8 uses Label686. The C column labels count down from Label689 at row 5, one
     ''' per row, through Label679 at row 15.
     ''' </summary>
-    Private Sub Label686_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label686_DoubleClick(sender As Object, e As EventArgs) Handles Label686.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-8"
     End Sub
@@ -305,7 +305,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "18-9"
     End Sub
 
-    Private Sub Label564_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label564_DoubleClick(sender As Object, e As EventArgs) Handles Label564.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-9"
     End Sub
@@ -340,7 +340,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-9"
     End Sub
 
-    Private Sub Label685_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label685_DoubleClick(sender As Object, e As EventArgs) Handles Label685.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-9"
     End Sub
@@ -369,12 +369,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-10"
     End Sub
 
-    Private Sub Label563_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label563_DoubleClick(sender As Object, e As EventArgs) Handles Label563.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-10"
     End Sub
 
-    Private Sub Label562_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label562_DoubleClick(sender As Object, e As EventArgs) Handles Label562.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-10"
     End Sub
@@ -409,7 +409,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-10"
     End Sub
 
-    Private Sub Label684_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label684_DoubleClick(sender As Object, e As EventArgs) Handles Label684.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-10"
     End Sub
@@ -434,12 +434,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-11"
     End Sub
 
-    Private Sub Label561_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label561_DoubleClick(sender As Object, e As EventArgs) Handles Label561.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-11"
     End Sub
 
-    Private Sub Label560_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label560_DoubleClick(sender As Object, e As EventArgs) Handles Label560.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-11"
     End Sub
@@ -474,7 +474,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-11"
     End Sub
 
-    Private Sub Label683_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label683_DoubleClick(sender As Object, e As EventArgs) Handles Label683.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-11"
     End Sub
@@ -503,12 +503,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-12"
     End Sub
 
-    Private Sub Label559_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label559_DoubleClick(sender As Object, e As EventArgs) Handles Label559.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-12"
     End Sub
 
-    Private Sub Label558_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label558_DoubleClick(sender As Object, e As EventArgs) Handles Label558.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-12"
     End Sub
@@ -543,7 +543,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-12"
     End Sub
 
-    Private Sub Label682_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label682_DoubleClick(sender As Object, e As EventArgs) Handles Label682.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-12"
     End Sub
@@ -572,12 +572,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-13"
     End Sub
 
-    Private Sub Label557_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label557_DoubleClick(sender As Object, e As EventArgs) Handles Label557.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-13"
     End Sub
 
-    Private Sub Label556_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label556_DoubleClick(sender As Object, e As EventArgs) Handles Label556.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-13"
     End Sub
@@ -612,7 +612,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-13"
     End Sub
 
-    Private Sub Label681_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label681_DoubleClick(sender As Object, e As EventArgs) Handles Label681.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-13"
     End Sub
@@ -637,12 +637,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-14"
     End Sub
 
-    Private Sub Label555_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label555_DoubleClick(sender As Object, e As EventArgs) Handles Label555.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-14"
     End Sub
 
-    Private Sub Label554_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label554_DoubleClick(sender As Object, e As EventArgs) Handles Label554.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-14"
     End Sub
@@ -677,7 +677,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-14"
     End Sub
 
-    Private Sub Label680_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label680_DoubleClick(sender As Object, e As EventArgs) Handles Label680.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-14"
     End Sub
@@ -705,12 +705,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-15"
     End Sub
 
-    Private Sub Label553_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label553_DoubleClick(sender As Object, e As EventArgs) Handles Label553.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-15"
     End Sub
 
-    Private Sub Label552_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label552_DoubleClick(sender As Object, e As EventArgs) Handles Label552.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-15"
     End Sub
@@ -745,7 +745,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-15"
     End Sub
 
-    Private Sub Label679_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label679_DoubleClick(sender As Object, e As EventArgs) Handles Label679.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-15"
     End Sub
@@ -774,12 +774,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-16"
     End Sub
 
-    Private Sub Label551_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label551_DoubleClick(sender As Object, e As EventArgs) Handles Label551.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-16"
     End Sub
 
-    Private Sub Label550_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label550_DoubleClick(sender As Object, e As EventArgs) Handles Label550.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-16"
     End Sub

@@ -49,7 +49,7 @@ Partial Public Class Form52
     ''' In the columns shown, the C cell of column n is Label(694 − n). For example, 694 − 16 = 678
     ''' here, and 694 − 26 = 668 for column 26.
     ''' </summary>
-    Private Sub Label678_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label678_DoubleClick(sender As Object, e As EventArgs) Handles Label678.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-16"
     End Sub
@@ -89,12 +89,12 @@ Partial Public Class Form52
     ''' Label549 is "18-17" and Label548 is "19-17", and one column over they are Label547 and
     ''' Label546.
     ''' </summary>
-    Private Sub Label549_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label549_DoubleClick(sender As Object, e As EventArgs) Handles Label549.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-17"
     End Sub
 
-    Private Sub Label548_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label548_DoubleClick(sender As Object, e As EventArgs) Handles Label548.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-17"
     End Sub
@@ -129,7 +129,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-17"
     End Sub
 
-    Private Sub Label677_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label677_DoubleClick(sender As Object, e As EventArgs) Handles Label677.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-17"
     End Sub
@@ -161,12 +161,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-18"
     End Sub
 
-    Private Sub Label547_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label547_DoubleClick(sender As Object, e As EventArgs) Handles Label547.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-18"
     End Sub
 
-    Private Sub Label546_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label546_DoubleClick(sender As Object, e As EventArgs) Handles Label546.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-18"
     End Sub
@@ -201,7 +201,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-18"
     End Sub
 
-    Private Sub Label676_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label676_DoubleClick(sender As Object, e As EventArgs) Handles Label676.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-18"
     End Sub
@@ -226,12 +226,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-19"
     End Sub
 
-    Private Sub Label545_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label545_DoubleClick(sender As Object, e As EventArgs) Handles Label545.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-19"
     End Sub
 
-    Private Sub Label544_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label544_DoubleClick(sender As Object, e As EventArgs) Handles Label544.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-19"
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-19"
     End Sub
 
-    Private Sub Label675_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label675_DoubleClick(sender As Object, e As EventArgs) Handles Label675.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-19"
     End Sub
@@ -291,12 +291,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-20"
     End Sub
 
-    Private Sub Label543_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label543_DoubleClick(sender As Object, e As EventArgs) Handles Label543.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-20"
     End Sub
 
-    Private Sub Label542_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label542_DoubleClick(sender As Object, e As EventArgs) Handles Label542.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-20"
     End Sub
@@ -331,7 +331,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-20"
     End Sub
 
-    Private Sub Label674_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label674_DoubleClick(sender As Object, e As EventArgs) Handles Label674.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-20"
     End Sub
@@ -361,12 +361,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-21"
     End Sub
 
-    Private Sub Label541_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label541_DoubleClick(sender As Object, e As EventArgs) Handles Label541.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-21"
     End Sub
 
-    Private Sub Label540_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label540_DoubleClick(sender As Object, e As EventArgs) Handles Label540.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-21"
     End Sub
@@ -396,12 +396,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "24-21"
     End Sub
 
-    Private Sub Label600_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label600_DoubleClick(sender As Object, e As EventArgs) Handles Label600.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "25-21"
     End Sub
 
-    Private Sub Label673_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label673_DoubleClick(sender As Object, e As EventArgs) Handles Label673.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-21"
     End Sub
@@ -426,12 +426,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-22"
     End Sub
 
-    Private Sub Label539_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label539_DoubleClick(sender As Object, e As EventArgs) Handles Label539.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-22"
     End Sub
 
-    Private Sub Label538_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label538_DoubleClick(sender As Object, e As EventArgs) Handles Label538.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-22"
     End Sub
@@ -456,17 +456,17 @@ Partial Public Class Form52
         Form5.Label1.Text = "23-22"
     End Sub
 
-    Private Sub Label599_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label599_DoubleClick(sender As Object, e As EventArgs) Handles Label599.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "24-22"
     End Sub
 
-    Private Sub Label598_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label598_DoubleClick(sender As Object, e As EventArgs) Handles Label598.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "25-22"
     End Sub
 
-    Private Sub Label672_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label672_DoubleClick(sender As Object, e As EventArgs) Handles Label672.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-22"
     End Sub
@@ -491,12 +491,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-23"
     End Sub
 
-    Private Sub Label537_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label537_DoubleClick(sender As Object, e As EventArgs) Handles Label537.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-23"
     End Sub
 
-    Private Sub Label536_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label536_DoubleClick(sender As Object, e As EventArgs) Handles Label536.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-23"
     End Sub
@@ -521,17 +521,17 @@ Partial Public Class Form52
         Form5.Label1.Text = "23-23"
     End Sub
 
-    Private Sub Label597_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label597_DoubleClick(sender As Object, e As EventArgs) Handles Label597.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "24-23"
     End Sub
 
-    Private Sub Label596_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label596_DoubleClick(sender As Object, e As EventArgs) Handles Label596.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "25-23"
     End Sub
 
-    Private Sub Label671_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label671_DoubleClick(sender As Object, e As EventArgs) Handles Label671.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-23"
     End Sub
@@ -556,12 +556,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-24"
     End Sub
 
-    Private Sub Label535_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label535_DoubleClick(sender As Object, e As EventArgs) Handles Label535.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-24"
     End Sub
 
-    Private Sub Label534_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label534_DoubleClick(sender As Object, e As EventArgs) Handles Label534.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-24"
     End Sub
@@ -586,17 +586,17 @@ Partial Public Class Form52
         Form5.Label1.Text = "23-24"
     End Sub
 
-    Private Sub Label595_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label595_DoubleClick(sender As Object, e As EventArgs) Handles Label595.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "24-24"
     End Sub
 
-    Private Sub Label594_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label594_DoubleClick(sender As Object, e As EventArgs) Handles Label594.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "25-24"
     End Sub
 
-    Private Sub Label670_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label670_DoubleClick(sender As Object, e As EventArgs) Handles Label670.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-24"
     End Sub
@@ -621,12 +621,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-25"
     End Sub
 
-    Private Sub Label533_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label533_DoubleClick(sender As Object, e As EventArgs) Handles Label533.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-25"
     End Sub
 
-    Private Sub Label532_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label532_DoubleClick(sender As Object, e As EventArgs) Handles Label532.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-25"
     End Sub
@@ -646,22 +646,22 @@ Partial Public Class Form52
         Form5.Label1.Text = "22-25"
     End Sub
 
-    Private Sub Label593_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label593_DoubleClick(sender As Object, e As EventArgs) Handles Label593.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "23-25"
     End Sub
 
-    Private Sub Label589_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label589_DoubleClick(sender As Object, e As EventArgs) Handles Label589.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "24-25"
     End Sub
 
-    Private Sub Label588_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label588_DoubleClick(sender As Object, e As EventArgs) Handles Label588.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "25-25"
     End Sub
 
-    Private Sub Label669_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label669_DoubleClick(sender As Object, e As EventArgs) Handles Label669.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-25"
     End Sub
@@ -686,12 +686,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-26"
     End Sub
 
-    Private Sub Label531_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label531_DoubleClick(sender As Object, e As EventArgs) Handles Label531.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-26"
     End Sub
 
-    Private Sub Label530_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label530_DoubleClick(sender As Object, e As EventArgs) Handles Label530.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-26"
     End Sub
@@ -711,22 +711,22 @@ Partial Public Class Form52
         Form5.Label1.Text = "22-26"
     End Sub
 
-    Private Sub Label592_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label592_DoubleClick(sender As Object, e As EventArgs) Handles Label592.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "23-26"
     End Sub
 
-    Private Sub Label587_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label587_DoubleClick(sender As Object, e As EventArgs) Handles Label587.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "24-26"
     End Sub
 
-    Private Sub Label586_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label586_DoubleClick(sender As Object, e As EventArgs) Handles Label586.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "25-26"
     End Sub
 
-    Private Sub Label668_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label668_DoubleClick(sender As Object, e As EventArgs) Handles Label668.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-26"
     End Sub
@@ -751,12 +751,12 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-27"
     End Sub
 
-    Private Sub Label529_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label529_DoubleClick(sender As Object, e As EventArgs) Handles Label529.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "18-27"
     End Sub
 
-    Private Sub Label528_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label528_DoubleClick(sender As Object, e As EventArgs) Handles Label528.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "19-27"
     End Sub

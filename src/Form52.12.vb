@@ -24,25 +24,25 @@ Partial Public Class Form52
         Form5.Label1.Text = "22-27"
     End Sub
 
-    Private Sub Label591_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label591_DoubleClick(sender As Object, e As EventArgs) Handles Label591.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "23-27"
     End Sub
 
-    Private Sub Label585_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label585_DoubleClick(sender As Object, e As EventArgs) Handles Label585.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "24-27"
     End Sub
 
-    Private Sub Label584_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label584_DoubleClick(sender As Object, e As EventArgs) Handles Label584.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "25-27"
     End Sub
 
-    Private Sub Label667_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label667_DoubleClick(sender As Object, e As EventArgs) Handles Label667.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "C-27"
@@ -72,13 +72,13 @@ Partial Public Class Form52
         Form5.Label1.Text = "17-28"
     End Sub
 
-    Private Sub Label527_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label527_DoubleClick(sender As Object, e As EventArgs) Handles Label527.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "18-28"
     End Sub
 
-    Private Sub Label526_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label526_DoubleClick(sender As Object, e As EventArgs) Handles Label526.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "19-28"
@@ -102,25 +102,25 @@ Partial Public Class Form52
         Form5.Label1.Text = "22-28"
     End Sub
 
-    Private Sub Label590_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label590_DoubleClick(sender As Object, e As EventArgs) Handles Label590.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "23-28"
     End Sub
 
-    Private Sub Label583_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label583_DoubleClick(sender As Object, e As EventArgs) Handles Label583.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "24-28"
     End Sub
 
-    Private Sub Label582_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label582_DoubleClick(sender As Object, e As EventArgs) Handles Label582.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "25-28"
     End Sub
 
-    Private Sub Label666_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label666_DoubleClick(sender As Object, e As EventArgs) Handles Label666.DoubleClick
 
         Form5.Show()
         Form5.Label1.Text = "C-28"
@@ -477,6 +477,13 @@ Partial Public Class Form52
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' As Button4 does for Form8, the chart's values are copied in first, so that Form6's Button1
+        ' writes back what the chart held; a label without a number leaves its box as it was.
+        If IsNumeric(Label84.Text) Then Form6.NumericUpDown1.Value = Label84.Text
+        If IsNumeric(Label89.Text) Then Form6.NumericUpDown2.Value = Label89.Text
+        If IsNumeric(Label82.Text) Then Form6.NumericUpDown3.Value = Label82.Text
+        If IsNumeric(Label91.Text) Then Form6.NumericUpDown4.Value = Label91.Text
+        If IsNumeric(Label97.Text) Then Form6.NumericUpDown5.Value = Label97.Text
         Form6.Show()
     End Sub
 

@@ -261,7 +261,7 @@ Partial Public Class Form52
             ' regimen blocks. vbCrLf breaks each text onto two lines inside its label.
             Label128.Text = "Regimen I"
             pre.Text = "1 tablet PO daily for at least 21 days. " & vbCrLf & "It should be discontinued 3 days before IVF stimulation"
-            post.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
+            posts.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
 
             FSHD2.Text = "150"
             FSH2.Image = red.Image
@@ -592,7 +592,7 @@ Partial Public Class Form52
             Label131.Text = ""
             Label128.Text = "Regimen II"
             pre.Text = "1 tablet PO daily for at least 21 days. " & vbCrLf & "It should be discontinued 3 days before IVF stimulation"
-            post.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
+            posts.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
 
             ' FSH for regimen II: "75" on days 2 to 4, so 3 × 75 = 225 fixed before the "?" days 5
             ' to 12. In this block each image is set before its text, but order within a pair does
@@ -915,7 +915,7 @@ Partial Public Class Form52
             Label131.Text = ""
             Label128.Text = "Regimen III"
             pre.Text = "1 tablet PO daily for at least 21 days. " & vbCrLf & "It should be discontinued 3 days before IVF stimulation"
-            post.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
+            posts.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
 
             ' FSH for regimen III: "150" on days 2 to 4 (3 × 150 = 450 fixed), then "?" on days 5
             ' to 12, the same as regimen I.
@@ -1232,7 +1232,7 @@ Partial Public Class Form52
             Label131.Text = ""
             Label128.Text = "Regimen IV"
             pre.Text = "1 tablet PO daily for at least 21 days. " & vbCrLf & "It should be discontinued 3 days before IVF stimulation"
-            post.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
+            posts.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
 
             ' FSH for regimen IV: "225" on days 2 to 4, so 3 × 225 = 675 fixed, then "?" on days 5
             ' to 12.
@@ -1555,7 +1555,7 @@ Partial Public Class Form52
             ' and monitoring days are identical in both blocks.
             Label131.Text = "Note: Alternative to GnRH antagonist, you may use GnRH agonist coflare (Leuprolide 40 mcg/0.2 mL SQ twice daily starting 3 days after stopping COCs until hCG is given"
             pre.Text = "1 tablet PO daily for at least 21 days. " & vbCrLf & "It should be discontinued 3 days before IVF stimulation"
-            post.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
+            posts.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
 
             ' FSH for regimen V: "300" on days 2 to 6, five fixed days (5 × 300 = 1500). Only days
             ' 7 to 12 show "?".
@@ -1880,7 +1880,7 @@ Partial Public Class Form52
             ' shows for regimen VI.
             Label131.Text = "if you use antagonist protocol, consider luteal estradiol"
             pre.Text = "1 tablet PO daily for at least 21 days. " & vbCrLf & "It should be discontinued 3 days before IVF stimulation"
-            post.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
+            posts.Text = "200 mg vaginally 3 times daily, starting after oocyte " & vbCrLf & "retrieval (hold morning of transfer). Continue till 10 weeks gestation"
 
             ' FSH for regimen VI: "300" on days 2 to 6 (1500 in total), then "?" on days 7 to 12,
             ' as in regimen V.
@@ -1968,7 +1968,7 @@ Partial Public Class Form52
 
         ' Block for RadioButton20. It only clears the note, the markers and the dose texts. It
         ' writes no title, no pre or post text, no red markers and no E highlights, so Label128,
-        ' pre, post and any pink E cells keep whatever an earlier run left.
+        ' pre, posts and any pink E cells keep whatever an earlier run left.
         If RadioButton20.Checked = True Then
 
             Label131.Text = ""

@@ -4,7 +4,7 @@ Partial Public Class Form52
     ''' <summary>
     ''' Fills the calendar from whichever options are checked. Each option is a separate If, not
     ''' ElseIf, so several can apply in one click. Later blocks overwrite Label128, Label131, pre
-    ''' and post written by earlier ones. For example, with RadioButton3 and CheckBox5 both checked,
+    ''' and posts written by earlier ones. For example, with RadioButton3 and CheckBox5 both checked,
     ''' Label131 ends with the endometrial thickness text. Keep this order if the blocks are
     ''' rearranged.
     ''' </summary>
@@ -163,13 +163,13 @@ Partial Public Class Form52
             ET8.BackColor = Color.Wheat
             ET9.BackColor = Color.Wheat
             ET10.BackColor = Color.Wheat
-            post.Text = "Estradiol 2mg till strip ultrasound is performed between day 8-10"
+            posts.Text = "Estradiol 2mg till strip ultrasound is performed between day 8-10"
         End If
-        ' Runs after CheckBox5, so with both checked post holds the progesterone text and the
+        ' Runs after CheckBox5, so with both checked posts holds the progesterone text and the
         ' estradiol text is lost.
         If CheckBox4.Checked = True Then
             Label128.Text = "Frozen protocol"
-            post.Text = "IM progesterone 50mg daily 5 days before blastocyst transfer. Continue till 10 weeks of gestation"
+            posts.Text = "IM progesterone 50mg daily 5 days before blastocyst transfer. Continue till 10 weeks of gestation"
         End If
         ' Shown on every click, even when no option is checked and nothing on the calendar
         ' changed.
@@ -195,6 +195,48 @@ Partial Public Class Form52
         Form4.RichTextBox6.Text = RadioButton25.Text
         Form4.RichTextBox5.Text = RadioButton24.Text
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts the checked custom protocol on the calendar, as Button7, Button9 and Button12 do for the
+    ''' built-in ones. Each protocol has four rows of first day, last day and dose, in the order
+    ''' Button21 saves them, and they fill the GA, GAN, HMG and FSH rows. Days in range turn red with
+    ''' the dose; the rest of each row goes back to gray and empty. The caption becomes Label128.
+    ''' </summary>
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        Dim options() As RadioButton = {RadioButton7, RadioButton21, RadioButton23, RadioButton22, RadioButton25, RadioButton24}
+        Dim p As Integer = Array.FindIndex(options, Function(r) r.Checked)
+        If p < 0 Then Exit Sub
+        Dim rows() As String = {"GA", "GAN", "HMG", "FSH"}
+        Dim firsts()() As NumericUpDown = {New NumericUpDown() {NumericUpDown1, NumericUpDown67, NumericUpDown83, NumericUpDown75, NumericUpDown99, NumericUpDown91},
+            New NumericUpDown() {NumericUpDown46, NumericUpDown64, NumericUpDown81, NumericUpDown73, NumericUpDown97, NumericUpDown89},
+            New NumericUpDown() {NumericUpDown52, NumericUpDown60, NumericUpDown79, NumericUpDown71, NumericUpDown95, NumericUpDown87},
+            New NumericUpDown() {NumericUpDown48, NumericUpDown56, NumericUpDown77, NumericUpDown69, NumericUpDown93, NumericUpDown85}}
+        Dim lasts()() As NumericUpDown = {New NumericUpDown() {NumericUpDown2, NumericUpDown66, NumericUpDown82, NumericUpDown74, NumericUpDown98, NumericUpDown90},
+            New NumericUpDown() {NumericUpDown45, NumericUpDown63, NumericUpDown80, NumericUpDown72, NumericUpDown96, NumericUpDown88},
+            New NumericUpDown() {NumericUpDown51, NumericUpDown59, NumericUpDown78, NumericUpDown70, NumericUpDown94, NumericUpDown86},
+            New NumericUpDown() {NumericUpDown47, NumericUpDown55, NumericUpDown76, NumericUpDown68, NumericUpDown92, NumericUpDown84}}
+        Dim doses()() As RichTextBox = {New RichTextBox() {RichTextBox1, RichTextBox8, RichTextBox16, RichTextBox12, RichTextBox24, RichTextBox20},
+            New RichTextBox() {RichTextBox2, RichTextBox7, RichTextBox15, RichTextBox11, RichTextBox23, RichTextBox19},
+            New RichTextBox() {RichTextBox4, RichTextBox6, RichTextBox14, RichTextBox10, RichTextBox22, RichTextBox18},
+            New RichTextBox() {RichTextBox3, RichTextBox5, RichTextBox13, RichTextBox9, RichTextBox21, RichTextBox17}}
+        For r As Integer = 0 To 3
+            For day As Integer = 1 To 28
+                Dim marker As PictureBox = Controls.Find(rows(r) & day, True)(0)
+                Dim dose As RichTextBox = Controls.Find(rows(r) & "D" & day, True)(0)
+                If day >= firsts(r)(p).Value And day <= lasts(r)(p).Value Then
+                    marker.Image = red.Image
+                    marker.Tag = "red"
+                    dose.Text = doses(r)(p).Text
+                Else
+                    marker.Image = gray.Image
+                    marker.Tag = "gray"
+                    dose.Text = ""
+                End If
+            Next
+        Next
+        Label128.Text = options(p).Text
+        MsgBox("Protocol is successfully added to patient calendar")
     End Sub
 
     ''' <summary>

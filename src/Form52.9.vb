@@ -95,6 +95,13 @@ Partial Public Class Form52
         Form5.Label1.Text = "12-14"
     End Sub
 
+    ''' <summary>
+    ''' A single click on a cell does nothing, like its neighbours; values go in by double-click.
+    ''' </summary>
+    Private Sub Label289_Click(sender As Object, e As EventArgs) Handles Label289.Click
+
+    End Sub
+
     Private Sub Label287_DoubleClick(sender As Object, e As EventArgs) Handles Label287.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "12-15"
@@ -486,17 +493,17 @@ Partial Public Class Form52
         Form5.Label1.Text = "19-1"
     End Sub
 
-    Private Sub Label525_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label525_DoubleClick(sender As Object, e As EventArgs) Handles Label525.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "20-1"
     End Sub
 
-    Private Sub Label521_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label521_DoubleClick(sender As Object, e As EventArgs) Handles Label521.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "21-1"
     End Sub
 
-    Private Sub Label520_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label520_DoubleClick(sender As Object, e As EventArgs) Handles Label520.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "22-1"
     End Sub
@@ -516,7 +523,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-1"
     End Sub
 
-    Private Sub Label693_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label693_DoubleClick(sender As Object, e As EventArgs) Handles Label693.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-1"
     End Sub
@@ -556,17 +563,17 @@ Partial Public Class Form52
         Form5.Label1.Text = "19-2"
     End Sub
 
-    Private Sub Label524_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label524_DoubleClick(sender As Object, e As EventArgs) Handles Label524.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "20-2"
     End Sub
 
-    Private Sub Label519_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label519_DoubleClick(sender As Object, e As EventArgs) Handles Label519.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "21-2"
     End Sub
 
-    Private Sub Label518_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label518_DoubleClick(sender As Object, e As EventArgs) Handles Label518.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "22-2"
     End Sub
@@ -586,7 +593,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-2"
     End Sub
 
-    Private Sub Label692_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label692_DoubleClick(sender As Object, e As EventArgs) Handles Label692.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-2"
     End Sub
@@ -621,7 +628,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "19-3"
     End Sub
 
-    Private Sub Label523_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label523_DoubleClick(sender As Object, e As EventArgs) Handles Label523.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "20-3"
     End Sub
@@ -651,7 +658,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-3"
     End Sub
 
-    Private Sub Label691_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label691_DoubleClick(sender As Object, e As EventArgs) Handles Label691.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-3"
     End Sub
@@ -686,7 +693,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "19-4"
     End Sub
 
-    Private Sub Label522_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label522_DoubleClick(sender As Object, e As EventArgs) Handles Label522.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "20-4"
     End Sub
@@ -716,7 +723,7 @@ Partial Public Class Form52
         Form5.Label1.Text = "25-4"
     End Sub
 
-    Private Sub Label690_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Label690_DoubleClick(sender As Object, e As EventArgs) Handles Label690.DoubleClick
         Form5.Show()
         Form5.Label1.Text = "C-4"
     End Sub
