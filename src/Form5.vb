@@ -60,6 +60,7 @@ Partial Public Class Form5
         'GAND2
         '
         Me.GAND2.Font = New System.Drawing.Font("Century Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GAND2.DecimalPlaces = 1
         Me.GAND2.Location = New System.Drawing.Point(28, 23)
         Me.GAND2.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
         Me.GAND2.Name = "GAND2"
@@ -88,7 +89,8 @@ Partial Public Class Form5
     Friend WithEvents Button12 As Button
     Friend WithEvents Label1 As Label
     ''' <summary>
-    ''' Value is a Decimal clamped to 0 through 100000, with no decimal places.
+    ''' Value is a Decimal clamped to 0 through 100000, with one decimal place (a progesterone of
+    ''' 3.9 or a strip of 7.5 mm); the cell receives the text as shown, for example "250.0".
     ''' </summary>
     Friend WithEvents GAND2 As NumericUpDown
 

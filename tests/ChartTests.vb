@@ -128,7 +128,7 @@ Public Class ChartTests
         For Each n In Enumerable.Range(518, 47).Concat(Enumerable.Range(582, 19)).Concat(Enumerable.Range(666, 28))
             Dim cell = c.Controls.Find("Label" & n, True)(0)
             Enter(cell, n)
-            Assert.Equal(CStr(n), cell.Text)
+            Assert.Equal(n.ToString("F1"), cell.Text)
         Next
         Assert.False(App.Forms.Form5.Visible)
     End Sub
@@ -239,6 +239,7 @@ Public Class ChartTests
         Assert.Equal(Color.LightGreen, c.P21.BackColor)
         Assert.Equal("||||", enter21("Frozen protocol", 3))
         Assert.Equal("||||", enter21("Frozen protocol", 3.9D))
+        Assert.Equal(3.9D.ToString("F1"), c.P21.Text)
         Assert.Equal("|1mg|1mg|?|", enter21("Frozen protocol", 4))
         Assert.Equal("Prometrium 400 mg PO every evening for 12 days||1mg|?|?", enter21("Fresh protocol", 2.9D))
         Assert.Equal("|1mg|1mg|?|?", enter21("Fresh protocol", 4))
