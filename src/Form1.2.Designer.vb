@@ -647,26 +647,24 @@ Partial Class Form1
         Me.menopause.BackColor = System.Drawing.Color.Gainsboro
         Me.menopause.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.menopause.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.menopause.Location = New System.Drawing.Point(318, 149)
+        Me.menopause.Location = New System.Drawing.Point(718, 40)
         Me.menopause.Name = "menopause"
-        Me.menopause.Size = New System.Drawing.Size(10, 10)
+        Me.menopause.Size = New System.Drawing.Size(190, 32)
         Me.menopause.TabIndex = 620
         Me.menopause.Text = "Menopause"
         Me.menopause.UseVisualStyleBackColor = False
-        Me.menopause.Visible = False
         '
         'pain
         '
         Me.pain.BackColor = System.Drawing.Color.Gainsboro
         Me.pain.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.pain.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.pain.Location = New System.Drawing.Point(302, 155)
+        Me.pain.Location = New System.Drawing.Point(526, 40)
         Me.pain.Name = "pain"
-        Me.pain.Size = New System.Drawing.Size(10, 10)
+        Me.pain.Size = New System.Drawing.Size(190, 32)
         Me.pain.TabIndex = 619
         Me.pain.Text = "Pelvic pain"
         Me.pain.UseVisualStyleBackColor = False
-        Me.pain.Visible = False
         '
         'Button11
         '
@@ -712,13 +710,12 @@ Partial Class Form1
         Me.urinary.BackColor = System.Drawing.Color.Gainsboro
         Me.urinary.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.urinary.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.urinary.Location = New System.Drawing.Point(334, 155)
+        Me.urinary.Location = New System.Drawing.Point(334, 74)
         Me.urinary.Name = "urinary"
-        Me.urinary.Size = New System.Drawing.Size(10, 10)
+        Me.urinary.Size = New System.Drawing.Size(190, 32)
         Me.urinary.TabIndex = 622
         Me.urinary.Text = "Incontinence"
         Me.urinary.UseVisualStyleBackColor = False
-        Me.urinary.Visible = False
         '
         'Button6
         '
@@ -743,7 +740,7 @@ Partial Class Form1
         Me.General_list.ItemHeight = 21
         Me.General_list.Location = New System.Drawing.Point(23, 63)
         Me.General_list.Name = "General_list"
-        Me.General_list.Size = New System.Drawing.Size(338, 212)
+        Me.General_list.Size = New System.Drawing.Size(338, 149)
         Me.General_list.TabIndex = 0
         '
         'Button4
@@ -764,52 +761,48 @@ Partial Class Form1
         Me.infertility.BackColor = System.Drawing.Color.Gainsboro
         Me.infertility.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.infertility.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.infertility.Location = New System.Drawing.Point(350, 152)
+        Me.infertility.Location = New System.Drawing.Point(526, 74)
         Me.infertility.Name = "infertility"
-        Me.infertility.Size = New System.Drawing.Size(10, 10)
+        Me.infertility.Size = New System.Drawing.Size(190, 32)
         Me.infertility.TabIndex = 624
         Me.infertility.Text = "Infertility"
         Me.infertility.UseVisualStyleBackColor = False
-        Me.infertility.Visible = False
         '
         'fibroid
         '
         Me.fibroid.BackColor = System.Drawing.Color.Gainsboro
         Me.fibroid.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.fibroid.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.fibroid.Location = New System.Drawing.Point(284, 149)
+        Me.fibroid.Location = New System.Drawing.Point(334, 40)
         Me.fibroid.Name = "fibroid"
-        Me.fibroid.Size = New System.Drawing.Size(10, 10)
+        Me.fibroid.Size = New System.Drawing.Size(190, 32)
         Me.fibroid.TabIndex = 617
         Me.fibroid.Text = "Uterine fibroids"
         Me.fibroid.UseVisualStyleBackColor = False
-        Me.fibroid.Visible = False
         '
         'contra
         '
         Me.contra.BackColor = System.Drawing.Color.Gainsboro
         Me.contra.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.contra.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.contra.Location = New System.Drawing.Point(268, 152)
+        Me.contra.Location = New System.Drawing.Point(718, 6)
         Me.contra.Name = "contra"
-        Me.contra.Size = New System.Drawing.Size(10, 10)
+        Me.contra.Size = New System.Drawing.Size(190, 32)
         Me.contra.TabIndex = 616
         Me.contra.Text = "Contraception"
         Me.contra.UseVisualStyleBackColor = False
-        Me.contra.Visible = False
         '
         'infect
         '
         Me.infect.BackColor = System.Drawing.Color.Gainsboro
         Me.infect.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.infect.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.infect.Location = New System.Drawing.Point(252, 149)
+        Me.infect.Location = New System.Drawing.Point(526, 6)
         Me.infect.Name = "infect"
-        Me.infect.Size = New System.Drawing.Size(10, 10)
+        Me.infect.Size = New System.Drawing.Size(190, 32)
         Me.infect.TabIndex = 615
         Me.infect.Text = "Genital infection"
         Me.infect.UseVisualStyleBackColor = False
-        Me.infect.Visible = False
         '
         'PictureBox25
         '
@@ -827,13 +820,12 @@ Partial Class Form1
         Me.Mens.BackColor = System.Drawing.Color.Gainsboro
         Me.Mens.Font = New System.Drawing.Font("Century Gothic", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Mens.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.Mens.Location = New System.Drawing.Point(236, 149)
+        Me.Mens.Location = New System.Drawing.Point(334, 6)
         Me.Mens.Name = "Mens"
-        Me.Mens.Size = New System.Drawing.Size(10, 10)
+        Me.Mens.Size = New System.Drawing.Size(190, 32)
         Me.Mens.TabIndex = 613
         Me.Mens.Text = "Menstrual disorders"
         Me.Mens.UseVisualStyleBackColor = False
-        Me.Mens.Visible = False
         '
         'GroupBox6
         '
@@ -865,9 +857,9 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.Button10)
         Me.GroupBox1.Controls.Add(Me.Button8)
         Me.GroupBox1.Controls.Add(Me.Button6)
-        Me.GroupBox1.Location = New System.Drawing.Point(477, 144)
+        Me.GroupBox1.Location = New System.Drawing.Point(8, 88)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(30, 34)
+        Me.GroupBox1.Size = New System.Drawing.Size(150, 130)
         Me.GroupBox1.TabIndex = 618
         Me.GroupBox1.TabStop = False
         '
@@ -894,7 +886,6 @@ Partial Class Form1
         Me.GroupBox5.Controls.Add(Me.ListBox1)
         Me.GroupBox5.Controls.Add(Me.Button1)
         Me.GroupBox5.Controls.Add(Me.infection_item)
-        Me.GroupBox5.Controls.Add(Me.GroupBox3)
         Me.GroupBox5.Controls.Add(Me.PictureBox11)
         Me.GroupBox5.Controls.Add(Me.Button2)
         Me.GroupBox5.Controls.Add(Me.PictureBox10)
@@ -982,9 +973,9 @@ Partial Class Form1
         Me.GroupBox3.Controls.Add(Me.General_list)
         Me.GroupBox3.Controls.Add(Me.GroupBox4)
         Me.GroupBox3.Controls.Add(Me.GroupBox11)
-        Me.GroupBox3.Location = New System.Drawing.Point(255, 138)
+        Me.GroupBox3.Location = New System.Drawing.Point(12, 753)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(38, 58)
+        Me.GroupBox3.Size = New System.Drawing.Size(1295, 232)
         Me.GroupBox3.TabIndex = 623
         Me.GroupBox3.TabStop = False
         '
@@ -1012,12 +1003,11 @@ Partial Class Form1
         Me.GroupBox4.Controls.Add(Me.Button5)
         Me.GroupBox4.Controls.Add(Me.GroupBox1)
         Me.GroupBox4.Controls.Add(Me.PictureBox24)
-        Me.GroupBox4.Location = New System.Drawing.Point(201, 130)
+        Me.GroupBox4.Location = New System.Drawing.Point(370, 6)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(53, 37)
+        Me.GroupBox4.Size = New System.Drawing.Size(915, 222)
         Me.GroupBox4.TabIndex = 626
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Visible = False
         '
         'PictureBox2
         '
@@ -1038,9 +1028,9 @@ Partial Class Form1
         Me.Local.ForeColor = System.Drawing.Color.DarkSlateBlue
         Me.Local.FormattingEnabled = True
         Me.Local.ItemHeight = 21
-        Me.Local.Location = New System.Drawing.Point(19, 61)
+        Me.Local.Location = New System.Drawing.Point(165, 110)
         Me.Local.Name = "Local"
-        Me.Local.Size = New System.Drawing.Size(1101, 170)
+        Me.Local.Size = New System.Drawing.Size(740, 107)
         Me.Local.TabIndex = 0
         '
         'PictureBox12
@@ -1218,7 +1208,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1322, 763)
+        Me.ClientSize = New System.Drawing.Size(1322, 995)
         Me.Controls.Add(Me.PictureBox38)
         Me.Controls.Add(Me.PictureBox3)
         Me.Controls.Add(Me.PictureBox1)
@@ -1233,6 +1223,7 @@ Partial Class Form1
         Me.Controls.Add(Me.GroupBox6)
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox3)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.Name = "Form1"

@@ -82,10 +82,6 @@ Partial Public Class Form1
             ' Warning is blanked only on this branch; for every other topic it keeps whatever text
             ' it already had.
             Warning.Text = ""
-            ' Empties the items of both regimen lists, and the tests inside this block read the
-            ' lists' Text after that.
-            Local.Items.Clear()
-            International.Items.Clear()
             If Local.Text = "Profen (Ibuprofen) 600 mg tab PO once daily" Then mylist.Items.Add("Profen 600mg")
             If International.Text = "Ibuprofen (Ibuprofen) 600 mg tab PO once daily" Then mylist.Items.Add("Ibuprofen 600mg")
             If International.Text = "Advil (Ibuprofen) 600 mg tab PO once daily" Then mylist.Items.Add("Advil 600mg")
@@ -95,6 +91,9 @@ Partial Public Class Form1
             If International.Text = "Sandoz magnesium (Magnesium) tab 120mg PO once daily from day 15 of the cycle" Then mylist.Items.Add("Sandoz magnesium 120mg")
             If International.Text = "Estrace (Estradiol) 1mg tab PO once daily during mesntrual week" Then mylist.Items.Add("Estrace 1mg")
             If International.Text = "Ovestin (Estradiol) 1mg tab PO once daily during mesntrual week" Then mylist.Items.Add("Ovestin 1mg")
+            ' Both regimen lists are emptied only after the tests above have read their Text.
+            Local.Items.Clear()
+            International.Items.Clear()
         End If
         ' From here on the tests run for every topic again, whether or not the migraine block ran.
         ' Example of a derived dose: the label says "Deprestat 50mg", which is the tablet
@@ -227,7 +226,7 @@ Partial Public Class Form1
         If Local.Text = "Contraplan II (levonorgestrel 0.75mg) 2 tab once" Then mylist.Items.Add("Contraplan II tab")
         If International.Text = "Blan B (levonorgestrel 0.75mg) 1 tab once" Then mylist.Items.Add("Blan B tab")
         If International.Text = "EllaOne (Ulipristal acetate 30mg) tab once" Then mylist.Items.Add("EllaOne tab")
-        If International.Text = "NorPregna (Ulipristal acetate 30mg) tab once" Then mylist.Items.Add("EllaOne tab")
+        If International.Text = "NorPregna (Ulipristal acetate 30mg) tab once" Then mylist.Items.Add("NorPregna tab")
         If Local.Text = "No Gravida (Nonoxynol 100mg) vaginal supp. as needed" Then mylist.Items.Add("No Gravida v. supp")
         If International.Text = "Sendocin 9 (Nonoxynol 100mg) vaginal supp. as needed" Then mylist.Items.Add("Sendocin 9 v. supp")
         If Local.Text = "Profen (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Profen tab")

@@ -808,12 +808,6 @@ Partial Public Class Form1
 
             End If
 
-            If International.Text = "Vibramycin (Doxycyxline) 100mg cap twice daily for 14 days" Then
-
-                mylist.Items.Add("Vibramycin cab(154)")
-
-            End If
-
             If Local.Text = "Xithron (Azithromycin) 500mg 2 tablets every week for 2 weeks" Then
 
                 mylist.Items.Add("Xithron tab(155)")
@@ -1431,7 +1425,7 @@ Partial Public Class Form1
                 mylist.Items.Add("Triptofem 0.1 syringe")
 
             End If
-            If International.Text = "Cetrotide 0.25 mg solvent And powder" Then
+            If International.Text = "Cetrotide 0.25 mg solvent and powder" Then
 
 
                 mylist.Items.Add("Cetrotide 0.25 mg")
@@ -1464,7 +1458,7 @@ Partial Public Class Form1
             If International.Text = "Prontogest 100 mg IM, once daily" Then
 
 
-                mylist.Items.Add("Prontogest IM 400")
+                mylist.Items.Add("Prontogest IM 100")
 
             End If
             If International.Text = "Folic acid 400 mcg cap, once daily" Then
@@ -2418,12 +2412,6 @@ Partial Public Class Form1
 
             End If
 
-            If fav.Text = "Yasmin (EE 0.03mg, drospirenone 3mg) tab once daily" Then
-
-                mylist.Items.Add("Yasmin tab(213)")
-
-            End If
-
             If fav.Text = "Provera (Medroxyprogesterone) 100mg tab once daily for 6 months" Then
 
                 mylist.Items.Add("Provera tab(216)")
@@ -2844,7 +2832,7 @@ Partial Public Class Form1
                 mylist.Items.Add("Triptofem 0.1 syringe")
 
             End If
-            If fav.Text = "Cetrotide 0.25 mg solvent And powder" Then
+            If fav.Text = "Cetrotide 0.25 mg solvent and powder" Then
 
 
                 mylist.Items.Add("Cetrotide 0.25 mg")
@@ -2877,7 +2865,7 @@ Partial Public Class Form1
             If fav.Text = "Prontogest 100 mg IM, once daily" Then
 
 
-                mylist.Items.Add("Prontogest IM 400")
+                mylist.Items.Add("Prontogest IM 100")
 
             End If
             If fav.Text = "Folic acid 400 mcg cap, once daily" Then

@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub PictureBox28_Click_1(sender As Object, e As EventArgs) Handles PictureBox28.Click
+    Private Sub PictureBox28_Click_1(sender As Object, e As EventArgs) Handles PictureBox28.Click, Button2.Click
         Me.mylist.Items.Remove(Me.mylist.SelectedItem)
         ' With mylist empty there is nothing left to act on, so both buttons are disabled.
         If mylist.Items.Count = 0 Then
@@ -12,7 +12,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PictureBox30_Click_1(sender As Object, e As EventArgs) Handles PictureBox30.Click
+    Private Sub PictureBox30_Click_1(sender As Object, e As EventArgs) Handles PictureBox30.Click, Button3.Click
         Me.mylist.Items.Clear()
         PictureBox28.Enabled = False
         PictureBox30.Enabled = False
@@ -127,6 +127,26 @@ Partial Public Class Form1
             Me.PictureBox33.Enabled = True
             Me.PictureBox35.Enabled = True
             Me.Label2.Text = fav.Text
+    End Sub
+
+    ''' <summary>
+    ''' Selecting a drug in the prescription list turns on the remove controls, which start off.
+    ''' </summary>
+    Private Sub mylist_SelectedIndexChanged(sender As Object, e As EventArgs) Handles mylist.SelectedIndexChanged
+        Me.PictureBox28.Enabled = True
+        Me.Button2.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Reads back into fav the favourites that the actions above save to fav.lst, one a line.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+        If File.Exists(DataFolder.Root & "Amb_gy\fav.lst") Then
+            Me.RichTextBox1.LoadFile(DataFolder.Root & "Amb_gy\fav.lst", RichTextBoxStreamType.RichText)
+            For Each line As String In Me.RichTextBox1.Lines
+                If Not line = "" Then Me.fav.Items.Add(line)
+            Next
+        End If
     End Sub
 
 

@@ -117,7 +117,7 @@ Partial Public Class Form1
             Case fav.Text = "Advil (Ibuprofen) 600 mg tab PO once daily during menses"
                 mylist.Items.Add("Advil 600mg(50)")
             Case fav.Text = "Haemostop (Etamsylate) 500 mg tab PO 3 times daily during menses"
-                mylist.Items.Add("Dicynone 500mg(51)")
+                mylist.Items.Add("Haemostop 500mg(51)")
             Case fav.Text = "Dicynone (Etamsylate) 500 mg tab PO 3 times daily during menses"
                 mylist.Items.Add("Dicynone 500mg(52)")
         End Select
@@ -272,7 +272,7 @@ Partial Public Class Form1
             Case fav.Text = "Flugenil (Boric acid) 600mg vaginal ovule once daily for 2 weeks"
                 mylist.Items.Add("Flugenil v. supp(116)")
             Case fav.Text = "Dalacin (Clindamycin) 2% vaginal cream 5 gms daily for 14 days"
-                mylist.Items.Add("Dalacin v. cream(117")
+                mylist.Items.Add("Dalacin v. cream(117)")
             Case fav.Text = "Vagiclind (Clindamycin) 2% vaginal cream 5 gms daily for 14 days"
                 mylist.Items.Add("Vagiclind v. cream(118)")
             Case fav.Text = "Augmentin (Amoxicillin/Clavulanic acid) 1gm tab twice daily for 5-10 days"
@@ -577,7 +577,7 @@ Partial Public Class Form1
                 mylist.Items.Add("Decapeptyl 3.75 syringe")
             Case fav.Text = "Triptofem 0.1 mg syringe"
                 mylist.Items.Add("Triptofem 0.1 syringe")
-            Case fav.Text = "Cetrotide 0.25 mg solvent And powder"
+            Case fav.Text = "Cetrotide 0.25 mg solvent and powder"
                 mylist.Items.Add("Cetrotide 0.25 mg")
             Case fav.Text = "Orgalutran 0.25 mg/0.5 ml syringe"
                 mylist.Items.Add("Orgalutran 0.25 mg")
@@ -589,7 +589,7 @@ Partial Public Class Form1
             Case fav.Text = "Prontogest 400 mg vaginal supp, twice daily"
                 mylist.Items.Add("Prontogest 400 vag supp")
             Case fav.Text = "Prontogest 100 mg IM, once daily"
-                mylist.Items.Add("Prontogest IM 400")
+                mylist.Items.Add("Prontogest IM 100")
             Case fav.Text = "Folic acid 400 mcg cap, once daily"
                 mylist.Items.Add("Folic acid 400 cap")
             Case fav.Text = "Cycloprognova tab (white tabs only) once daily"

@@ -35,6 +35,59 @@ Partial Public Class Form1
             i = i + 1
         End While
     End Sub
+
+    ''' <summary>
+    ''' Does for the other topic buttons what Mens_Click does for Mens: switches the clicked button
+    ''' on, resets the rest, and fills General_item with the topic's items.
+    ''' </summary>
+    Private Sub ShowTopic(topic As Button, items As IEnumerable)
+        If topic.BackColor = Color.Gainsboro Then
+            For Each button As Button In {Mens, infect, contra, fibroid, pain, urinary, menopause, infertility}
+                button.BackColor = Color.Gainsboro
+            Next
+            topic.BackColor = Color.LightGreen
+            General_item.Items.Clear()
+            General_item.Text = ""
+            General_list.Items.Clear()
+            Local.Items.Clear()
+            International.Items.Clear()
+        End If
+        General_item.Items.Clear()
+        For Each item In items
+            General_item.Items.Add(item)
+        Next
+    End Sub
+
+    Private Sub infect_Click(sender As Object, e As EventArgs) Handles infect.Click
+        ShowTopic(infect, infection_item.Items)
+    End Sub
+
+    Private Sub contra_Click(sender As Object, e As EventArgs) Handles contra.Click
+        ShowTopic(contra, contra_item.Items)
+    End Sub
+
+    Private Sub pain_Click(sender As Object, e As EventArgs) Handles pain.Click
+        ShowTopic(pain, pain_item.Items)
+    End Sub
+
+    Private Sub menopause_Click(sender As Object, e As EventArgs) Handles menopause.Click
+        ShowTopic(menopause, menopause_item.Items)
+    End Sub
+
+    ' Urinary and infertility have no hidden combo; their items are the conditions that
+    ' General_item_SelectedIndexChanged (Form1.2.vb) fills regimens for.
+    Private Sub urinary_Click(sender As Object, e As EventArgs) Handles urinary.Click
+        ShowTopic(urinary, {"Urge incontinence", "Urinary tract infection"})
+    End Sub
+
+    Private Sub infertility_Click(sender As Object, e As EventArgs) Handles infertility.Click
+        ShowTopic(infertility, {"Oral ovulation induction", "Ovulation induction", "HMG", "FSH", "LH", "GnRH agonists", "GnRH antagonists", "HCG", "Luteal phase support", "Estrogen", "Polycystic ovary syndrome"})
+    End Sub
+
+    ' The code holds no fibroid conditions, so General_item is left empty under this topic.
+    Private Sub fibroid_Click(sender As Object, e As EventArgs) Handles fibroid.Click
+        ShowTopic(fibroid, New String() {})
+    End Sub
 #End Region
 
 End Class

@@ -1471,7 +1471,7 @@ Partial Public Class Form13
                 RichTextBox1.AppendText(vbCrLf & "لبوس مهبلى كل 12 ساعة")
             End If
 
-            If Form1.mylist.Items(i) = "Prontogest IM 400" Then
+            If Form1.mylist.Items(i) = "Prontogest IM 100" Then
                 RichTextBox1.AppendText(vbCrLf & "Prontogest 100 mg IM, once daily")
                 RichTextBox1.AppendText(vbCrLf & "حقنة عن طريق العضل مرة واحدة يوميا")
             End If
@@ -2860,7 +2860,7 @@ Partial Public Class Form13
                 RichTextBox1.AppendText(vbCrLf & "لبوس مهبلى كل 12 ساعة")
             End If
 
-            If Form1.mylist.Items(i) = "Prontogest IM 400" Then
+            If Form1.mylist.Items(i) = "Prontogest IM 100" Then
                 RichTextBox1.AppendText(vbCrLf & "Prontogest 100 mg IM, once daily")
                 RichTextBox1.AppendText(vbCrLf & "حقنة عن طريق العضل مرة واحدة يوميا")
             End If
