@@ -4,7 +4,12 @@
 ''' </summary>
 Public Class ChartTests
 
-    Private ReadOnly c As Form52 = App.Forms.Form52
+    Private ReadOnly c As Form52
+
+    Public Sub New()
+        App.Forms.Form52 = Nothing
+        c = App.Forms.Form52
+    End Sub
     Private Const Luteal As String = "200 mg vaginally 3 times daily, starting after oocyte "
 
     ''' <summary>Raises a control's event (Click, DoubleClick, Load) as a person's action does.</summary>
@@ -266,12 +271,12 @@ Public Class ChartTests
 
     <Fact>
     Public Sub HormoneRangeColoursOnLoad()
-        c.CN.Text = "7001" : c.ListBox1.SelectedIndex = 0 : c.CheckBox3.Checked = True
+        c.CN.Text = "7101" : c.ListBox1.Items.Add("Cycle1") : c.ListBox1.SelectedIndex = 0 : c.CheckBox3.Checked = True
         Dim load = Function(l82 As String, l91 As String, l97 As String)
                        Dim lines = Enumerable.Repeat("0", 500).ToArray()
                        lines(56) = l82 : lines(59) = l91 : lines(62) = l97
                        For Each store In {"IVF_protocols", "IVF_meds", "IVF_us", "IVF_hormones"}
-                           Dim folder = DataFolder.Root & store & "/" & CStr(c.ListBox1.SelectedItem) & "/"
+                           Dim folder = DataFolder.Root & store & "/" & LCase(c.ListBox1.SelectedItem) & "/"
                            Directory.CreateDirectory(folder)
                            File.WriteAllText(folder & c.CN.Text, "{\rtf1 " & String.Join("\par ", lines) & "}")
                        Next

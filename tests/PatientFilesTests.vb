@@ -3,6 +3,10 @@
 ''' </summary>
 Public Class PatientFilesTests
 
+    Public Sub New()
+        App.Forms.Form52 = Nothing
+    End Sub
+
     Private Shared Function MakePatient(name As String, number As String, Optional cycle As Integer = 0) As Form15
         Directory.CreateDirectory(DataFolder.Root & "IVF_names")
         File.WriteAllText(DataFolder.Root & "IVF_names/" & name, "{\rtf1 " & number & "}")

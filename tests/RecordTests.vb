@@ -4,6 +4,10 @@
 ''' </summary>
 Public Class RecordTests
 
+    Public Sub New()
+        App.Forms.Form52 = Nothing
+    End Sub
+
     <Fact>
     Public Sub SavedChartComesBackAndIsListed()
         Dim chart = App.Forms.Form52
