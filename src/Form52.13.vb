@@ -385,7 +385,7 @@ Partial Public Class Form52
         End If
     End Sub
 
-    Private Sub Button20_Click(sender As Object, e As EventArgs)
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         RichTextBox27.AppendText(ControlChars.CrLf)
         ' Button20 and Button27 are hidden only while the capture runs and are shown again right
         ' after the paste.
@@ -441,6 +441,7 @@ Partial Public Class Form52
         ' shows that same form. Fields a button does not set, such as the date here, keep whatever
         ' the previous button left.
         Form11.test.Text = "Scheduling injection"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 
@@ -460,16 +461,19 @@ Partial Public Class Form52
     Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
         Form11.DateTimePicker1.Value = Mdate.Value
         Form11.test.Text = "Mock transfer"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 
     Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
         Form11.test.Text = "Ultrasound: Folliculometry"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
         Form11.test.Text = "Serum estradiol"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 
@@ -478,6 +482,7 @@ Partial Public Class Form52
         ' already set to it.
         Form11.DateTimePicker1.Value = DateTimePicker2.Value
         Form11.test.Text = "Oocyte retrieval"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 
@@ -488,7 +493,7 @@ Partial Public Class Form52
         Form11.NumericUpDown102.Value = NumericUpDown102.Value
         Form11.NumericUpDown103.Value = NumericUpDown103.Value
         ' Reminder mode puts the free text in test2 and disables test. The other scheduling
-        ' buttons change only the text of test, not its Enabled state.
+        ' buttons set the text of test and enable it again.
         Form11.test.Enabled = False
         Form11.test2.Enabled = True
         Form11.test2.Text = "Reminder: " & RichTextBox31.Text
@@ -498,12 +503,14 @@ Partial Public Class Form52
     Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
         Form11.DateTimePicker1.Value = DateTimePicker3.Value
         Form11.test.Text = "Embryo transfer"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 
     Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
         Form11.DateTimePicker1.Value = DateTimePicker4.Value
         Form11.test.Text = "Pregnancy test"
+        Form11.test.Enabled = True
         Form11.Show()
     End Sub
 

@@ -208,6 +208,7 @@ Partial Public Class Form52
         My.Forms.Form11.DateTimePicker1.Value = DateTimePicker2.Value
         ' Tags the scheduling form with the event type it is opened for.
         My.Forms.Form11.test.Text = "Oocyte retrieval"
+        My.Forms.Form11.test.Enabled = True
         My.Forms.Form11.Show()
 
     End Sub

@@ -158,8 +158,8 @@ Partial Public Class Form52
         If Not System.IO.Directory.Exists(tdirectory) Then
             System.IO.Directory.CreateDirectory(tdirectory)
         End If
-        ' SaveFile overwrites any earlier print.rtf, so only the current report is printed.
-        RichTextBox2.SaveFile(DataFolder.Root & "IVF_general\print.rtf", RichTextBoxStreamType.RichText)
+        ' SaveFile overwrites any earlier print.rtf, so only the current letter is printed.
+        RichTextBox27.SaveFile(DataFolder.Root & "IVF_general\print.rtf", RichTextBoxStreamType.RichText)
         ' choice with /D Y /T 3 waits three seconds and then answers Y by itself, so write.exe /p
         ' prints without any input. Process.Start does not wait, so the message below appears
         ' before printing ends.
