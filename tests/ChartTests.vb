@@ -303,7 +303,9 @@ Public Class ChartTests
         captions.RichTextBox2.Text = "Long agonist"
         captions.Button1.PerformClick()
         Assert.Equal("Long agonist", c.RadioButton22.Text)
+        App.Forms.Form15.TextBox1.Text = "Previous"
         Raise(c.Button21, "Click")
+        Assert.Equal("", App.Forms.Form15.TextBox1.Text)
         App.Forms.Form15.Close()
         Using reopened As New Form52()
             Raise(reopened, "Load")

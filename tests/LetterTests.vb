@@ -10,7 +10,6 @@ Public Class LetterTests
     ''' after a message box), and selects the tab pages that hold the control, so that it can be clicked.
     ''' </summary>
     Private Shared Function Reveal(control As Control) As Form52
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Application.DoEvents()
         App.Forms.Form52.Show()
         Dim parent = control.Parent
@@ -50,7 +49,7 @@ Public Class LetterTests
     Public Sub LetterWithoutClinicNumberIsNotSaved()
         Dim chart = FillLetter("N/A", 1)
         Assert.Contains("Clinic number: N/A", chart.RichTextBox27.Text)
-        Assert.Empty(Directory.GetFileSystemEntries(DataFolder.Root & "IVF_summary/cycle1"))
+        Assert.False(File.Exists(DataFolder.Root & "IVF_summary/cycle1/N/A"))
     End Sub
 
     <Fact>

@@ -4,9 +4,8 @@
 ''' </summary>
 Public Class NoteTests
 
-    ''' <summary>A fresh note opened from the folder that holds infertility.rtf, as the program starts.</summary>
+    ''' <summary>A fresh note, opened as the program opens it.</summary>
     Private Shared Function OpenNote() As Form55
-        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
         App.Forms.Form55 = Nothing
         App.Forms.Form55.Show()
         Return App.Forms.Form55
@@ -14,7 +13,6 @@ Public Class NoteTests
 
     <Fact>
     Public Sub ChartOpensTheNoteWithThePatient()
-        Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
         App.Forms.Form55 = Nothing
         Dim chart = App.Forms.Form52
         chart.names.Text = "Dana Note" : chart.age.Text = "33" : chart.CN.Text = "5010"

@@ -119,18 +119,4 @@ Public Class PatientFilesTests
         Assert.DoesNotContain("Cycle5", start.ListBox2.Items.Cast(Of String))
     End Sub
 
-    <Fact>
-    Public Sub CustomProtocolsAreSavedAndReadBackOnLoad()
-        Dim chart = App.Forms.Form52
-        chart.RadioButton24.Text = "My short protocol"
-        chart.Show()
-        chart.Button21.PerformClick()
-        Assert.True(App.Forms.Form15.Visible)
-        Assert.Equal("", App.Forms.Form15.TextBox1.Text)
-        Using reopened As New Form52()
-            reopened.Show()
-            Assert.Equal("My short protocol", reopened.RadioButton24.Text)
-        End Using
-    End Sub
-
 End Class
