@@ -10,32 +10,8 @@ Public Class ChartTests
         App.Forms.Form52 = Nothing
         c = App.Forms.Form52
     End Sub
+
     Private Const Luteal As String = "200 mg vaginally 3 times daily, starting after oocyte "
-
-    ''' <summary>Raises a control's event (Click, DoubleClick, Load) as a person's action does.</summary>
-    Private Shared Sub Raise(control As Control, name As String)
-        control.GetType().GetMethod("On" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance,
-                                    Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs a job, closing each message box it shows; returns their captions.</summary>
-    Private Shared Function Answered(job As Action) As String
-        Dim captions = ""
-        Dim timer As New Timer With {.Interval = 20}
-        AddHandler timer.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                       captions &= box.Text & ";"
-                                       box.Close()
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            job()
-        Finally
-            timer.Dispose()
-        End Try
-        Return captions
-    End Function
 
     ''' <summary>Double-clicks a chart cell and enters the value with Form5's OK; returns the message captions.</summary>
     Private Shared Function Enter(cell As Control, value As Decimal) As String

@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Reflection
-
 ''' <summary>
 ''' The chart's embryology counts and summaries, its image attachments, the pelvic anatomy
 ''' diagram and the patient profile (Form52, Form2).
@@ -14,21 +11,10 @@ Public Class EmbryologyTests
         Next
     End Sub
 
-    ''' <summary>Shows the button's form and tabs, then clicks it as a person would.</summary>
-    Private Shared Sub Press(button As Button)
-        button.FindForm().Show()
-        Dim c As Control = button
-        While c IsNot Nothing
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
-        button.PerformClick()
-    End Sub
-
     ''' <summary>Confirms a file in the dialog, as its OK button does, without showing it.</summary>
     Private Shared Sub Choose(dialog As OpenFileDialog, file As String)
         dialog.FileName = file
-        GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, {New CancelEventArgs()})
+        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, {New ComponentModel.CancelEventArgs()})
     End Sub
 
     ''' <summary>Writes a small picture of the given width and returns its path.</summary>

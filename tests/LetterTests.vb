@@ -4,19 +4,9 @@
 ''' </summary>
 Public Class LetterTests
 
-    ''' <summary>
-    ''' Shows the chart from the folder that holds summary.rtf, as the README starts it, after the
-    ''' window messages that earlier tests left (a closed window's, which would keep the chart disabled
-    ''' after a message box), and selects the tab pages that hold the control, so that it can be clicked.
-    ''' </summary>
+    ''' <summary>Shows the chart with the tab pages that hold the control.</summary>
     Private Shared Function Reveal(control As Control) As Form52
-        Application.DoEvents()
-        App.Forms.Form52.Show()
-        Dim parent = control.Parent
-        Do While parent IsNot Nothing
-            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
-            parent = parent.Parent
-        Loop
+        UserActions.Reveal(control)
         Return App.Forms.Form52
     End Function
 
@@ -56,15 +46,7 @@ Public Class LetterTests
     Public Sub PrintSendsTheSavedLetterToThePrinter()
         Dim chart = Reveal(App.Forms.Form52.Button8)
         chart.RichTextBox27.Text = "Letter to print 9"
-        ' The "Printing..." message box blocks; this timer presses its OK.
-        Dim closer As New Timer() With {.Interval = 300}
-        AddHandler closer.Tick, Sub()
-                                    For Each open As Form In Application.OpenForms
-                                        If open.GetType().Name = "MessageBoxForm" Then open.Controls.OfType(Of Button)().First().PerformClick() : closer.Stop() : Exit For
-                                    Next
-                                End Sub
-        closer.Start()
-        chart.Button8.PerformClick()
+        Answered(Sub() chart.Button8.PerformClick())
         Dim printed As String = Nothing
         Dim waited = Diagnostics.Stopwatch.StartNew()
         Do While printed Is Nothing AndAlso waited.Elapsed.TotalSeconds < 15

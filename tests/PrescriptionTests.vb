@@ -7,11 +7,6 @@ Public Class PrescriptionTests
     Private Const Haemostop As String = "Haemostop (Etamsylate) 500 mg tab PO 3 times daily during menses"
     Private Const Dicynone As String = "Dicynone (Etamsylate) 500 mg tab PO 3 times daily during menses"
 
-    ''' <summary>Raises a control's event (OnClick, OnDoubleClick) as a person's action does.</summary>
-    Private Shared Sub Raise(target As Control, onEvent As String)
-        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Shows Form1 with Mens' condition picked and, if given, its sub-condition double-clicked.</summary>
     Private Shared Function PickCondition(condition As String, Optional subCondition As String = Nothing) As Form1
         Dim form = App.Forms.Form1
@@ -22,7 +17,7 @@ Public Class PrescriptionTests
         form.General_item.SelectedItem = condition
         If subCondition IsNot Nothing Then
             form.General_list.SelectedItem = subCondition
-            Raise(form.General_list, "OnDoubleClick")
+            Raise(form.General_list, "DoubleClick")
         End If
         Return form
     End Function
@@ -57,12 +52,12 @@ Public Class PrescriptionTests
     Public Sub RxPadWritesTheLinesOfTwoDrugs()
         Dim form = PickCondition("Abnormal uterine bleeding", "Chronic uterine bleeding")
         form.Local.SelectedItem = Haemostop
-        Raise(form.PictureBox26, "OnClick")
+        Raise(form.PictureBox26, "Click")
         form.Local.ClearSelected()
         form.International.SelectedItem = Dicynone
-        Raise(form.PictureBox26, "OnClick")
+        Raise(form.PictureBox26, "Click")
         App.Forms.Form13 = Nothing
-        Raise(form.PictureBox37, "OnClick")
+        Raise(form.PictureBox37, "Click")
         Dim arabic = "قرص واحد 3 مرات يوميا أثناء الدورة"
         Assert.Equal({Haemostop, arabic, Dicynone, arabic}, App.Forms.Form13.RichTextBox1.Lines.Where(Function(l) l <> ""))
     End Sub
@@ -73,7 +68,7 @@ Public Class PrescriptionTests
         Dim steronate = form.Local.Items(0).ToString()
         form.fav.Items.Clear()
         form.Local.SelectedIndex = 0
-        Raise(form.PictureBox31, "OnClick")
+        Raise(form.PictureBox31, "Click")
         form.Close()
         App.Forms.Form1.Show()
         Assert.Equal({steronate}, App.Forms.Form1.fav.Items.Cast(Of String))
