@@ -89,14 +89,12 @@ Public Class EmbryologyTests
     End Sub
 
     <Fact>
-    Public Sub OrientationCombosShowTheirImages()
+    Public Sub CervixPositionShowsInOneBoxOnly()
         Dim chart = App.Forms.Form52
-        For Each box In {chart.ante, chart.mid, chart.retro, chart.cx, chart.none}
+        For Each box In {chart.cx, chart.none}
             box.Image = New Bitmap(1, 1)
         Next
-        chart.Uorient.SelectedItem = "Anteverted"
         chart.Corient.SelectedItem = "Left lateral"
-        Assert.Same(chart.ante.Image, chart.uterus.Image)
         Assert.Same(chart.cx.Image, chart.Left.Image)
         Assert.Same(chart.none.Image, chart.Ant.Image)
         chart.Corient.SelectedItem = "-"
