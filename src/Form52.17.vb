@@ -857,6 +857,7 @@ Partial Public Class Form52
             End If
 
             If (Label89.Text <> "" And Label89.Text <> "N/A") Then
+                Form6.NumericUpDown2.Value = CDec(Label89.Text)
                 Label89.Text = Form6.NumericUpDown2.Value
             End If
 
@@ -1126,6 +1127,9 @@ Partial Public Class Form52
         nurse.Text = ""
 
         nurse.LoadFile(DataFolder.Root & "IVF_nurse\cycle" & cycle.Value & "\" & CN.Text)
+        ' Mono reads the notes' closing paragraph mark as one more line break; the notes end with one.
+        Dim notes As String = nurse.Text.TrimEnd(ControlChars.Lf)
+        nurse.Text = If(notes = "", "", notes & vbLf)
 
 
         ' This clears sums, but the next load goes into labs.

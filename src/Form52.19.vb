@@ -2832,11 +2832,11 @@ Partial Public Class Form52
             End If
 
 
-            ' This runs only when Label91 is not "N/A". Label89 takes Form6.NumericUpDown2's
-            ' current value, which this handler does not set. The text from hormone Lines(60) only
-            ' decides whether that happens: blank or "N/A" stays on screen, and any other text is
-            ' replaced.
+            ' This runs only when Label91 is not "N/A". Label89 (hormone Lines(60)) goes through
+            ' Form6.NumericUpDown2 the same way: blank or "N/A" stays on screen, and any other text
+            ' comes back in the Decimal's formatting.
             If Label89.Text <> "" And Label89.Text <> "N/A" Then
+                Form6.NumericUpDown2.Value = CDec(Label89.Text)
                 Label89.Text = Form6.NumericUpDown2.Value
             End If
 
@@ -3271,6 +3271,9 @@ Partial Public Class Form52
         ' The selected item names the cycle folder, as for the other stores. An item of "Cycle2"
         ' loads from C:\IVF_nurse\cycle2\ followed by CN.Text.
         nurse.LoadFile(DataFolder.Root & "IVF_nurse\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
+        ' Mono reads the notes' closing paragraph mark as one more line break; the notes end with one.
+        Dim notes As String = nurse.Text.TrimEnd(ControlChars.Lf)
+        nurse.Text = If(notes = "", "", notes & vbLf)
 
 
         sums.Text = ""
@@ -3287,8 +3290,10 @@ Partial Public Class Form52
         sums.Text = ""
 
         ' The summary store uses the bare selected item, like the first five stores, with no
-        ' "cycle" prefix. It is loaded into the labs box, which already held the labs file.
-        labs.LoadFile(DataFolder.Root & "IVF_summary\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
+        ' "cycle" prefix. It is loaded into the labs box, which already held the labs file. Only
+        ' Button19 writes it, so a cycle saved without a letter ends here quietly.
+        Dim summary As String = DataFolder.Root & "IVF_summary\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text
+        If System.IO.File.Exists(summary) Then labs.LoadFile(summary)
 
     End Sub
 End Class

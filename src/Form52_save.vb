@@ -135,21 +135,19 @@ Partial Public Class Form52
     ''' Saves the cycle shown (cycle.Value) under the clinic number: protocols, medications,
     ''' ultrasound, hormones, labs, nurse notes and sums, each as RTF through its hidden box to
     ''' C:\IVF_store\cycleN\CN, and the patient's entry in the names folder, a file named by the
-    ''' patient whose text is the clinic number. Nothing is saved while CN reads "N/A".
+    ''' patient whose text is the clinic number, which Form15 then lists. Nothing is saved while
+    ''' CN reads "N/A".
     ''' </summary>
     Private Sub Button53_Click(sender As Object, e As EventArgs) Handles Button53.Click
         If CN.Text = "N/A" Then Exit Sub
         protocols.Lines = SavedLines(ProtocolOrder).ToArray()
         SaveStore(protocols, "IVF_protocols")
-        ' Each of the 5 x 28 medication markers is its state, gray 0, red 1 or green 2, then its dose.
+        ' Each of the 5 x 28 medication markers is the state its image shows, gray 0, red 1 or green 2, then its dose.
         Dim meds As New List(Of String)
         For Each drug In {"GA", "GAN", "HMG", "FSH", "HCG"}
             For day = 1 To 28
-                Select Case CStr(Me.Controls.Find(drug & day, True)(0).Tag)
-                    Case "red" : meds.Add("1")
-                    Case "green" : meds.Add("2")
-                    Case Else : meds.Add("0")
-                End Select
+                Dim shown As Image = CType(Me.Controls.Find(drug & day, True)(0), PictureBox).Image
+                meds.Add(If(shown Is red.Image, "1", If(shown Is green.Image, "2", "0")))
                 meds.Add(Me.Controls.Find(drug & "D" & day, True)(0).Text)
             Next
         Next
@@ -183,6 +181,7 @@ Partial Public Class Form52
             System.IO.Directory.CreateDirectory(DataFolder.Root & "IVF_names")
         End If
         savecn.SaveFile(DataFolder.Root & "IVF_names\" & savename.Text, RichTextBoxStreamType.RichText)
+        If Not Form15.ListBox1.Items.Contains(savename.Text) Then Form15.ListBox1.Items.Add(savename.Text)
     End Sub
 
     ''' <summary>

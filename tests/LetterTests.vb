@@ -91,6 +91,16 @@ Public Class LetterTests
     End Sub
 
     <Fact>
+    Public Sub EarlierAppointmentsStayOnThePatientsCalendar()
+        App.Forms.Form52.CN.Text = "6101"
+        App.Forms.Form52.DateTimePicker3.Value = Today
+        Schedule(App.Forms.Form52.Button28, 9).Close()
+        Dim calendars = Schedule(App.Forms.Form52.Button28, 10)
+        Assert.Equal({"09:30", "10:30", ""}, calendars.PaCal.Lines.Select(Function(l) If(l = "", "", l.Split(" "c)(1))))
+        calendars.Close()
+    End Sub
+
+    <Fact>
     Public Sub AppointmentAfterReminderIsScheduledForItsOwnDay()
         Dim chart = Reveal(App.Forms.Form52.Button26)
         chart.RichTextBox31.Text = "call the lab"

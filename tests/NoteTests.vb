@@ -29,20 +29,22 @@ Public Class NoteTests
     Public Sub FillReplacesEveryPlaceholder()
         Dim note = OpenNote()
         note.names.Text = "Dana Note"
+        note.androgen.Text = "hirsutism"
         note.Button2.PerformClick()
         Assert.Contains("Name: Dana Note", note.RichTextBox2.Lines)
+        Assert.Contains("Hyperandrogenic symptoms: hirsutism", note.RichTextBox2.Lines)
         Assert.DoesNotContain("*", note.RichTextBox2.Text)
         Assert.DoesNotContain("%%", note.RichTextBox2.Text)
     End Sub
 
     <Theory>
-    <InlineData(True, "Cycles: regular|Hormones: with|Dyspareunia: reports|Prior conception: |Family premature ovarian failure: has no|Family recurrent miscarriage: has|Dyspareunia: She reports dyspareunia|Lipid profile: Not available|Hysterosalpingography: patent|Semen analysis: normal")>
-    <InlineData(False, "Cycles: irregular|Hormones: without|Dyspareunia: denies|Prior conception: no|Family premature ovarian failure: has|Family recurrent miscarriage: has no|Dyspareunia: She declines dyspareunia|Lipid profile: normal|Hysterosalpingography: Not available|Semen analysis: Not available")>
+    <InlineData(True, "Cycles: regular|Hormones: with|Dyspareunia: reports|Prior conception: |Family premature ovarian failure: has no|Family recurrent miscarriage: has|She reports dyspareunia; deep|Lipid profile: Not available|Hysterosalpingography: patent|Semen analysis: normal")>
+    <InlineData(False, "Cycles: irregular|Hormones: without|Dyspareunia: denies|Prior conception: no|Family premature ovarian failure: has|Family recurrent miscarriage: has no|She declines dyspareunia|Lipid profile: normal|Hysterosalpingography: Not available|Semen analysis: Not available")>
     Public Sub EachCheckBoxChoosesItsWording(checked As Boolean, expected As String)
         Dim note = OpenNote()
         SetBoxes(note, checked)
         note.POF.Checked = Not checked : note.CheckBox29.Checked = Not checked
-        note.ComboBox7.Text = If(checked, "yes", "no") : note.sexual.Text = If(checked, "no", "yes")
+        note.ComboBox7.Text = If(checked, "yes", "no") : note.sexual2.Text = If(checked, "deep", "") : note.sexual.Text = If(checked, "no", "yes")
         note.HSG.Text = "patent" : note.lipid.Text = "normal" : note.semens.Text = "normal"
         note.Button2.PerformClick()
         For Each line In expected.Split("|"c)

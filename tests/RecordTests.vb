@@ -19,7 +19,9 @@ Public Class RecordTests
         Dim saved = Shown(chart)
         chart.TabControl1.SelectedTab = chart.TabPage6
         chart.Button19.PerformClick()
+        App.Forms.Form15.ListBox1.Items.Clear()
         chart.Button53.PerformClick()
+        Assert.Contains("Carol Record", App.Forms.Form15.ListBox1.Items.Cast(Of String))
 
         Using start As New Form15()
             start.Show()
@@ -75,14 +77,70 @@ Public Class RecordTests
     End Sub
 
     <Fact>
-    Public Sub NothingIsSavedWhileTheClinicNumberIsNA()
+    Public Sub NothingIsSavedBeforeAPatientIsChosen()
         Dim chart = App.Forms.Form52
         chart.Show()
         chart.names.Text = "Nobody Record"
-        chart.CN.Text = "N/A"
         chart.Button53.PerformClick()
         Assert.False(File.Exists(DataFolder.Root & "IVF_names/Nobody Record"))
         Assert.False(File.Exists(DataFolder.Root & "IVF_protocols/cycle" & chart.cycle.Value & "/N/A"))
+    End Sub
+
+    <Fact>
+    Public Sub MarkersPaintedByTheRulesAreSavedAsShown()
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = "Eve Record"
+        chart.CN.Text = "7003"
+        Raise(chart.E4, "DoubleClick")
+        App.Forms.Form5.GAND2.Value = 251
+        Answered(Sub() App.Forms.Form5.Button12.PerformClick())
+        chart.Button53.PerformClick()
+        chart.GAN5.Image = chart.gray.Image
+        chart.Button54.PerformClick()
+        Assert.Same(chart.red.Image, chart.GAN5.Image)
+    End Sub
+
+    <Fact>
+    Public Sub CycleWithoutLetterOpensWithItsLabValues()
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = "Fay Record"
+        chart.CN.Text = "7004"
+        chart.cycle.Value = 1
+        chart.Label82.Text = "N/A"
+        chart.Label91.Text = "10"
+        chart.Label89.Text = "5.25"
+        chart.Button53.PerformClick()
+        App.Forms.Form6 = Nothing
+        chart.Label89.Text = ""
+        chart.Button54.PerformClick()
+        Assert.Equal("5.25", chart.Label89.Text)
+        App.Forms.Form6 = Nothing
+        chart.Label89.Text = ""
+        chart.ListBox1.Items.Add("Cycle1")
+        chart.ListBox1.SelectedItem = "Cycle1"
+        chart.Button46.PerformClick()
+        Assert.Equal("5.25", chart.Label89.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NurseNotesKeepTheirLinesAcrossReopening()
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = "Gail Record"
+        chart.CN.Text = "7005"
+        chart.Label82.Text = "N/A"
+        chart.Label91.Text = "N/A"
+        chart.nurse.Text = ""
+        chart.RichTextBox29.Text = "scan booked"
+        Press(chart.Button25)
+        For reopening = 1 To 2
+            chart.Button53.PerformClick()
+            chart.nurse.Text = ""
+            chart.Button54.PerformClick()
+        Next
+        Assert.Equal({chart.DateTimePicker1.Value & ": scan booked", ""}, chart.nurse.Lines)
     End Sub
 
     ''' <summary>
@@ -90,7 +148,7 @@ Public Class RecordTests
     ''' </summary>
     Private Shared Sub Fill(chart As Form52, filled As Boolean)
         chart.RadioButton19.Checked = filled
-        chart.HMG7.Tag = If(filled, "red", "gray")
+        chart.HMG7.Image = If(filled, chart.red.Image, chart.gray.Image)
         chart.HMGD7.Text = If(filled, "150", "")
         chart.Label639.Text = If(filled, "18", "")
         chart.P3.Text = If(filled, "1.2", "")
@@ -106,7 +164,7 @@ Public Class RecordTests
     End Sub
 
     Private Shared Function Shown(chart As Form52) As String
-        Return String.Join("|", chart.RadioButton19.Checked, chart.HMG7.Tag, chart.HMGD7.Text, chart.Label639.Text,
+        Return String.Join("|", chart.RadioButton19.Checked, chart.HMG7.Image Is chart.red.Image, chart.HMGD7.Text, chart.Label639.Text,
                            chart.P3.Text, chart.E5.BackColor, chart.Label84.Text, chart.NumericUpDown130.Value,
                            chart.DateTimePicker2.Value, chart.RichTextBox30.Text, chart.nurse.Lines(0), chart.ComboBox2.Text)
     End Function
