@@ -142,7 +142,8 @@ Partial Public Class Form52
         If CN.Text = "N/A" Then Exit Sub
         protocols.Lines = SavedLines(ProtocolOrder).ToArray()
         SaveStore(protocols, "IVF_protocols")
-        ' Each of the 5 x 28 medication markers is the state its image shows, gray 0, red 1 or green 2, then its dose.
+        ' Each of the 5 x 28 medication markers is the state its image shows, gray 0, red 1 or
+        ' green 2, then its dose.
         Dim meds As New List(Of String)
         For Each drug In {"GA", "GAN", "HMG", "FSH", "HCG"}
             For day = 1 To 28
