@@ -9,13 +9,11 @@ Public Class Form11
         If test.Enabled = False Then what = test2.Text
         Dim line As String = DateTimePicker1.Value.ToShortDateString() & " " & Format(NumericUpDown102.Value, "00") & ":" & Format(NumericUpDown103.Value, "00") & " " & what
         ' The patient's saved calendar is loaded first, so that closing Form12 keeps the earlier
-        ' appointments. Mono reads its closing paragraph mark as one more line break; the
-        ' appointments end with one, so the new one starts its own line.
+        ' appointments.
         Dim saved As String = DataFolder.Root & "IVF_Pcalendar\" & Form52.CN.Text
         If Form12.PaCal.TextLength = 0 AndAlso System.IO.File.Exists(saved) Then
             Form12.PaCal.LoadFile(saved)
-            Dim earlier As String = Form12.PaCal.Text.TrimEnd(ControlChars.Lf)
-            Form12.PaCal.Text = If(earlier = "", "", earlier & vbLf)
+            KeepOneClosingLineBreak(Form12.PaCal)
         End If
         Form12.PaCal.AppendText(line & vbCrLf)
         If DateTimePicker1.Value.Date = Today Then Form12.Tcal.AppendText(Form52.names.Text & ": " & line & vbCrLf)

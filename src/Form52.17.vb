@@ -1127,9 +1127,7 @@ Partial Public Class Form52
         nurse.Text = ""
 
         nurse.LoadFile(DataFolder.Root & "IVF_nurse\cycle" & cycle.Value & "\" & CN.Text)
-        ' Mono reads the notes' closing paragraph mark as one more line break; the notes end with one.
-        Dim notes As String = nurse.Text.TrimEnd(ControlChars.Lf)
-        nurse.Text = If(notes = "", "", notes & vbLf)
+        KeepOneClosingLineBreak(nurse)
 
 
         ' This clears sums, but the next load goes into labs.

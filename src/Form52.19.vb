@@ -3271,9 +3271,7 @@ Partial Public Class Form52
         ' The selected item names the cycle folder, as for the other stores. An item of "Cycle2"
         ' loads from C:\IVF_nurse\cycle2\ followed by CN.Text.
         nurse.LoadFile(DataFolder.Root & "IVF_nurse\" & LCase(ListBox1.SelectedItem) & "\" & CN.Text)
-        ' Mono reads the notes' closing paragraph mark as one more line break; the notes end with one.
-        Dim notes As String = nurse.Text.TrimEnd(ControlChars.Lf)
-        nurse.Text = If(notes = "", "", notes & vbLf)
+        KeepOneClosingLineBreak(nurse)
 
 
         sums.Text = ""
