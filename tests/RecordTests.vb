@@ -10,10 +10,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub SavedChartComesBackAndIsListed()
-        Dim chart = App.Forms.Form52
-        chart.Show()
-        chart.names.Text = "Carol Record"
-        chart.CN.Text = "7001"
+        Dim chart = OpenChart("Carol Record", "7001")
         chart.cycle.Value = 1
         Fill(chart, True)
         Dim saved = Shown(chart)
@@ -44,10 +41,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub LastLineOfEachStoreRoundTrips()
-        Dim chart = App.Forms.Form52
-        chart.Show()
-        chart.names.Text = "Dora Record"
-        chart.CN.Text = "7002"
+        Dim chart = OpenChart("Dora Record", "7002")
         chart.cycle.Value = 1
         chart.Label82.Text = "N/A"
         chart.Label91.Text = "N/A"
@@ -88,10 +82,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub MarkersPaintedByTheRulesAreSavedAsShown()
-        Dim chart = App.Forms.Form52
-        chart.Show()
-        chart.names.Text = "Eve Record"
-        chart.CN.Text = "7003"
+        Dim chart = OpenChart("Eve Record", "7003")
         Raise(chart.E4, "DoubleClick")
         App.Forms.Form5.GAND2.Value = 251
         Answered(Sub() App.Forms.Form5.Button12.PerformClick())
@@ -103,10 +94,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub CycleWithoutLetterOpensWithItsLabValues()
-        Dim chart = App.Forms.Form52
-        chart.Show()
-        chart.names.Text = "Fay Record"
-        chart.CN.Text = "7004"
+        Dim chart = OpenChart("Fay Record", "7004")
         chart.cycle.Value = 1
         chart.Label82.Text = "N/A"
         chart.Label91.Text = "10"
@@ -126,10 +114,7 @@ Public Class RecordTests
 
     <Fact>
     Public Sub NurseNotesKeepTheirLinesAcrossReopening()
-        Dim chart = App.Forms.Form52
-        chart.Show()
-        chart.names.Text = "Gail Record"
-        chart.CN.Text = "7005"
+        Dim chart = OpenChart("Gail Record", "7005")
         chart.Label82.Text = "N/A"
         chart.Label91.Text = "N/A"
         chart.nurse.Text = ""
@@ -142,6 +127,15 @@ Public Class RecordTests
         Next
         Assert.Equal({chart.DateTimePicker1.Value & ": scan booked", ""}, chart.nurse.Lines)
     End Sub
+
+    ''' <summary>The chart shown with a patient's name and clinic number.</summary>
+    Private Shared Function OpenChart(name As String, clinicNumber As String) As Form52
+        Dim chart = App.Forms.Form52
+        chart.Show()
+        chart.names.Text = name
+        chart.CN.Text = clinicNumber
+        Return chart
+    End Function
 
     ''' <summary>
     ''' Puts a value in every store of the chart, or other values when filled is False.
