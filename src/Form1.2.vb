@@ -23,6 +23,7 @@ Partial Public Class Form1
         ' The amenorrhea sub-items are not written out in code. They are copied from
         ' Amenorrhea_list, so editing that list's items changes what appears in General_list.
         If (General_item.Text = "Amenorrhea/infrequent menstruation") Then
+            Warning.Text = ""
             Dim total As Integer
             total = Amenorrhea_list.Items.Count
             Dim i As Integer = 0
@@ -39,9 +40,9 @@ Partial Public Class Form1
         End If
 
 
-        ' Fills only General_list. Local and International stay empty, and Warning is left as it
-        ' was.
+        ' Fills only General_list. Local and International stay empty, and Warning is blanked.
         If (General_item.Text = "Abnormal uterine bleeding") Then
+            Warning.Text = ""
 
             General_list.Items.Add("Acute uterine bleeding")
             General_list.Items.Add("Chronic uterine bleeding")

@@ -41,6 +41,13 @@ Public Class PrescriptionTests
     End Sub
 
     <Fact>
+    Public Sub ConditionWithoutWarningClearsTheLastOne()
+        Dim form = PickCondition("Premenstrual syndrome")
+        form.General_item.SelectedItem = "Abnormal uterine bleeding"
+        Assert.Equal("", form.Warning.Text)
+    End Sub
+
+    <Fact>
     Public Sub AddButtonAddsTheMigraineRegimen()
         Dim form = PickCondition("Menstrual migraines")
         form.International.SelectedItem = "Advil (Ibuprofen) 600 mg tab PO once daily"
