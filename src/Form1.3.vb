@@ -226,6 +226,7 @@ Partial Public Class Form1
         Local.ClearSelected()
         fav.ClearSelected()
         Label1.Text = International.Text
+        Label2.Text = International.Text
         PictureBox26.Enabled = True
     End Sub
     Private Sub Local_Click(sender As Object, e As EventArgs) Handles Local.Click
@@ -234,6 +235,7 @@ Partial Public Class Form1
         International.ClearSelected()
         fav.ClearSelected()
         Label1.Text = Local.Text
+        Label2.Text = Local.Text
         PictureBox26.Enabled = True
 
     End Sub

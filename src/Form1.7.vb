@@ -155,6 +155,7 @@ Partial Public Class Form1
         ' stops an earlier pick from being added again.
         Me.International.ClearSelected()
         Me.Local.ClearSelected()
+        Me.Label2.Text = fav.Text
     End Sub
 
     Private Sub PictureBox32_Click(sender As Object, e As EventArgs) Handles PictureBox32.Click
