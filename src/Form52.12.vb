@@ -545,7 +545,7 @@ Partial Public Class Form52
             sb.Append("\cellx3000")
             sb.Append("\cellx4000")
             sb.Append("\cellx5000")
-            sb.Append("\intbl \cell \row")
+            sb.Append("\intbl \cell \cell \cell \cell \cell \row")
         Next
         ' \pard ends the table paragraph, so text added later does not land in the last row.
         sb.Append("\pard")
@@ -571,6 +571,7 @@ Partial Public Class Form52
         ' after the notes.
         RichTextBox27.AppendText(vbNewLine)
         Button17.Visible = False
+        Me.Refresh()
         ' Only the primary screen is captured, so a chart shown on a second monitor is not
         ' included.
         Dim bounds = Screen.PrimaryScreen.Bounds
@@ -583,13 +584,16 @@ Partial Public Class Form52
         ' 220) lands at bitmap (0, 0). With a 1170x630 bitmap, the kept area runs from (250, 220)
         ' to (1420, 850). Copying bounds.Size pixels does not enlarge the image.
         screenGraph.CopyFromScreen(bounds.X, bounds.Y, -250, -220, bounds.Size, CopyPixelOperation.SourceCopy)
+        screenGraph.Dispose()
 
+        Dim previousImage = PictureBox9.Image
         PictureBox9.Image = screenshot
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         ' This replaces whatever the user had on the clipboard.
         Clipboard.SetImage(PictureBox9.Image)
         ' The relative path resolves against the process's current working directory, not the
         ' program's folder.
-        PictureBox9.Image.Save("med.jpg")
+        PictureBox9.Image.Save("med.jpg", Imaging.ImageFormat.Jpeg)
 
         ' Resizing the box changes only how it is displayed. The image itself stays 1170x630.
         PictureBox9.Width = 100
@@ -615,9 +619,9 @@ Partial Public Class Form52
         ' The font is set on the whole control before the heading is added, so the heading and the
         ' existing text share it.
         RichTextBox27.Font = New Font("Century Gothic", 16, FontStyle.Bold)
-        ' Assigning Text rewrites the whole content as plain text. This runs before the image is
-        ' pasted, so the new image comes after the heading.
-        RichTextBox27.Text = RichTextBox27.Text & vbNewLine & "Cycle medications" & vbNewLine
+        ' AppendText adds the heading at the end and keeps the earlier content. This runs before
+        ' the image is pasted, so the new image comes after the heading.
+        RichTextBox27.AppendText(vbNewLine & "Cycle medications" & vbNewLine)
 
         Dim bounds = Screen.PrimaryScreen.Bounds
 
@@ -628,8 +632,11 @@ Partial Public Class Form52
         ' The same offsets as the button capture apply: screen pixel (250, 220) becomes the
         ' top-left of the image.
         screenGraph.CopyFromScreen(bounds.X, bounds.Y, -250, -220, bounds.Size, CopyPixelOperation.SourceCopy)
+        screenGraph.Dispose()
 
+        Dim previousImage = PictureBox9.Image
         PictureBox9.Image = screenshot
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         ' This replaces whatever the user had on the clipboard.
         Clipboard.SetImage(PictureBox9.Image)
         RichTextBox27.AppendText(vbNewLine)
