@@ -149,6 +149,8 @@ Partial Public Class Form52
         ' shows the screen rectangle from (250,250) to (1420,395). Anything the copy places
         ' outside the bitmap is clipped.
         g.CopyFromScreen(s.X, s.Y, -250, -250, s.Size, CopyPixelOperation.SourceCopy)
+        g.Dispose()
+        If Me.PictureBox9.Image IsNot Nothing Then Me.PictureBox9.Image.Dispose()
         Me.PictureBox9.Image = b
         ' The clipboard carries the image into the RichTextBox, so whatever the user had on the
         ' clipboard is replaced.
@@ -168,7 +170,7 @@ Partial Public Class Form52
         ' Each block below replaces one placeholder with the value of one field. Find selects the
         ' match at or after start. IndexOf moves start one past that match before the selected
         ' text is replaced. The loop ends once start passes the last occurrence position measured
-        ' before any replacement.
+        ' before any replacement, or when no occurrence is left.
         If counter <= 1 Then
             start = 0
             last = RichTextBox27.Text.LastIndexOf("**Name**")
@@ -176,122 +178,136 @@ Partial Public Class Form52
             ' any highlight left in the template.
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**Name**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**Name**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**Name**", start) + 1
                 RichTextBox27.SelectedText = names.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**CN**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**CN**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**CN**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**CN**", start) + 1
                 RichTextBox27.SelectedText = CN.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**AGE**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**AGE**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**AGE**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**AGE**", start) + 1
                 RichTextBox27.SelectedText = age.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**DOB**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**DOB**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**DOB**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**DOB**", start) + 1
                 RichTextBox27.SelectedText = DOB.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**address**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**address**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**address**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**address**", start) + 1
                 RichTextBox27.SelectedText = address.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**phone**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**phone**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**phone**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**phone**", start) + 1
                 RichTextBox27.SelectedText = phone.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**cycle**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**cycle**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**cycle**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**cycle**", start) + 1
                 RichTextBox27.SelectedText = cycle.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**Diagnosis**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**Diagnosis**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**Diagnosis**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**Diagnosis**", start) + 1
                 ' The two diagnosis fields are joined with a single space, even when one of them
                 ' is empty.
                 RichTextBox27.SelectedText = diagnosis.Text & " " & diagnosis2.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**SA**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**SA**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**SA**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**SA**", start) + 1
                 RichTextBox27.SelectedText = SA.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**MLP**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**MLP**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**MLP**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**MLP**", start) + 1
                 RichTextBox27.SelectedText = MLP.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**Lap**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**Lap**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**Lap**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**Lap**", start) + 1
                 RichTextBox27.SelectedText = lap.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**HSG**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**HSG**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**HSG**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**HSG**", start) + 1
                 RichTextBox27.SelectedText = HSG.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**OR**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**OR**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**OR**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**OR**", start) + 1
                 RichTextBox27.SelectedText = Reserve.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**Hyst**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**Hyst**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**Hyst**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**Hyst**", start) + 1
                 RichTextBox27.SelectedText = hyst.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**mock**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**mock**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**mock**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**mock**", start) + 1
                 ' Only the exact values "No" and "Yes" produce text. Any other value leaves the
                 ' **mock** placeholder selected but unreplaced.
@@ -304,52 +320,58 @@ Partial Public Class Form52
                     RichTextBox27.SelectedText = "Mock transfer was performed on " & CType(Mdate.Value.Day, String) & "/" & CType(Mdate.Value.Month, String) & "/" & CType(Mdate.Value.Year, String) & ". " & Maccess.Text & ". Uterine orientation: " & Uorient.Text & " - Uterine length: " & ulen.Value & " cm. Cervical location: " & Corient.Text & " - Cervical length: " & clen.Value & " cm. "
                 End If
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**proto**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**proto**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**proto**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**proto**", start) + 1
                 RichTextBox27.SelectedText = Label128.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**pre**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**pre**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**pre**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**pre**", start) + 1
                 RichTextBox27.SelectedText = pre.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**post**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**post**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**post**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**post**", start) + 1
                 RichTextBox27.SelectedText = posts.Text
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**trans**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**trans**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**trans**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**trans**", start) + 1
                 ' The Decimal value is converted implicitly to its string form.
                 RichTextBox27.SelectedText = NumericUpDown17.Value
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**froz**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**froz**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**froz**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**froz**", start) + 1
                 RichTextBox27.SelectedText = NumericUpDown16.Value
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**Tdate**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**Tdate**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**Tdate**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**Tdate**", start) + 1
                 ' **Tdate** depends on the same count that fills **trans**. A count of 0 writes
                 ' "N/A", a positive count writes the transfer date, and a negative count leaves
@@ -361,11 +383,12 @@ Partial Public Class Form52
                     RichTextBox27.SelectedText = DateTimePicker3.Value.Day & "/" & DateTimePicker3.Value.Month & "/" & DateTimePicker3.Value.Year
                 End If
             Loop
+            start = 0
             last = RichTextBox27.Text.LastIndexOf("**outc**")
             RichTextBox27.SelectAll()
             RichTextBox27.SelectionBackColor = Color.White
-            Do While start < last
-                RichTextBox27.Find("**outc**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase)
+            Do While start <= last
+                If RichTextBox27.Find("**outc**", start, RichTextBox27.TextLength, RichTextBoxFinds.MatchCase) < 0 Then Exit Do
                 start = RichTextBox27.Text.IndexOf("**outc**", start) + 1
                 RichTextBox27.SelectedText = ComboBox1.Text
             Loop
@@ -391,12 +414,15 @@ Partial Public Class Form52
         ' after the paste.
         Me.Button20.Visible = False
         Me.Button27.Visible = False
+        Me.Refresh()
         Dim s As Rectangle = Screen.PrimaryScreen.Bounds
         Dim b As New Bitmap(1170, 645, Imaging.PixelFormat.Format32bppArgb)
         Dim g As Graphics = Graphics.FromImage(b)
         ' The offset -250,-220 with a 1170 x 645 bitmap captures the screen rectangle from
         ' (250,220) to (1420,865).
         g.CopyFromScreen(s.X, s.Y, -250, -220, s.Size, CopyPixelOperation.SourceCopy)
+        g.Dispose()
+        If Me.PictureBox9.Image IsNot Nothing Then Me.PictureBox9.Image.Dispose()
         Me.PictureBox9.Image = b
         Clipboard.SetImage(Me.PictureBox9.Image)
         RichTextBox27.AppendText(ControlChars.CrLf)

@@ -36,6 +36,14 @@ Public Class LetterTests
     End Sub
 
     <Fact>
+    Public Sub PlaceholderAtTheStartOrTwiceIsFilled()
+        Dim chart = FillLetter("N/A", 1)
+        chart.names.Text = "Bo"
+        Assert.Equal("Bo", Filled(chart.RichTextBox27, "**Name**", Sub() chart.Button19.PerformClick()))
+        Assert.Equal("Bo and Bo", Filled(chart.RichTextBox27, "**Name** and **Name**", Sub() chart.Button19.PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub LetterWithoutClinicNumberIsNotSaved()
         Dim chart = FillLetter("N/A", 1)
         Assert.Contains("Clinic number: N/A", chart.RichTextBox27.Text)

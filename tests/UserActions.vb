@@ -49,4 +49,24 @@ Public Module UserActions
         Return captions
     End Function
 
+    ''' <summary>
+    ''' Puts the text in the box and runs the fill; returns the box's text. A fill that goes on
+    ''' changing the text is stopped as one that never ends.
+    ''' </summary>
+    Public Function Filled(box As RichTextBox, text As String, fill As Action) As String
+        box.Text = text
+        Dim changes = 0
+        Dim guard As EventHandler = Sub()
+                                        changes += 1
+                                        If changes > 1000 Then Throw New TimeoutException("The fill never ends.")
+                                    End Sub
+        AddHandler box.TextChanged, guard
+        Try
+            fill()
+        Finally
+            RemoveHandler box.TextChanged, guard
+        End Try
+        Return box.Text
+    End Function
+
 End Module
