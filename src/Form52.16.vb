@@ -9,10 +9,9 @@ Partial Public Class Form52
     ''' update at the end is skipped too.
     ''' </summary>
     Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
-        ' Only the protocol file is checked before both loads. Example path: with cycle at 3 the
-        ' folder is C:\IVF_protocols\cycle3\ and the file name is CN.Text as typed. When this file
-        ' is absent nothing on the form is cleared, so the previous cycle's markers and doses stay
-        ' on screen.
+        ' The protocol file is checked first. Example path: with cycle at 3 the folder is
+        ' C:\IVF_protocols\cycle3\ and the file name is CN.Text as typed. When this file is absent
+        ' the protocol controls, markers and doses are cleared.
         If System.IO.File.Exists(DataFolder.Root & "IVF_protocols\cycle" & cycle.Value & "\" & CN.Text) Then
             protocols.Text = ""
             ' LoadFile with only a path expects RTF content, and a plain-text file raises an
@@ -152,8 +151,8 @@ Partial Public Class Form52
             End If
 
             ' The medication file has the same cycle folder number and file name as the protocol
-            ' file but lives under C:\IVF_meds. Its existence is not tested, so a missing file
-            ' throws here, after the protocol controls have already been updated.
+            ' file but lives under C:\IVF_meds. When it is absent the markers and doses are cleared.
+            If System.IO.File.Exists(DataFolder.Root & "IVF_meds\cycle" & cycle.Value & "\" & CN.Text) Then
             Medications.Text = ""
             ' The layout is five groups (GA, GAN, HMG, FSH, HCG) of 28 markers. Each marker takes
             ' two lines: a status, then its dose text. Group g (0-based) starts at index 56*g, and
@@ -1733,6 +1732,12 @@ Partial Public Class Form52
             ' Index 279 is the highest one read from the medication file. Any lines after it are
             ' ignored.
             HCGD28.Text = Medications.Lines(279)
+            Else
+                ClearMedicationDisplay()
+            End If
+        Else
+            ClearProtocolDisplay()
+            ClearMedicationDisplay()
         End If
 
         ' This runs on every tick, whether or not the protocol file was found. The upper limit
@@ -1742,5 +1747,29 @@ Partial Public Class Form52
         ' value, setting it never changes Value.
         cycle.Maximum = cycle.Value + 1
 
+    End Sub
+
+    Private Sub ClearProtocolDisplay()
+        protocols.Text = ""
+        For Each rb As RadioButton In New RadioButton() {RadioButton12, RadioButton11, RadioButton10, RadioButton9, RadioButton13, RadioButton14, RadioButton19, RadioButton18, RadioButton17, RadioButton16, RadioButton15, RadioButton20, RadioButton6, RadioButton5, RadioButton3, RadioButton4}
+            rb.Checked = False
+        Next
+        CheckBox5.Checked = False
+        CheckBox4.Checked = False
+    End Sub
+
+    Private Sub ClearMedicationDisplay()
+        Medications.Text = ""
+        For Each prefix As String In New String() {"GA", "GAN", "HMG", "FSH", "HCG"}
+            For d As Integer = 1 To 28
+                For Each marker As Object In Me.Controls.Find(prefix & d, True)
+                    marker.Tag = "gray"
+                    marker.Image = gray.Image
+                Next
+                For Each dose As Control In Me.Controls.Find(prefix & "D" & d, True)
+                    dose.Text = ""
+                Next
+            Next
+        Next
     End Sub
 End Class

@@ -128,6 +128,16 @@ Public Class RecordTests
         Assert.Equal({chart.DateTimePicker1.Value & ": scan booked", ""}, chart.nurse.Lines)
     End Sub
 
+    <Fact>
+    Public Sub CycleNeverSavedOpensEmpty()
+        Dim chart = OpenChart("Hana Record", "7006")
+        Fill(chart, True)
+        chart.Button54.PerformClick()
+        Assert.False(chart.RadioButton19.Checked)
+        Assert.Same(chart.gray.Image, chart.HMG7.Image)
+        Assert.Equal("", chart.HMGD7.Text)
+    End Sub
+
     ''' <summary>The chart shown with a patient's name and clinic number.</summary>
     Private Shared Function OpenChart(name As String, clinicNumber As String) As Form52
         Dim chart = App.Forms.Form52
