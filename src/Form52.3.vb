@@ -19,8 +19,8 @@ Partial Public Class Form52
         If RadioButton12.Checked = True Then
 
             ' Only this branch empties E1–E28 and P1–P28 and whitens the E cells. The other four
-            ' branches reset just the GA and GAN rows, so earlier E and P contents stay in place,
-            ' apart from the cells those branches set themselves.
+            ' branches reset the GA and GAN rows and at most E1 and P21, so earlier E and P contents
+            ' stay in place, apart from the cells those branches set themselves.
             E1.Text = ""
             E2.Text = ""
             E3.Text = ""
@@ -102,6 +102,7 @@ Partial Public Class Form52
             P19.Text = ""
             P20.Text = ""
             P21.Text = ""
+            P21.BackColor = Color.White
             P22.Text = ""
             P23.Text = ""
             P24.Text = ""
@@ -374,7 +375,7 @@ Partial Public Class Form52
 
         ' Marks the same GA cells and doses as the RadioButton12 branch (21–28 at 1mg, 1–13 as
         ' "?") and sets the same E1 flag. Only the pre text differs, and E1–E28 and P1–P28 are not
-        ' cleared first.
+        ' cleared first; only P21's tint is.
         If RadioButton11.Checked = True Then
 
             GA1.Tag = "gray"
@@ -649,6 +650,7 @@ Partial Public Class Form52
 
             E1.Text = "?"
             E1.BackColor = Color.LightPink
+            P21.BackColor = Color.White
 
         End If
 
@@ -837,8 +839,8 @@ Partial Public Class Form52
             pre.Text = "Start by checking serum progesterone day 21"
         End If
 
-        ' This option changes no calendar cell beyond the GA and GAN reset, and E1 is not flagged.
-        ' The instruction is carried entirely by the pre text.
+        ' This option changes no calendar cell beyond the GA and GAN reset and clearing the E1 flag
+        ' and P21 tint, and E1 is not flagged. The instruction is carried entirely by the pre text.
         If RadioButton9.Checked = True Then
 
             GA1.Tag = "gray"
@@ -1015,6 +1017,9 @@ Partial Public Class Form52
             pre.Text = ""
             posts.Text = ""
             Label128.Text = "Fresh protocol"
+            E1.Text = ""
+            E1.BackColor = Color.White
+            P21.BackColor = Color.White
             ' vbCrLf splits the instruction onto two lines in pre.
             pre.Text = "COCs for 21 days - perform ultrasound at day 14 of COCs and 1 week " & vbCrLf & "before IVF stimulation to confirm ovarian downregulation"
 
@@ -1199,6 +1204,9 @@ Partial Public Class Form52
             pre.Text = ""
             posts.Text = ""
             Label128.Text = "Fresh protocol"
+            E1.Text = ""
+            E1.BackColor = Color.White
+            P21.BackColor = Color.White
 
             GAN24.Image = red.Image
             GAND24.Text = "250"

@@ -37,8 +37,11 @@ Public Class ChartTests
         Assert.Equal("Fresh protocol|Start by GnRH agonist on day 21|red|1mg|?|gray||?|White", apply(c.RadioButton12))
         Assert.Equal("Fresh protocol|COCs for 25 days. Start GnRH on day 21|red|1mg|?|gray||?|White", apply(c.RadioButton11))
         Assert.Equal("Fresh protocol|Start by checking serum progesterone day 21|gray|||gray||?|LightPink", apply(c.RadioButton10))
-        Assert.Equal("Fresh protocol|COCs for 21 days - perform ultrasound at day 14 of COCs and 1 week |gray|||gray||?|LightPink", apply(c.RadioButton9))
-        Assert.Equal("Fresh protocol|Start by GnRH antagonist for 3 days. |gray|||red|250|?|LightPink", apply(c.RadioButton13))
+        Assert.Equal("Fresh protocol|COCs for 21 days - perform ultrasound at day 14 of COCs and 1 week |gray|||gray|||White", apply(c.RadioButton9))
+        apply(c.RadioButton10)
+        Assert.Equal("Fresh protocol|Start by GnRH antagonist for 3 days. |gray|||red|250||White", apply(c.RadioButton13))
+        apply(c.RadioButton10)
+        Assert.Equal("Fresh protocol|COCs for 25 days. Start GnRH on day 21|red|1mg|?|gray||?|White", apply(c.RadioButton11))
     End Sub
 
     <Fact>
