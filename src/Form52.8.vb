@@ -398,7 +398,10 @@ Partial Public Class Form52
         ' is clipped. The capture includes this form and any window covering that area at the
         ' moment of the click.
         finalGraphics.CopyFromScreen(NumberOfScreens.X, NumberOfScreens.Y, -250, -220, NumberOfScreens.Size, CopyPixelOperation.SourceCopy)
+        finalGraphics.Dispose()
+        Dim previousImage = PictureBox9.Image
         PictureBox9.Image = screenBitmap
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         ' Pasting goes through the system clipboard, so whatever the user had copied is replaced
         ' by this picture.
         Clipboard.SetImage(PictureBox9.Image)
