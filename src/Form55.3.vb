@@ -65,7 +65,7 @@ Partial Public Class Form55
         ' Find moves the selection.
         RichTextBox2.SelectionBackColor = Color.White
 
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             ' Find selects the case-sensitive match so the assignment below overwrites exactly
             ' that tag.
             RichTextBox2.Find("**RF**", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
@@ -74,6 +74,7 @@ Partial Public Class Form55
             startIndex = RichTextBox2.Text.IndexOf("**RF**", startIndex) + 1
 
             RichTextBox2.SelectedText = RF.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("**RF**")
 
 
         End While
@@ -81,12 +82,13 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("**date**")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("**date**", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("**date**", startIndex) + 1
 
             ' The Date is turned into text using the machine's current culture.
             RichTextBox2.SelectedText = DateTimePicker1.Value
+            endIndex = RichTextBox2.Text.LastIndexOf("**date**")
 
 
         End While
@@ -95,11 +97,12 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(**NAME**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(**NAME**)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(**NAME**)", startIndex) + 1
 
             RichTextBox2.SelectedText = names.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("(**NAME**)")
 
 
         End While
@@ -107,11 +110,12 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(**AGE**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(**AGE**)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(**AGE**)", startIndex) + 1
 
             RichTextBox2.SelectedText = age.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("(**AGE**)")
 
 
         End While
@@ -119,11 +123,12 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(**G**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(**G**)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(**G**)", startIndex) + 1
 
             RichTextBox2.SelectedText = Gs.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("(**G**)")
 
 
         End While
@@ -132,11 +137,12 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(**P**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(**P**)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(**P**)", startIndex) + 1
 
             RichTextBox2.SelectedText = Ps.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("(**P**)")
 
 
         End While
@@ -145,11 +151,12 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(**COMPLAINT**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(**COMPLAINT**)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(**COMPLAINT**)", startIndex) + 1
 
             RichTextBox2.SelectedText = complaint.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("(**COMPLAINT**)")
 
 
         End While
@@ -158,11 +165,12 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(%%DURATION%%)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(%%DURATION%%)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(%%DURATION%%)", startIndex) + 1
 
             RichTextBox2.SelectedText = Duration.Text
+            endIndex = RichTextBox2.Text.LastIndexOf("(%%DURATION%%)")
 
 
         End While
@@ -170,7 +178,7 @@ Partial Public Class Form55
         endIndex = RichTextBox2.Text.LastIndexOf("(**HPI**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
-        While (startIndex < endIndex)
+        While (startIndex <= endIndex)
             RichTextBox2.Find("(**HPI**)", startIndex, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
             startIndex = RichTextBox2.Text.IndexOf("(**HPI**)", startIndex) + 1
 
@@ -181,6 +189,7 @@ Partial Public Class Form55
             If HPI.Text <> "" Then
                 RichTextBox2.SelectedText = HPI.Text
             End If
+            endIndex = RichTextBox2.Text.LastIndexOf("(**HPI**)")
 
         End While
 
