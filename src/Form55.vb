@@ -38,7 +38,7 @@ Partial Public Class Form55
             ' searched.
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 ' Find selects the next match at or after counter, and that selection is what the
                 ' assignment below replaces. MatchCase makes the search case-sensitive.
                 RichTextBox2.Find("**RF**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
@@ -46,6 +46,8 @@ Partial Public Class Form55
                 ' Find selected. Adding 1 moves the next search past that match's first character.
                 ' For example, a match at 120 gives counter 121.
                 counter = RichTextBox2.Text.IndexOf("**RF**", counter) + 1
+                ' A failed search gives counter 0. No match remains, so the loop ends here.
+                If counter = 0 Then Exit While
                 ' Assigning SelectedText replaces the selected placeholder and leaves a
                 ' zero-length selection just after the inserted text. A second assignment in the
                 ' same iteration inserts at that caret instead of replacing anything.
@@ -57,9 +59,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**date**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**date**", counter) + 1
+                If counter = 0 Then Exit While
                 ' DateTimePicker1.Value is a Date converted implicitly to String. The text follows
                 ' the current culture's date format and includes the time of day unless the time
                 ' is exactly midnight.
@@ -71,9 +74,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**NAME**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**NAME**)", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = names.Text
             End While
             '********************************************************************************************************************************
@@ -82,9 +86,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**AGE**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**AGE**)", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = age.Text
             End While
 
@@ -95,9 +100,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**G**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**G**)", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = Gs.Text
             End While
 
@@ -106,9 +112,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**P**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**P**)", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = Ps.Text
             End While
 
@@ -117,9 +124,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**COMPLAINT**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**COMPLAINT**)", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = complaint.Text
             End While
 
@@ -129,9 +137,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(%%DURATION%%)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(%%DURATION%%)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 RichTextBox2.SelectedText = Duration.Text
@@ -143,9 +152,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**HPI**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**HPI**)", counter) + 1
+                If counter = 0 Then Exit While
                 ' An empty HPI removes the placeholder. Exactly one of the two Ifs runs.
                 If HPI.Text = "" Then
                     RichTextBox2.SelectedText = ""
@@ -160,9 +170,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**REGULAR/IRREGULAR**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**REGULAR/IRREGULAR**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' An unchecked CheckBox32 yields "irregular". There is no wording for an unknown
                 ' regularity.
@@ -181,9 +192,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**PERIOD DURATION**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**PERIOD DURATION**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = Period.Text
 
@@ -195,9 +207,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**CYCLE FREUQENCY**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**CYCLE FREUQENCY**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = cycle.Text
 
@@ -207,9 +220,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**WITH/WITHOUT**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**WITH/WITHOUT**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox18.Checked = True Then
                     RichTextBox2.SelectedText = "with"
@@ -228,9 +242,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*3*HISTORY/NO HISTORY*3*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*3*HISTORY/NO HISTORY*3*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox27.Checked = True Then
                     RichTextBox2.SelectedText = "history"
@@ -248,9 +263,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**SITE OF PAIN**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**SITE OF PAIN**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' CheckBox27 gates this field, the character of pain and the pain duration. When
                 ' it is unchecked, all three placeholders are removed whatever their fields
@@ -279,9 +295,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**CHARACTER OF PAIN** in nature**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**CHARACTER OF PAIN** in nature**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox27.Checked = True Then
                     If [type].Text <> "" Then
@@ -307,9 +324,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(** for (**DURATION**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(** for (**DURATION**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox27.Checked = True Then
                     If Durations.Text <> "" Then
@@ -334,9 +352,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*1*REPORTS/DENIES*1*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*1*REPORTS/DENIES*1*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox12.Checked = True Then
                     RichTextBox2.SelectedText = "reports"
@@ -353,9 +372,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**SUPERFICIAL/DEEP**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**SUPERFICIAL/DEEP**)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 ' CheckBox12 gates this field as well as choosing "reports"/"denies" for
@@ -387,9 +407,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*2*REPORTS/DENIES*2*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*2*REPORTS/DENIES*2*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox13.Checked = True Then
                     RichTextBox2.SelectedText = "reports"
@@ -406,9 +427,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*3*REPORTS/DENIES*3*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*3*REPORTS/DENIES*3*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox33.Checked = True Then
                     RichTextBox2.SelectedText = "reports"
@@ -425,9 +447,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**OR VISUAL SYMPTOMS**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**OR VISUAL SYMPTOMS**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' CheckBox34 also chooses "has"/"has no" for (*4*HAS/HAS NO *4*). The two
                 ' placeholders always agree.
@@ -446,9 +469,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*4*HAS/HAS NO *4*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*4*HAS/HAS NO *4*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox34.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -465,9 +489,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**HYPERANDROGENIC SYMPTOMS**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**HYPERANDROGENIC SYMPTOMS**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' A non-empty value is prefixed with ": ". For example, "hirsutism" gives ":
                 ' hirsutism". An empty field removes the placeholder.
@@ -484,9 +509,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*5*REPORTED/DECLINED*5*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*5*REPORTED/DECLINED*5*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox35.Checked = True Then
                     RichTextBox2.SelectedText = "reports"
@@ -503,9 +529,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*6*HAS/HAS NO*6*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*6*HAS/HAS NO*6*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox37.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -522,9 +549,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*7*SURGERY*7*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*7*SURGERY*7*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' An empty surgeries field removes the placeholder.
                 If surgeries.Text = "" Then
@@ -540,9 +568,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*8*NO*8*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*8*NO*8*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' This mapping is the reverse of the others. Checked inserts nothing and unchecked
                 ' inserts "no". (*13*NO*13*) and (*14*NO*14*) below follow the same pattern.
@@ -561,9 +590,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**complicated by **PREVIOUS OBSTETRIC COMPLICATIONS**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**complicated by **PREVIOUS OBSTETRIC COMPLICATIONS**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' An empty obcomp field removes the placeholder, including the "complicated by"
                 ' wording inside it.
@@ -580,9 +610,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*9*IS/IS NOT*9*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*9*IS/IS NOT*9*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox39.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -599,9 +630,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*10*IS/IS NOT*10*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*10*IS/IS NOT*10*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox40.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -618,9 +650,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*11*IS/IS NO*11*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*11*IS/IS NO*11*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox41.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -637,9 +670,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*12*NO*12*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*12*NO*12*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' Despite the placeholder's wording, this inserts "is" or "is not".
                 If CheckBox42.Checked = True Then
@@ -657,9 +691,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*13*NO*13*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*13*NO*13*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox14.Checked = True Then
                     RichTextBox2.SelectedText = ""
@@ -676,9 +711,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*14*NO*14*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*14*NO*14*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox43.Checked = True Then
                     RichTextBox2.SelectedText = ""
@@ -695,9 +731,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*15*IS/IS NOT*15*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*15*IS/IS NOT*15*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox44.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -714,9 +751,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*16*IS/IS NOT*16*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*16*IS/IS NOT*16*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox45.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -733,9 +771,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*17*HAS/HAS NO*17*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*17*HAS/HAS NO*17*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox46.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -752,9 +791,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*18*USED/DID NOT USE*18*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*18*USED/DID NOT USE*18*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox47.Checked = True Then
                     RichTextBox2.SelectedText = "used"
@@ -771,9 +811,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*19*DOES/DOES NOT*19*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*19*DOES/DOES NOT*19*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox48.Checked = True Then
                     RichTextBox2.SelectedText = "does"
@@ -790,9 +831,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*20*DOES/DOES NOT*20*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*20*DOES/DOES NOT*20*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox49.Checked = True Then
                     RichTextBox2.SelectedText = "does"
@@ -809,9 +851,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*21*IS/IS NOT*21*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*21*IS/IS NOT*21*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox50.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -829,9 +872,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**by (*22*NUMBER OF CUPS*22*)/day**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**by (*22*NUMBER OF CUPS*22*)/day**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If cups.Text <> "" Then
                     RichTextBox2.SelectedText = cups.Text + "cups/day"
@@ -847,9 +891,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*23*HAS/HAS NO*23*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*23*HAS/HAS NO*23*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox51.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -865,9 +910,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*24*HAS/HAS NO*24*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*24*HAS/HAS NO*24*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If POF.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -883,9 +929,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*25*HAS/HAS NO*25*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*25*HAS/HAS NO*25*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox52.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -901,9 +948,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*26*HAS/HAS NO*26*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*26*HAS/HAS NO*26*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox53.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -919,9 +967,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**AGE AT MENARCHE**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**AGE AT MENARCHE**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = menarche.Text
 
@@ -932,9 +981,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**LMP**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**LMP**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = LMP.Text
 
@@ -945,9 +995,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**P/C**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**P/C**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' Joins the two fields with "/". For example, PP "2" and CC "1" give "2/1". Empty
                 ' fields still leave the "/".
@@ -962,9 +1013,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**REGULAR/IREGULAR**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**REGULAR/IREGULAR**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = regularity.Text
 
@@ -974,9 +1026,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**HEAVY/AVERAGE/SCANT**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**HEAVY/AVERAGE/SCANT**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = volume.Text
 
@@ -987,15 +1040,16 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(AND *1*ARE/ARE NOT*1* ASSOCIATED WITH BLOOD CLOTS)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(AND *1*ARE/ARE NOT*1* ASSOCIATED WITH BLOOD CLOTS)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' Only the exact values "yes", "no" and "" are handled. Any other text in clots
                 ' matches no branch. The placeholder then stays selected but unchanged, and
                 ' counter has already moved past it.
                 If clots.Text = "yes" Then
-                    RichTextBox2.SelectedText = "and are associaed with blood clots"
+                    RichTextBox2.SelectedText = "and are associated with blood clots"
                 End If
                 If clots.Text = "no" Then
                     RichTextBox2.SelectedText = "and are not associated with blood clots"
@@ -1010,9 +1064,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*10*ARE/ARE NOT*10*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*10*ARE/ARE NOT*10*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox3.Checked = True Then
                     RichTextBox2.SelectedText = "are"
@@ -1030,9 +1085,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**AND OVULATORY PAIN**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**AND OVULATORY PAIN**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox1.Checked = True Then
                     RichTextBox2.SelectedText = "and there is ovulatory pain."
@@ -1048,9 +1104,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*11*ARE/ARE NOT*11*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*11*ARE/ARE NOT*11*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox2.Checked = True Then
                     RichTextBox2.SelectedText = "are"
@@ -1066,9 +1123,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**PRIMARY/SECONDARY**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**PRIMARY/SECONDARY**)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 RichTextBox2.SelectedText = dys.Text
@@ -1080,9 +1138,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**DYSMENORRHEA_SCORE**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**DYSMENORRHEA_SCORE**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' CheckBox2 also chooses "are"/"are not" for (*11*ARE/ARE NOT*11*). The score line
                 ' appears only when it is checked. NumericUpDown3.Value is a Decimal converted to
@@ -1100,9 +1159,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**NUMBER OF DELIVERIES**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**NUMBER OF DELIVERIES**)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 ' NumericUpDown2.Value is a Decimal converted implicitly to text. The same
@@ -1116,9 +1176,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*5*X*5*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*5*X*5*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 RichTextBox2.SelectedText = NumericUpDown5.Value
@@ -1130,9 +1191,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*6*X*6*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*6*X*6*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 RichTextBox2.SelectedText = NumericUpDown6.Value
@@ -1144,9 +1206,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**DATE OF LAST DELIVERY**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**DATE OF LAST DELIVERY**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' An empty field removes the placeholder. Otherwise the value follows "Last
                 ' delivery was ". For example, "2019" gives "Last delivery was 2019".
@@ -1164,9 +1227,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**COMPLICATIONS OF DELIVERY**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**COMPLICATIONS OF DELIVERY**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' When CheckBox6 is checked, the sentence is inserted even if complications.Text
                 ' is empty.
@@ -1185,9 +1249,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**NUMBER OF ABORTIONS**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**NUMBER OF ABORTIONS**)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 RichTextBox2.SelectedText = NumericUpDown7.Value
@@ -1199,9 +1264,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*37*DOES NOT HAVE/HAS*37*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*37*DOES NOT HAVE/HAS*37*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox7.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -1220,9 +1286,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*38*DOES NOT HAVE/HAS*38*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*38*DOES NOT HAVE/HAS*38*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox9.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -1240,9 +1307,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*39*DOES NOT HAVE/HAS*39*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*39*DOES NOT HAVE/HAS*39*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox10.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -1260,9 +1328,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*40*DOES NOT HAVE/HAS*40*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*40*DOES NOT HAVE/HAS*40*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox11.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -1280,9 +1349,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*41*DOES NOT HAVE/HAS*41*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*41*DOES NOT HAVE/HAS*41*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox15.Checked = True Then
                     RichTextBox2.SelectedText = "has"
@@ -1300,9 +1370,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*42*IS/IS NOT*42*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*42*IS/IS NOT*42*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox16.Checked = True Then
                     RichTextBox2.SelectedText = "is"
@@ -1321,9 +1392,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**METHOD OF CONTRACEPTION**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**METHOD OF CONTRACEPTION**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' An empty field is written as "using no contraception" rather than being removed.
                 If contraception.Text <> "" Then
@@ -1338,9 +1410,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*43*DURATION*43*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*43*DURATION*43*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' "for" is joined to the field with no space. For example, "6 months" gives "for6
                 ' months", and " 6 months" gives "for 6 months".
@@ -1357,9 +1430,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*14*CURRENTLY/NOT SEXUALLY ACTIVE*14*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*14*CURRENTLY/NOT SEXUALLY ACTIVE*14*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' Only "yes", "no" and "" are handled. Any other value leaves the placeholder in
                 ' the text. The dyspareunia sentence below follows the same pattern with ComboBox7.
@@ -1380,9 +1454,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*15*REPORTS/DECLINES DYSPAREUNIA*15*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*15*REPORTS/DECLINES DYSPAREUNIA*15*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 If ComboBox7.Text = "yes" Then
@@ -1401,9 +1476,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*16*SUPERFICIAL/DEEP*16*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*16*SUPERFICIAL/DEEP*16*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 ' Only "deep", "superficial" and "" are handled. Any other sexual2 text leaves the
@@ -1427,9 +1503,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*50*MEDICAL DISORDERS*50*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*50*MEDICAL DISORDERS*50*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' The history and current medication sentence appears only when CheckBox22 is
                 ' checked. medical.Text and meds.Text are inserted as typed, even if empty.
@@ -1447,9 +1524,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*48*HISTORY/NO HISTORY*48*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*48*HISTORY/NO HISTORY*48*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 If CheckBox21.Checked = True Then
@@ -1467,9 +1545,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*49*HISTORY/NO HISTORY OF THYROID DISEASE*49*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*49*HISTORY/NO HISTORY OF THYROID DISEASE*49*)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' The three Ifs are independent. If CheckBox19 and CheckBox20 are both checked,
                 ' the hyperthyroidism sentence is inserted at the caret left by the hypothyroidism
@@ -1492,9 +1571,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**SURGICAL HISTORY**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**SURGICAL HISTORY**)", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' An empty surgical history is written as "None".
                 If surgical.Text = "" Then
@@ -1512,9 +1592,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*23*NEGATIVE/POSITIVE*23*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*23*NEGATIVE/POSITIVE*23*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 ' When the box is checked, the affected members are appended even if the field is
@@ -1533,9 +1614,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*231*NEGATIVE/POSITIVE*231*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*231*NEGATIVE/POSITIVE*231*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 If CheckBox24.Checked = True Then
@@ -1551,9 +1633,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*232*NEGATIVE/POSITIVE*232*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*232*NEGATIVE/POSITIVE*232*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 If CheckBox23.Checked = True Then
@@ -1569,9 +1652,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(*233*NEGATIVE/POSITIVE*233*)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(*233*NEGATIVE/POSITIVE*233*)", counter) + 1
+                If counter = 0 Then Exit While
 
 
                 If CheckBox26.Checked = True Then
@@ -1591,9 +1675,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**BP**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**BP**", counter) + 1
+                If counter = 0 Then Exit While
 
                 RichTextBox2.SelectedText = BP.Text
             End While
@@ -1603,9 +1688,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**HR**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**HR**", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = HR.Text
             End While
             '********************************************************************************************************************************
@@ -1614,9 +1700,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**weight**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**weight**", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = weight.Text
             End While
             '********************************************************************************************************************************
@@ -1625,9 +1712,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**BMI**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**BMI**", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = BMI.Text
             End While
             '********************************************************************************************************************************
@@ -1636,9 +1724,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**ABDOMINAL EXAMINATION**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**ABDOMINAL EXAMINATION**)", counter) + 1
+                If counter = 0 Then Exit While
                 ' An empty field is written as "Not performed." The pelvic examination below does
                 ' the same.
                 If Abdominal.Text = "" Then
@@ -1654,9 +1743,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("(**PELVIC EXAMINATION**)", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("(**PELVIC EXAMINATION**)", counter) + 1
+                If counter = 0 Then Exit While
                 If Pelvic.Text = "" Then
                     RichTextBox2.SelectedText = "Not performed."
                 End If
@@ -1670,9 +1760,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**SEMEN**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**SEMEN**", counter) + 1
+                If counter = 0 Then Exit While
 
                 ' Each result block follows this pattern: when its checkbox is unchecked, "Not
                 ' available" is written even if the field has text.
@@ -1692,9 +1783,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**21P**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**21P**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox54.Checked = True Then
                     RichTextBox2.SelectedText = progesterone.Text
@@ -1711,9 +1803,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**TSH**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**TSH**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox55.Checked = True Then
                     RichTextBox2.SelectedText = tsh.Text
@@ -1730,9 +1823,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**PROLACTIN**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**PROLACTIN**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox56.Checked = True Then
                     RichTextBox2.SelectedText = prolactin.Text
@@ -1748,9 +1842,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**FSH**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**FSH**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox57.Checked = True Then
                     RichTextBox2.SelectedText = fsh.Text
@@ -1766,9 +1861,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**17OHP**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**17OHP**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox58.Checked = True Then
                     RichTextBox2.SelectedText = HOP.Text
@@ -1785,9 +1881,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**TESTOSTERONE**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**TESTOSTERONE**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox59.Checked = True Then
                     RichTextBox2.SelectedText = Testo.Text
@@ -1804,9 +1901,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**AMH**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**AMH**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox60.Checked = True Then
                     RichTextBox2.SelectedText = amh.Text
@@ -1823,9 +1921,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**US**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**US**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox30.Checked = True Then
                     RichTextBox2.SelectedText = usus.Text
@@ -1842,9 +1941,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**HBA1C**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**HBA1C**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox64.Checked = True Then
                     RichTextBox2.SelectedText = hba1c.Text
@@ -1861,9 +1961,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**LIPID PROFILE**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**LIPID PROFILE**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox29.Checked = True Then
                     RichTextBox2.SelectedText = lipid.Text
@@ -1880,9 +1981,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**HSG**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**HSG**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox61.Checked = True Then
                     RichTextBox2.SelectedText = HSG.Text
@@ -1899,9 +2001,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**HCS**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**HCS**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox31.Checked = True Then
                     RichTextBox2.SelectedText = HCS.Text
@@ -1918,9 +2021,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**LAPAROSCOPY**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**LAPAROSCOPY**", counter) + 1
+                If counter = 0 Then Exit While
 
                 If CheckBox62.Checked = True Then
                     RichTextBox2.SelectedText = lapar.Text
@@ -1937,9 +2041,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**OH**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**OH**", counter) + 1
+                If counter = 0 Then Exit While
                 If CheckBox63.Checked = True Then
                     RichTextBox2.SelectedText = OH.Text
                 End If
@@ -1956,9 +2061,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**DIAGNOSIS**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**DIAGNOSIS**", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = diagnosis.Text
             End While
             '********************************************************************************************************************************
@@ -1967,9 +2073,10 @@ Partial Public Class Form55
             RichTextBox2.SelectAll()
             RichTextBox2.SelectionBackColor = Color.White
 
-            While counter < lastIndex
+            While counter <= lastIndex
                 RichTextBox2.Find("**PLAN**", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
                 counter = RichTextBox2.Text.IndexOf("**PLAN**", counter) + 1
+                If counter = 0 Then Exit While
                 RichTextBox2.SelectedText = Management.Text
             End While
             ' Starts the next pass with counter back at 0.

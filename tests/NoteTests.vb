@@ -37,6 +37,14 @@ Public Class NoteTests
         Assert.DoesNotContain("%%", note.RichTextBox2.Text)
     End Sub
 
+    <Fact>
+    Public Sub PlaceholderAtTheStartOrTwiceIsFilled()
+        Dim note = OpenNote()
+        note.RF.Text = "Bo"
+        Assert.Equal("Bo", Filled(note.RichTextBox2, "**RF**", Sub() note.Button2.PerformClick()))
+        Assert.Equal("Bo and Bo", Filled(note.RichTextBox2, "**RF** and **RF**", Sub() note.Button2.PerformClick()))
+    End Sub
+
     <Theory>
     <InlineData(True, "Cycles: regular|Hormones: with|Dyspareunia: reports|Prior conception: |Family premature ovarian failure: has no|Family recurrent miscarriage: has|She reports dyspareunia; deep|Lipid profile: Not available|Hysterosalpingography: patent|Semen analysis: normal")>
     <InlineData(False, "Cycles: irregular|Hormones: without|Dyspareunia: denies|Prior conception: no|Family premature ovarian failure: has|Family recurrent miscarriage: has no|She declines dyspareunia|Lipid profile: normal|Hysterosalpingography: Not available|Semen analysis: Not available")>
