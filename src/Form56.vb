@@ -20,6 +20,8 @@ Public Class Form56
         ellipseBounds.Height = 10
 
         g.DrawEllipse(p, ellipseBounds)
+        g.Dispose()
+        p.Dispose()
     End Sub
 
     Private Sub Form56_Move(sender As Object, e As EventArgs) Handles Me.Move
@@ -34,7 +36,10 @@ Public Class Form56
         Dim bm As New Bitmap(s.Width, s.Height, Drawing.Imaging.PixelFormat.Format32bppArgb)
         Dim gr As Graphics = Graphics.FromImage(bm)
         gr.CopyFromScreen(s.X, s.Y, 0, 0, s.Size, CopyPixelOperation.SourceCopy)
+        gr.Dispose()
+        Dim previousImage = Form55.PictureBox2.Image
         Form55.PictureBox2.Image = bm
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         ' Goes through the clipboard, replacing its contents, and pastes at Form55's caret.
         Clipboard.SetImage(Form55.PictureBox2.Image)
         Form55.RichTextBox2.Paste()
