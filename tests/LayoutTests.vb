@@ -1,5 +1,5 @@
 ''' <summary>
-''' The chart's layout written for the lost Form52.resx (issue 4).
+''' The chart's layout written for the lost Form52.resx.
 ''' </summary>
 Public Class LayoutTests
 

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The chart's summary letter, its printing and captures, appointments and calendars, nurse notes,
-''' the windows the chart opens, and its ending of the program (issue 9).
+''' the windows the chart opens, and its ending of the program.
 ''' </summary>
 Public Class LetterTests
 
