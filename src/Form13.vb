@@ -7,7 +7,7 @@ Partial Public Class Form13
     ''' loop table, and the last item goes through the second table after the loop. Nothing clears
     ''' RichTextBox1 first, so the text is added after whatever the box already holds.
     ''' </summary>
-    Private Sub Form39_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' All three picture boxes are set to 34 x 38 pixels on every load, whatever size they were
         ' given before. This does not depend on the list, so it runs even when the list is empty.
         Me.PictureBox26.Width = 34

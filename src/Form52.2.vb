@@ -86,7 +86,7 @@ Partial Public Class Form52
         End If
     End Sub
 
-    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub Form52_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' The bottom-right position is the working-area size minus the form size at the moment it
         ' is first shown. For example, a 1920x1040 working area and an 800x600 form give (1120,
         ' 440). Dictionary.Add throws if "BottomRight" is already present. The point is stored but
@@ -424,7 +424,7 @@ Partial Public Class Form52
     ''' Picks the uterus diagram by exact, case-sensitive match on the combo text. Text that matches
     ''' no branch leaves the previous image showing. "-" switches back to the blank image.
     ''' </summary>
-    Private Sub orient_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Uorient.SelectedIndexChanged
+    Private Sub Uorient_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Uorient.SelectedIndexChanged
 
         If Uorient.Text = "Anteverted" Then
             ' The displayed box shares the Image object with the template box instead of taking a
