@@ -31,60 +31,60 @@ Partial Public Class Form55
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim x As Integer
-        x = 0
+        Dim counter As Integer
+        counter = 0
         RichTextBox2.AppendText(Environment.NewLine & "$$Ultrasound report$$")
         ' Every section of this template runs the same steps. It appends a token on a new line,
         ' notes where the token's last copy sits, then swaps the token for a formatted label. The
         ' token exists only so Find can select the freshly appended text, and it is replaced
         ' straight away.
-        Dim Y As Integer = RichTextBox2.Text.LastIndexOf("$$Ultrasound report$$")
+        Dim lastIndex As Integer = RichTextBox2.Text.LastIndexOf("$$Ultrasound report$$")
         ' Selecting everything and setting a white background clears any highlight across the
         ' whole note before the label is written.
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        ' x is never reset between sections, so each search starts just past the previous label
-        ' and earlier parts of the note are not rescanned. Usually the loop runs once: a token
-        ' found at index 120 moves x to 121, which is past Y and ends the loop.
-        While (x < Y)
+        ' counter is never reset between sections, so each search starts just past the previous
+        ' label and earlier parts of the note are not rescanned. Usually the loop runs once: a token
+        ' found at index 120 moves counter to 121, which is past lastIndex and ends the loop.
+        While (counter < lastIndex)
             ' Find with MatchCase selects the matched occurrence, so the font, alignment and
             ' SelectedText below apply to exactly the token's characters. Tokens must stay
             ' distinct. None may be contained in another token or in a label, or the search would
             ' stop on the wrong text.
-            RichTextBox2.Find("$$Ultrasound report$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$Ultrasound report$$", x) + 1
+            RichTextBox2.Find("$$Ultrasound report$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$Ultrasound report$$", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 12, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Center
-            ' Writing SelectedText replaces the token with the label, so the note gets shorter. Y
-            ' was read before the replacement and is not refreshed inside the loop.
+            ' Writing SelectedText replaces the token with the label, so the note gets shorter.
+            ' lastIndex was read before the replacement and is not refreshed inside the loop.
             RichTextBox2.SelectedText = "Ultrasound report"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$USDATE$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$USDATE$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$USDATE$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
         ' The same steps repeat for the date line. Its token was appended after the previous
-        ' label, so Y is beyond x and the loop runs at least once.
-        While (x < Y)
-            RichTextBox2.Find("$$USDATE$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$USDATE$$", x) + 1
+        ' label, so lastIndex is beyond counter and the loop runs at least once.
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$USDATE$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$USDATE$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "Date:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$INDICATION$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$INDICATION$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$INDICATION$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$INDICATION$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$INDICATION$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$INDICATION$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$INDICATION$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -93,84 +93,84 @@ Partial Public Class Form55
         ' The double newline leaves an empty line before the UTERUS heading. Headings are bold,
         ' while the indented detail lines below them are regular.
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "$$UTERUS$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$UTERUS$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$UTERUS$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$UTERUS$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$UTERUS$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$UTERUS$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$UTERUS$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "UTERUS"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$SIZE$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$SIZE$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$SIZE$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$SIZE$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$SIZE$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$SIZE$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$SIZE$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Uterine size:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$POSITION$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$POSITION$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$POSITION$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$POSITION$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$POSITION$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$POSITION$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$POSITION$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Uterine position:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$PATHOLOGY$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$PATHOLOGY$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$PATHOLOGY$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$PATHOLOGY$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$PATHOLOGY$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$PATHOLOGY$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$PATHOLOGY$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Uterine pathology:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$ET$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$ET$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$ET$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$ET$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$ET$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$ET$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$ET$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Endometrial thickness:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$CX$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$CX$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$CX$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$CX$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$CX$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$CX$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$CX$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -179,84 +179,84 @@ Partial Public Class Form55
         ' The same steps apply to each ovary heading and its detail lines. Right and left use
         ' separate tokens, so neither search can stop on the other's text.
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "$$ROV$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$ROV$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$ROV$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$ROV$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$ROV$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$ROV$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$ROV$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "RIGHT OVARY"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$R Ovarian size$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$R Ovarian size$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$R Ovarian size$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$R Ovarian size$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$R Ovarian size$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$R Ovarian size$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$R Ovarian size$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Ovarian size:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$R Ovarian pathology$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$R Ovarian pathology$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$R Ovarian pathology$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$R Ovarian pathology$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$R Ovarian pathology$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$R Ovarian pathology$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$R Ovarian pathology$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Ovarian pathology:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "$$LOV$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$LOV$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$LOV$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$LOV$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$LOV$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$LOV$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$LOV$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "LEFT OVARY"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$L Ovarian size$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$L Ovarian size$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$L Ovarian size$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$L Ovarian size$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$L Ovarian size$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$L Ovarian size$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$L Ovarian size$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "   Ovarian size:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$L Ovarian pathology$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$L Ovarian pathology$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$L Ovarian pathology$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$L Ovarian pathology$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$L Ovarian pathology$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$L Ovarian pathology$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$L Ovarian pathology$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -264,14 +264,14 @@ Partial Public Class Form55
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "$$PELVIS$$")
 
-        Y = RichTextBox2.Text.LastIndexOf("$$PELVIS$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$PELVIS$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$PELVIS$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$PELVIS$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$PELVIS$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$PELVIS$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -279,14 +279,14 @@ Partial Public Class Form55
         End While
         RichTextBox2.AppendText(Environment.NewLine & "$$PPP$$")
 
-        Y = RichTextBox2.Text.LastIndexOf("$$PPP$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$PPP$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$PPP$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$PPP$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$PPP$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$PPP$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -295,14 +295,14 @@ Partial Public Class Form55
             RichTextBox2.SelectedText = " "
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "$$CONC$$")
-        Y = RichTextBox2.Text.LastIndexOf("$$CONC$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$CONC$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$CONC$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$CONC$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$CONC$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$CONC$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -312,14 +312,14 @@ Partial Public Class Form55
         ' line under CONCLUSION be found on its own.
         RichTextBox2.AppendText(Environment.NewLine & "$$PPP2$$")
 
-        Y = RichTextBox2.Text.LastIndexOf("$$PPP2$$")
+        lastIndex = RichTextBox2.Text.LastIndexOf("$$PPP2$$")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("$$PPP2$$", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("$$PPP2$$", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("$$PPP2$$", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("$$PPP2$$", counter) + 1
 
             RichTextBox2.SelectionFont = New Font("Century Gothic", 10)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
@@ -328,58 +328,58 @@ Partial Public Class Form55
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim x As Integer
-        x = 0
+        Dim counter As Integer
+        counter = 0
         ' This uses the same append, find and replace steps as the ultrasound template, with ##
-        ' delimiters, and x carries across sections here too.
+        ' delimiters, and counter carries across sections here too.
         RichTextBox2.AppendText(Environment.NewLine & "##Follow-up visit##")
-        Dim Y = RichTextBox2.Text.LastIndexOf("##Follow-up visit##")
+        Dim lastIndex = RichTextBox2.Text.LastIndexOf("##Follow-up visit##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Follow-up visit##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Follow-up visit##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Follow-up visit##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Follow-up visit##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 11, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Center
             RichTextBox2.SelectedText = "Follow-up visit"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "##Cause of visit:##")
-        Y = RichTextBox2.Text.LastIndexOf("##Cause of visit:##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Cause of visit:##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Cause of visit:##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Cause of visit:##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Cause of visit:##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Cause of visit:##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "Cause of visit:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & "##Date:##")
-        Y = RichTextBox2.Text.LastIndexOf("##Date:##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Date:##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Date:##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Date:##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Date:##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Date:##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "Date:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##History of present illness##")
-        Y = RichTextBox2.Text.LastIndexOf("##History of present illness##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##History of present illness##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##History of present illness##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##History of present illness##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##History of present illness##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##History of present illness##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "History of present illness:"
@@ -387,27 +387,27 @@ Partial Public Class Form55
         ' This token differs from the heading token above only by the 2. Its label is a centred
         ' sentence in regular 9-point text, with bracketed parts for the user to overwrite.
         RichTextBox2.AppendText(Environment.NewLine & "##History of present illness2##")
-        Y = RichTextBox2.Text.LastIndexOf("##History of present illness2##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##History of present illness2##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##History of present illness2##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##History of present illness2##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##History of present illness2##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##History of present illness2##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Center
             RichTextBox2.SelectedText = "Ms. (Name) is returning for a follow-up visit regarding her (COMPLAINT). Since her last visit, the patient has reported (UPDATES)"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##Examination##")
-        Y = RichTextBox2.Text.LastIndexOf("##Examination##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Examination##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Examination##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Examination##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Examination##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Examination##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "Examination"
@@ -415,66 +415,66 @@ Partial Public Class Form55
         ' The examination subheadings use 8-point bold with leading spaces, so they sit indented
         ' under the 9-point Examination heading.
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##General examination##")
-        Y = RichTextBox2.Text.LastIndexOf("##General examination##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##General examination##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##General examination##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##General examination##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##General examination##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##General examination##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 8, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "    General examination:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##Abdominal examination##")
-        Y = RichTextBox2.Text.LastIndexOf("##Abdominal examination##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Abdominal examination##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Abdominal examination##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Abdominal examination##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Abdominal examination##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Abdominal examination##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 8, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "    Abdominal examination:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##Pelvic examination##")
-        Y = RichTextBox2.Text.LastIndexOf("##Pelvic examination##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Pelvic examination##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Pelvic examination##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Pelvic examination##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Pelvic examination##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Pelvic examination##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 8, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "    Pelvic examination:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##Investigation##")
-        Y = RichTextBox2.Text.LastIndexOf("##Investigation##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Investigation##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Investigation##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Investigation##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Investigation##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Investigation##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "Investigations:"
         End While
         RichTextBox2.AppendText(Environment.NewLine & Environment.NewLine & "##Impression and plan##")
-        Y = RichTextBox2.Text.LastIndexOf("##Impression and plan##")
+        lastIndex = RichTextBox2.Text.LastIndexOf("##Impression and plan##")
 
         RichTextBox2.SelectAll()
 
         RichTextBox2.SelectionBackColor = Color.White
-        While (x < Y)
-            RichTextBox2.Find("##Impression and plan##", x, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
-            x = RichTextBox2.Text.IndexOf("##Impression and plan##", x) + 1
+        While (counter < lastIndex)
+            RichTextBox2.Find("##Impression and plan##", counter, RichTextBox2.TextLength, RichTextBoxFinds.MatchCase)
+            counter = RichTextBox2.Text.IndexOf("##Impression and plan##", counter) + 1
             RichTextBox2.SelectionFont = New Font("Century Gothic", 9, FontStyle.Bold)
             RichTextBox2.SelectionAlignment = HorizontalAlignment.Left
             RichTextBox2.SelectedText = "Impression and plan:"
