@@ -386,7 +386,7 @@ Partial Public Class Form52
         ' after the last text.
         RichTextBox27.AppendText(vbNewLine)
         ' Only the primary screen's bounds are used, so other monitors are never captured.
-        Dim NumberOfScreens = Screen.PrimaryScreen.Bounds
+        Dim bounds = Screen.PrimaryScreen.Bounds
         ' The bitmap size fixes how much is captured. Any pixels the screen does not cover are
         ' left unfilled in the 32-bit ARGB bitmap.
         Dim screenBitmap = New Bitmap(1170, 605, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
@@ -397,7 +397,7 @@ Partial Public Class Form52
         ' 825, the right or bottom edge of the bitmap stays blank, and anything outside the bitmap
         ' is clipped. The capture includes this form and any window covering that area at the
         ' moment of the click.
-        finalGraphics.CopyFromScreen(NumberOfScreens.X, NumberOfScreens.Y, -250, -220, NumberOfScreens.Size, CopyPixelOperation.SourceCopy)
+        finalGraphics.CopyFromScreen(bounds.X, bounds.Y, -250, -220, bounds.Size, CopyPixelOperation.SourceCopy)
         finalGraphics.Dispose()
         Dim previousImage = PictureBox9.Image
         PictureBox9.Image = screenBitmap
