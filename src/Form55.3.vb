@@ -7,27 +7,23 @@ Partial Public Class Form55
     ''' that is not a number throws.
     ''' </summary>
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        Dim regularFont As New Font(RichTextBox2.Font, FontStyle.Bold)
-        RichTextBox2.SelectionFont = regularFont
+        RichTextBox2.SelectionFont = New Font(RichTextBox2.Font, FontStyle.Bold)
         RichTextBox2.SelectionFont = New Font(TextBox3.Text, TextBox2.Text, FontStyle.Bold, GraphicsUnit.Point)
 
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
-        Dim regularFont As New Font(RichTextBox2.Font, FontStyle.Italic)
-        RichTextBox2.SelectionFont = regularFont
+        RichTextBox2.SelectionFont = New Font(RichTextBox2.Font, FontStyle.Italic)
         RichTextBox2.SelectionFont = New Font(TextBox3.Text, TextBox2.Text, FontStyle.Italic, GraphicsUnit.Point)
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        Dim regularFont As New Font(RichTextBox2.Font, FontStyle.Underline)
-        RichTextBox2.SelectionFont = regularFont
+        RichTextBox2.SelectionFont = New Font(RichTextBox2.Font, FontStyle.Underline)
         RichTextBox2.SelectionFont = New Font(TextBox3.Text, TextBox2.Text, FontStyle.Underline, GraphicsUnit.Point)
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
-        Dim regularFont As New Font(RichTextBox2.Font, FontStyle.Italic)
-        RichTextBox2.SelectionFont = regularFont
+        RichTextBox2.SelectionFont = New Font(RichTextBox2.Font, FontStyle.Italic)
         ' Although the font above is italic, the selection ends up Regular.
         RichTextBox2.SelectionFont = New Font(TextBox3.Text, TextBox2.Text, FontStyle.Regular, GraphicsUnit.Point)
     End Sub
