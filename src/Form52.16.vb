@@ -1762,7 +1762,7 @@ Partial Public Class Form52
         Medications.Text = ""
         For Each prefix As String In New String() {"GA", "GAN", "HMG", "FSH", "HCG"}
             For d As Integer = 1 To 28
-                For Each marker As Object In Me.Controls.Find(prefix & d, True)
+                For Each marker As PictureBox In Me.Controls.Find(prefix & d, True)
                     marker.Tag = "gray"
                     marker.Image = gray.Image
                 Next
