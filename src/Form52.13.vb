@@ -150,8 +150,9 @@ Partial Public Class Form52
         ' outside the bitmap is clipped.
         g.CopyFromScreen(s.X, s.Y, -250, -250, s.Size, CopyPixelOperation.SourceCopy)
         g.Dispose()
-        If Me.PictureBox9.Image IsNot Nothing Then Me.PictureBox9.Image.Dispose()
+        Dim previousImage = Me.PictureBox9.Image
         Me.PictureBox9.Image = b
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         ' The clipboard carries the image into the RichTextBox, so whatever the user had on the
         ' clipboard is replaced.
         Clipboard.SetImage(Me.PictureBox9.Image)
@@ -422,8 +423,9 @@ Partial Public Class Form52
         ' (250,220) to (1420,865).
         g.CopyFromScreen(s.X, s.Y, -250, -220, s.Size, CopyPixelOperation.SourceCopy)
         g.Dispose()
-        If Me.PictureBox9.Image IsNot Nothing Then Me.PictureBox9.Image.Dispose()
+        Dim previousImage = Me.PictureBox9.Image
         Me.PictureBox9.Image = b
+        If previousImage IsNot Nothing Then previousImage.Dispose()
         Clipboard.SetImage(Me.PictureBox9.Image)
         RichTextBox27.AppendText(ControlChars.CrLf)
         RichTextBox27.Paste()

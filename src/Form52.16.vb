@@ -1762,13 +1762,10 @@ Partial Public Class Form52
         Medications.Text = ""
         For Each prefix As String In New String() {"GA", "GAN", "HMG", "FSH", "HCG"}
             For d As Integer = 1 To 28
-                For Each marker As PictureBox In Me.Controls.Find(prefix & d, True)
-                    marker.Tag = "gray"
-                    marker.Image = gray.Image
-                Next
-                For Each dose As Control In Me.Controls.Find(prefix & "D" & d, True)
-                    dose.Text = ""
-                Next
+                Dim marker As PictureBox = Controls.Find(prefix & d, True)(0)
+                marker.Tag = "gray"
+                marker.Image = gray.Image
+                Controls.Find(prefix & "D" & d, True)(0).Text = ""
             Next
         Next
     End Sub
