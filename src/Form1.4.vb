@@ -4,9 +4,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Click handler for the add button. Each test below is a separate If rather than ElseIf, so
     ''' every click runs through the whole table and checks both lists. A Local match and an
-    ''' International match on the same click add two entries. A text matched by several tests adds
-    ''' one entry per matching test. Nothing is ever removed from mylist here, so clicking again
-    ''' with the same selection appends the same labels again.
+    ''' International match on the same click add two entries. Each regimen text is tested once in
+    ''' its list, so a regimen listed under several topics adds one entry. Nothing is ever removed
+    ''' from mylist here, so clicking again with the same selection appends the same labels again.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Matching is whole-string equality against these literals. A regimen text that differs by
@@ -54,18 +54,13 @@ Partial Public Class Form1
         ' 3 months, all appear in mylist as "Zoladex amp". The dose and interval stay only in the
         ' regimen text.
         If International.Text = "Zoladex (Goserelin) 3.6 mg SC amp once" Then mylist.Items.Add("Zoladex amp")
-        If Local.Text = "Microcept (EE 0.03mg, levonorgestrel 0.15mg) tab 3 times/day for 7 days" Then mylist.Items.Add("Microcept tab")
         If International.Text = "Nordette (EE 0.03mg, levonorgestrel 0.15mg) tab 3 times/day for 7 days" Then mylist.Items.Add("Nordette tab")
-        If International.Text = "Cilest (EE 0.035mg, norgestimate 0.25mg) tab 3 times/day for 7 days" Then mylist.Items.Add("Cilest tab")
-        If International.Text = "Gynera (EE 0.03mg, gestodene 0.075mg) tab 3 times/day for 7 days" Then mylist.Items.Add("Gynera tab")
-        If International.Text = "Yasmin (EE 0.03mg, drospirenone 3mg) tab 3 times/day for 7 days" Then mylist.Items.Add("Yasmin tab")
         If International.Text = "Enpresse (ethinyl estradiol 0.03 mg, levonorgestrel 0.05 mg) tab 3 times/day for 7 days" Then mylist.Items.Add("Enpresse tab")
         If Local.Text = "Steronate (Norethindrone acetate) 5 mg tab PO 1-2/daily from day 16 to 25 of the cycle" Then mylist.Items.Add("Steronate 5mg")
         If International.Text = "Aygestin (Norethindrone acetate) 5 mg tab PO 1-2/daily from day 16 to 25 of the cycle" Then mylist.Items.Add("Aygestin 5mg")
         If Local.Text = "Cidolut Nor (Norethindrone acetate) 5 mg tab PO 1-2/daily from day 16 to 25 of the cycle" Then mylist.Items.Add("Cidolut Nor 5mg")
         If Local.Text = "Kapron (Tranexamic acid) 500 mg tab PO 3 times daily during menses (maximum 5 days)" Then mylist.Items.Add("Kapron 500mg")
         If International.Text = "Cyklokapron (Tranexamic acid) 500 mg tab PO 3 times daily during menses (maximum 5 days)" Then mylist.Items.Add("Cyklokapron 500mg")
-        If International.Text = "Zoladex (Goserelin) 3.6 mg SC amp once" Then mylist.Items.Add("Zoladex amp")
         If International.Text = "Zoladex (Goserelin) 10.8 mg SC amp every 3 months" Then mylist.Items.Add("Zoladex amp")
         If Local.Text = "Danazant (Danazol) 200 mg cap PO once daily for 3 months" Then mylist.Items.Add("Danazant 200mg")
         If International.Text = "Danazol (Danazol) 200 mg cap PO once daily for 3 months" Then mylist.Items.Add("Danazol 200mg")
@@ -73,7 +68,7 @@ Partial Public Class Form1
         If Local.Text = " Profen (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Profen 600mg")
         If International.Text = "Ibuprofen (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Ibuprofen 600mg")
         If International.Text = "Advil (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Advil 600mg")
-        If Local.Text = "Haemostop (Etamsylate) 500 mg tab PO 3 times daily during menses" Then mylist.Items.Add("Dicynone 500mg")
+        If Local.Text = "Haemostop (Etamsylate) 500 mg tab PO 3 times daily during menses" Then mylist.Items.Add("Haemostop 500mg")
         If International.Text = "Dicynone (Etamsylate) 500 mg tab PO 3 times daily during menses" Then mylist.Items.Add("Dicynone 500mg")
         ' Menstrual migraines is the only topic tested here, and the only one that changes
         ' anything besides mylist. This block runs after every test above it, so any label those
@@ -149,9 +144,6 @@ Partial Public Class Form1
         If Local.Text = "Gynozol (Miconazole) 2% vaginal cream daily for 14 days" Then mylist.Items.Add("Gynozol v. cream")
         If International.Text = "Gyno daktarin (Miconazole) 2% vaginal cream daily for 14 days" Then mylist.Items.Add("Gyno daktarin v. cream")
         If International.Text = "Monistat (Miconazole) 2% vaginal cream daily for 14 days" Then mylist.Items.Add("Monistat v. cream")
-        If Local.Text = "Monicure (Miconazole) 200mg vaginal suppository daily for 3 days" Then mylist.Items.Add("Monicure v. supp")
-        If International.Text = "Miconazole nitrate (Miconazole) 200mg vaginal suppository daily for 3 days" Then mylist.Items.Add("Miconazole nitrate v. supp")
-        If International.Text = "Monistat 1 (Tioconazole) 6.5% vaginal ointment once" Then mylist.Items.Add("Monistat 1 v. supp")
         If Local.Text = "Fungican (Fluconazole) 150mg cap once weekly for 6 months" Then mylist.Items.Add("Fungican cap")
         If International.Text = "Diflucan (Fluconazole) 150mg cap once weekly for 6 months" Then mylist.Items.Add("Diflucan cap")
         If Local.Text = "Fungican (Fluconazole) 150mg cap 2 capsules 3 days apart" Then mylist.Items.Add("Fungican cap")
@@ -186,10 +178,6 @@ Partial Public Class Form1
         If International.Text = "Ciprobay (Ciprofloxacin) 750mg tab twice daily for 21 days" Then mylist.Items.Add("Ciprobay tab")
         If Local.Text = "Erythrin (erythromycin) 500mg tab 4 times daily for 21 days" Then mylist.Items.Add("Erythrin tab")
         If International.Text = "Erythrocin (erythromycin) 500mg tab 4 times daily for 21 days" Then mylist.Items.Add("Erythrocin tab")
-        If Local.Text = "Farcodoxin (Doxycyxline) 100mg cap twice daily for 21 days" Then mylist.Items.Add("Farcodoxin cab")
-        If International.Text = "Vibramycin (Doxycyxline) 100mg cap twice daily for 21 days" Then mylist.Items.Add("Vibramycin cab")
-        If Local.Text = "Erythrin (erythromycin) 500mg tab 4 times daily for 21 days" Then mylist.Items.Add("Erythrin tab")
-        If International.Text = "Erythrocin (erythromycin) 500mg tab 4 times daily for 21 days" Then mylist.Items.Add("Erythrocin tab")
         If International.Text = "Aldara (Imiquimod) cream 5% 3 times/week for 16 weeks at bedtime - wash after 6-10 hrs" Then mylist.Items.Add("Aldara cream")
         If International.Text = "Podophyllin resin (Podophyllin) paint twice daily for 3 days - Repeat each week for 4 weeks" Then mylist.Items.Add("Podophyllin resin paint")
         If International.Text = "Veregen (Sinecatechins) 15% ointment 3 times daily up to 16 weeks" Then mylist.Items.Add("Veregen ointment")
@@ -197,8 +185,6 @@ Partial Public Class Form1
         If International.Text = "Ceftriaxone (Ceftriaxone) 250mg IM once" Then mylist.Items.Add("Ceftriaxone IM")
         If Local.Text = "Cefaxone (Ceftriaxone) 250mg IM once" Then mylist.Items.Add("Cefaxone IM")
 
-        If Local.Text = "Farcodoxin (Doxycyxline) 100mg cap twice daily for 14 days" Then mylist.Items.Add("Farcodoxin cab")
-        If International.Text = "Vibramycin (Doxycyxline) 100mg cap twice daily for 14 days" Then mylist.Items.Add("Vibramycin cab")
         If Local.Text = "Xithron (Azithromycin) 500mg 2 tablets every week for 2 weeks" Then mylist.Items.Add("Xithron tab")
         If International.Text = "Zithromax (Azithromycin) 500mg 2 tablets every week for 2 weeks" Then mylist.Items.Add("Zithromax tab")
 
@@ -230,52 +216,22 @@ Partial Public Class Form1
         If Local.Text = "No Gravida (Nonoxynol 100mg) vaginal supp. as needed" Then mylist.Items.Add("No Gravida v. supp")
         If International.Text = "Sendocin 9 (Nonoxynol 100mg) vaginal supp. as needed" Then mylist.Items.Add("Sendocin 9 v. supp")
         If Local.Text = "Profen (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Profen tab")
-        If International.Text = "Ibuprofen (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Ibuprofen tab")
-        If International.Text = "Advil (Ibuprofen) 600 mg tab PO once daily during menses" Then mylist.Items.Add("Advil tab")
-        If Local.Text = "Kapron (Tranexamic acid) 500 mg tab PO 3 times daily during menses (maximum 5 days)" Then mylist.Items.Add("Kapron tab")
-        If International.Text = "Cyklokapron (Tranexamic acid) 500 mg tab PO 3 times daily during menses (maximum 5 days)" Then mylist.Items.Add("Cyklokapron tab")
         If Local.Text = "Microcept (EE 0.03mg, levonorgestrel 0.15mg) tab daily" Then mylist.Items.Add("Microcept tab")
         If International.Text = "Nordette (EE 0.03mg, levonorgestrel 0.15mg) tab daily" Then mylist.Items.Add("Nordette tab")
         If International.Text = "Cilest (EE 0.035mg, norgestimate 0.25mg) tab daily" Then mylist.Items.Add("Cilest tab")
         If International.Text = "Gynera (EE 0.03mg, gestodene 0.075mg) tab daily" Then mylist.Items.Add("Gynera tab")
         If International.Text = "Yasmin (EE 0.03mg, drospirenone 3mg) tab daily" Then mylist.Items.Add("Yasmin tab")
         If International.Text = "Enpresse (ethinyl estradiol 0.03 mg, levonorgestrel 0.05 mg) tab daily" Then mylist.Items.Add("Enpresse tab")
-        If Local.Text = "Steronate (Norethindrone acetate) 5 mg tab PO 1-2/daily from day 16 to 25 of the cycle" Then mylist.Items.Add("Steronate tab")
-        If International.Text = "Aygestin (Norethindrone acetate) 5 mg tab PO 1-2/daily from day 16 to 25 of the cycle" Then mylist.Items.Add("Aygestin tab")
-        If Local.Text = "Cidolut Nor (Norethindrone acetate) 5 mg tab PO 1-2/daily from day 16 to 25 of the cycle" Then mylist.Items.Add("Cidolut Nor tab")
-        If International.Text = "Depo provera (modroxyprogesterone) 150mg vial IM every 3 months" Then mylist.Items.Add("Depo provera vial")
         If International.Text = "Zoladex (Goserelin) 3.6 mg SC amp every month" Then mylist.Items.Add("Zoladex amp")
         If International.Text = "Orilissa (Elagolix) 150 mg tab daily, up to 200 mg twice daily" Then mylist.Items.Add("Orilissa tab")
         If Local.Text = "Profen (Ibuprofen) 600 mg tab PO every 6 hours" Then mylist.Items.Add("Profen tab")
         If International.Text = "Ibuprofen (Ibuprofen) 600 mg tab PO every 6 hours" Then mylist.Items.Add("Ibuprofen tab")
         If International.Text = "Advil (Ibuprofen) 600 mg tab PO every 6 hours" Then mylist.Items.Add("Advil tab")
-        If International.Text = "Nordette (EE 0.03mg, levonorgestrel 0.15mg) tab once daily" Then mylist.Items.Add("Nordette tab")
-        If International.Text = "Cilest (EE 0.035mg, norgestimate 0.25mg) tab once daily" Then mylist.Items.Add("Cilest tab")
-        If International.Text = "Gynera (EE 0.03mg, gestodene 0.075mg) tab once daily" Then mylist.Items.Add("Gynera tab")
-        If International.Text = "Yasmin (EE 0.03mg, drospirenone 3mg) tab once daily" Then mylist.Items.Add("Yasmin tab")
-        If International.Text = "Enpresse (ethinyl estradiol 0.03 mg, levonorgestrel 0.05 mg) tab once daily" Then mylist.Items.Add("Enpresse tab")
-        If International.Text = "Mercilon (ethinyl oestradiol 0.02mg, desogestrel 0.15mg) tab once daily" Then mylist.Items.Add("Mercilon tab")
 
-        If International.Text = "Depo provera (modroxyprogesterone) 150mg vial IM every 3 months" Then mylist.Items.Add("Depo provera vial")
         If International.Text = "Zoladex (Goserelin) 3.6 mg SC amp every 4 weeks" Then mylist.Items.Add("Zoladex amp")
-        If International.Text = "Zoladex (Goserelin) 10.8 mg SC amp every 3 months" Then mylist.Items.Add("Zoladex amp")
-        If Local.Text = "Danazant (Danazol) 200 mg cap PO once daily for 3 months" Then mylist.Items.Add("Danazant tab")
-        If International.Text = "Danazol (Danazol) 200 mg cap PO once daily for 3 months" Then mylist.Items.Add("Danazol tab")
-        If International.Text = "Danol (Danazol) 200 mg cap PO once daily for 3 months" Then mylist.Items.Add("Danol tab")
-        If Local.Text = "Profen (Ibuprofen) 600 mg tab PO every 6 hours" Then mylist.Items.Add("Profen tab")
-        If International.Text = "Ibuprofen (Ibuprofen) 600 mg tab PO every 6 hours" Then mylist.Items.Add("Ibuprofen tab")
-        If International.Text = "Advil (Ibuprofen) 600 mg tab PO every 6 hours" Then mylist.Items.Add("Advil tab")
-        If International.Text = "Nordette (EE 0.03mg, levonorgestrel 0.15mg) tab once daily" Then mylist.Items.Add("Nordette tab")
-        If International.Text = "Cilest (EE 0.035mg, norgestimate 0.25mg) tab once daily" Then mylist.Items.Add("Cilest tab")
-        If International.Text = "Gynera (EE 0.03mg, gestodene 0.075mg) tab once daily" Then mylist.Items.Add("Gynera tab")
-        If International.Text = "Yasmin (EE 0.03mg, drospirenone 3mg) tab once daily" Then mylist.Items.Add("Yasmin tab")
-        If International.Text = "Enpresse (ethinyl estradiol 0.03 mg, levonorgestrel 0.05 mg) tab once daily" Then mylist.Items.Add("Enpresse tab")
-        If International.Text = "Mercilon (ethinyl oestradiol 0.02mg, desogestrel 0.15mg) tab once daily" Then mylist.Items.Add("Mercilon tab")
         If International.Text = "Provera (Medroxyprogesterone) 100mg tab once daily for 6 months" Then mylist.Items.Add("Provera tab")
         If International.Text = "Mifeprix (modroxyprogesterone) 200mg tab 1/4 tab daily for 6 months" Then mylist.Items.Add("Mifeprix tab")
 
-        If International.Text = "Zoladex (Goserelin) 3.6 mg SC amp every 4 weeks" Then mylist.Items.Add("Zoladex amp")
-        If International.Text = "Orilissa (Elagolix) 150 mg tab daily, up to 200 mg twice daily" Then mylist.Items.Add("Orilissa tab")
         If Local.Text = "Letrozole (Letrozole) 2.5 mg tab once daily" Then mylist.Items.Add("Letrozole tab")
         If International.Text = "Femara (Letrozole) 2.5 mg tab once daily" Then mylist.Items.Add("Femara tab")
         If Local.Text = "Steronate (Norethindrone acetate) 5 mg tab PO once/day" Then mylist.Items.Add("Steronate tab")
@@ -293,11 +249,6 @@ Partial Public Class Form1
         If International.Text = "Progest (micronized progesterone) 100 mg cap - 2 caps PO once daily at bedtime for the last 14 days of estrogen treatment per cycle" Then mylist.Items.Add("Progest cap")
         If International.Text = "Estracomb tts (Estraderm 50mg, estragest 25mg) transdermal patch, once weekly" Then mylist.Items.Add("Estracomb tts patch")
         If International.Text = "Premarin (Conjugated estrogen) 0.625 mg vaginal cream 0.5 gram twice weekly; 3 weeks and 1 week off" Then mylist.Items.Add("Premarin v. cream")
-        If International.Text = "Premarin (Conjugated estrogen) 0.3 mg tab once daily [continuous or cyclic 25/5]" Then mylist.Items.Add("Premarin tab")
-        If International.Text = "Premarin (Conjugated estrogen) 0.625 mg 1/2 tab once daily [continuous or cyclic 25/5]" Then mylist.Items.Add("Premarin tab")
-        If International.Text = "Prometrium (micronized progesterone) 100 mg - 2 caps PO once daily at bedtime for the last 14 days of estrogen treatment per cycle" Then mylist.Items.Add("Prometrium cap")
-        If International.Text = "Progest (micronized progesterone) 100 mg cap - 2 caps PO once daily at bedtime for the last 14 days of estrogen treatment per cycle" Then mylist.Items.Add("Progest cap")
-        If Local.Text = "Ortho cal (calcium carbonate 1000mg, vitamin D 400IU) tab once daily" Then mylist.Items.Add("Ortho cal tab")
         ' These long literals must be matched in full, including every comma and the repeated
         ' "once daily, once-daily" wording. Any edit to the list entry text needs the same edit
         ' here, or the test stops matching.

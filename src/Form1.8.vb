@@ -35,7 +35,7 @@ Partial Public Class Form1
             Case fav.Text = "Cidolut Nor (Norethindrone acetate) 5 mg tab PO once daily for 7 days"
                 mylist.Items.Add("Cidulot nor 5mg(4)")
             Case fav.Text = "Prometrium (Micronized Progesterone) 200 mg cap X 2 oral daily for 7 days"
-                mylist.Items.Add("Aygestin 5mg(5)")
+                mylist.Items.Add("Prometrium 200mg(5)")
             Case fav.Text = "Utrogestan (Micronized Progesterone) 200 mg cap X 2 oral daily for 7 days"
                 mylist.Items.Add("Utrogestan 200mg(6)")
             Case fav.Text = "Premarin (Conjugated equine estrogen) tab 1.25mg PO once daily 21 days"

@@ -54,15 +54,15 @@ Partial Public Class Form52
         customs.AppendText(NumericUpDown98.Value & vbCrLf)
         customs.AppendText(NumericUpDown90.Value & vbCrLf)
 
-        ' A note that contains line breaks takes up more than one line in the file, so the
-        ' position of every later value moves with it.
-        customs.AppendText(RichTextBox1.Text & vbCrLf)
-        customs.AppendText(RichTextBox8.Text & vbCrLf)
-        customs.AppendText(RichTextBox16.Text & vbCrLf)
-        customs.AppendText(RichTextBox12.Text & vbCrLf)
-        customs.AppendText(RichTextBox24.Text & vbCrLf)
+        ' Each note is written on one line, its line breaks turned into spaces, so every later
+        ' value keeps its position.
+        customs.AppendText(RichTextBox1.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox8.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox16.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox12.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox24.Text.Replace(vbLf, " ") & vbCrLf)
 
-        customs.AppendText(RichTextBox20.Text & vbCrLf)
+        customs.AppendText(RichTextBox20.Text.Replace(vbLf, " ") & vbCrLf)
 
 
         customs.AppendText(NumericUpDown46.Value & vbCrLf)
@@ -79,12 +79,12 @@ Partial Public Class Form52
         customs.AppendText(NumericUpDown96.Value & vbCrLf)
         customs.AppendText(NumericUpDown88.Value & vbCrLf)
 
-        customs.AppendText(RichTextBox2.Text & vbCrLf)
-        customs.AppendText(RichTextBox7.Text & vbCrLf)
-        customs.AppendText(RichTextBox15.Text & vbCrLf)
-        customs.AppendText(RichTextBox11.Text & vbCrLf)
-        customs.AppendText(RichTextBox23.Text & vbCrLf)
-        customs.AppendText(RichTextBox19.Text & vbCrLf)
+        customs.AppendText(RichTextBox2.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox7.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox15.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox11.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox23.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox19.Text.Replace(vbLf, " ") & vbCrLf)
 
         customs.AppendText(NumericUpDown52.Value & vbCrLf)
         customs.AppendText(NumericUpDown60.Value & vbCrLf)
@@ -100,13 +100,13 @@ Partial Public Class Form52
         customs.AppendText(NumericUpDown94.Value & vbCrLf)
         customs.AppendText(NumericUpDown86.Value & vbCrLf)
 
-        customs.AppendText(RichTextBox4.Text & vbCrLf)
-        customs.AppendText(RichTextBox6.Text & vbCrLf)
-        customs.AppendText(RichTextBox14.Text & vbCrLf)
-        customs.AppendText(RichTextBox10.Text & vbCrLf)
-        customs.AppendText(RichTextBox22.Text & vbCrLf)
+        customs.AppendText(RichTextBox4.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox6.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox14.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox10.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox22.Text.Replace(vbLf, " ") & vbCrLf)
 
-        customs.AppendText(RichTextBox18.Text & vbCrLf)
+        customs.AppendText(RichTextBox18.Text.Replace(vbLf, " ") & vbCrLf)
 
 
         customs.AppendText(NumericUpDown48.Value & vbCrLf)
@@ -124,14 +124,14 @@ Partial Public Class Form52
         customs.AppendText(NumericUpDown84.Value & vbCrLf)
 
 
-        customs.AppendText(RichTextBox3.Text & vbCrLf)
-        customs.AppendText(RichTextBox5.Text & vbCrLf)
-        customs.AppendText(RichTextBox13.Text & vbCrLf)
-        customs.AppendText(RichTextBox9.Text & vbCrLf)
-        customs.AppendText(RichTextBox21.Text & vbCrLf)
-        customs.AppendText(RichTextBox17.Text & vbCrLf)
-        customs.AppendText(RichTextBox25.Text & vbCrLf)
-        customs.AppendText(RichTextBox26.Text & vbCrLf)
+        customs.AppendText(RichTextBox3.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox5.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox13.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox9.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox21.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox17.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox25.Text.Replace(vbLf, " ") & vbCrLf)
+        customs.AppendText(RichTextBox26.Text.Replace(vbLf, " ") & vbCrLf)
 
         ' The button captions are saved last, after all the values they go with.
         customs.AppendText(RadioButton7.Text & vbCrLf)

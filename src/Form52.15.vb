@@ -24,7 +24,7 @@ Partial Public Class Form52
 
     ''' <summary>
     ''' Copies five counts into labels, then rebuilds up to three summaries: overall, fresh and
-    ''' frozen. Each summary is rebuilt only when its own total control is nonzero.
+    ''' frozen. Each summary is cleared, then rebuilt only when its own total control is nonzero.
     ''' </summary>
     Private Sub Button8_Click_2(sender As Object, e As EventArgs)
 
@@ -40,14 +40,13 @@ Partial Public Class Form52
 
         Label804.Text = NumericUpDown140.Value
 
+        ' The label is cleared before the test, so a zero overall total leaves it empty rather
+        ' than holding an earlier summary.
+        Label803.Text = ""
         ' With Option Strict off, the string "0" is converted to a number, so this is a numeric
         ' test. A value of 0.00 counts as zero, and any other value, negative included, counts as
         ' present.
         If Convert.ToDouble(NumericUpDown8.Value) <> "0" Then
-
-            ' The label is cleared only inside this branch. When the overall total is zero,
-            ' Label803 keeps whatever text it had before.
-            Label803.Text = ""
 
             ' A stage is added when its own count is nonzero, and all four grades are printed even
             ' if some are zero. For example, 2-cell = 3 with A = 2, B = 1, C = 0, D = 0 appends
@@ -83,11 +82,9 @@ Partial Public Class Form52
 
         '------------/  FRESH cycle   /------------
 
+        ' As with the overall summary, a zero fresh total leaves Label806 empty.
+        Label806.Text = ""
         If Convert.ToDouble(NumericUpDown197.Value) <> "0" Then
-
-            ' As with the overall summary, a zero fresh total leaves Label806 holding its previous
-            ' text.
-            Label806.Text = ""
 
             ' The fresh summary starts at 8-cell and reports only grades A to C. The 2-, 4- and
             ' 6-cell stages and grade D are never written here.
@@ -109,11 +106,11 @@ Partial Public Class Form52
 
         '------------/  FROZEN cycle   /------------
 
+        ' A zero frozen total leaves Label808 empty, so no old frozen text remains after a
+        ' fresh-only entry.
+        Label808.Text = ""
         If Convert.ToDouble(NumericUpDown65.Value) <> "0" Then
 
-            ' A zero frozen total leaves Label808 unchanged, so old frozen text can remain after a
-            ' fresh-only entry.
-            Label808.Text = ""
             ' The frozen summary uses the same stage list and A to C grade set as the fresh one.
             ' Only the controls differ: 8-cell and blastocyst read the NumericUpDown49 to 62
             ' block, and the middle stages read 166 to 181.

@@ -9,9 +9,9 @@ Partial Public Class Form52
     ''' </summary>
     Private Sub Timer4_Tick(sender As Object, e As EventArgs)
 
-        ' Any runtime error jumps to "there" and ends the tick with no message. Typical causes are
-        ' a missing file, a file with too few lines, a failed CDbl/CDec/CDate, or a value outside
-        ' a control's Minimum/Maximum. Everything assigned before the error keeps its new value,
+        ' Any runtime error jumps to "there", which names it in a message and ends the tick.
+        ' Typical causes are a missing file, a file with too few lines, a failed CDbl/CDec/CDate,
+        ' or a value outside a control's Minimum/Maximum. Everything assigned before the error keeps its new value,
         ' and everything after keeps the previous tick's value. A bad ultrasound file therefore
         ' also stops the hormone, lab and summary loads.
         On Error GoTo there
@@ -821,9 +821,8 @@ Partial Public Class Form52
             E28.BackColor = Color.LightGreen
         End If
 
-        ' "N/A" is the only text that skips this check. An empty Label82 still reaches CDec, which
-        ' cannot convert "", so the tick ends here.
-        If Label82.Text <> "N/A" Then
+        ' "N/A" and empty text skip this check, as for Label84 below; any other text reaches CDec.
+        If Label82.Text <> "" And Label82.Text <> "N/A" Then
             ' This writes into NumericUpDown3 on Form6 rather than on this form. A value outside
             ' that control's Minimum/Maximum raises an error and stops the tick.
             Form6.NumericUpDown3.Value = CDec(Label82.Text)
@@ -840,9 +839,8 @@ Partial Public Class Form52
 
 
         End If
-        ' Same guard as Label82: only "N/A" skips the check, and an empty label ends the tick at
-        ' CDec.
-        If Label91.Text <> "N/A" Then
+        ' Same guard as Label82: "N/A" and empty text skip the check.
+        If Label91.Text <> "" And Label91.Text <> "N/A" Then
             Form6.NumericUpDown4.Value = CDec(Label91.Text)
             ' Here low values are maroon and high values orange, the reverse of the Label82
             ' colouring. For example, 3.0 gives maroon, 16.0 gives orange, and 4.1 to 15.9
@@ -863,10 +861,9 @@ Partial Public Class Form52
 
         End If
 
-        ' The Label97 check runs only while CheckBox3 is ticked. Unlike Label82 and Label91, there
-        ' is no "N/A" guard before CDec. An "N/A" or empty Label97 therefore ends the tick while
-        ' the box is ticked.
-        If (CheckBox3.Checked = True) Then
+        ' The Label97 check runs only while CheckBox3 is ticked, and, as for Label82 and Label91,
+        ' only when Label97 holds neither "N/A" nor empty text.
+        If (CheckBox3.Checked = True And Label97.Text <> "" And Label97.Text <> "N/A") Then
 
             'AMh
             Form6.NumericUpDown5.Value = CDec(Label97.Text)
@@ -1153,16 +1150,18 @@ Partial Public Class Form52
         sums.Text = ""
 
         ' The summary file is also loaded into labs, replacing the sums content. Nothing below
-        ' reads it, so after a full tick labs holds this file's content. A missing summary file
-        ' ends the tick quietly, after everything above is already shown.
-        labs.LoadFile(DataFolder.Root & "IVF_summary\cycle" & cycle.Value & "\" & CN.Text)
+        ' reads it, so after a full tick labs holds this file's content. Only Button19 writes it,
+        ' so a cycle saved without a letter skips it, as Button46 does.
+        Dim summary As String = DataFolder.Root & "IVF_summary\cycle" & cycle.Value & "\" & CN.Text
+        If System.IO.File.Exists(summary) Then labs.LoadFile(summary)
 
 
         ' Needed so that a successful run does not fall into the error label. Although the handler
         ' is empty, keeping them apart leaves room for failure-only steps.
         Exit Sub
-' Errors arrive here and the method ends without reporting them. Timer4 is not touched, so the
-' next tick tries the full load again from the start.
+' Errors arrive here and are named in a message, so a partly loaded screen is not taken for the
+' saved cycle. Timer4 is not touched, so the next tick tries the full load again from the start.
 there:
+        MsgBox("The saved cycle could not be opened in full: " & Err.Description, , "Warning")
     End Sub
 End Class

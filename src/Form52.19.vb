@@ -2557,9 +2557,9 @@ Partial Public Class Form52
         P28.Text = hormones.Lines(55)
 
         ' Sixteen labels take Lines(56) to Lines(71) in an order that does not follow their
-        ' numbers. Label82 (56) and Label91 (59) are converted to numbers below unless they read
-        ' exactly "N/A". Label97 (62) is converted whenever CheckBox3 is checked. Label84 (57) and
-        ' Label89 (60) are used only inside those blocks.
+        ' numbers. Label82 (56) and Label91 (59) are converted to numbers below unless they are
+        ' blank or "N/A". Label97 (62) is converted, on the same terms, when CheckBox3 is checked.
+        ' Label84 (57) and Label89 (60) are used only inside those blocks.
         Label82.Text = hormones.Lines(56)
         Label84.Text = hormones.Lines(57)
         Label85.Text = hormones.Lines(58)
@@ -2780,11 +2780,11 @@ Partial Public Class Form52
         ElseIf hormones.Lines(99) = 2 Then
             E28.BackColor = Color.LightGreen
         End If
-        ' Only the exact text "N/A" skips this block, so Label82 (hormone Lines(56)) must
-        ' otherwise hold a number. A blank or any other text makes CDec throw, which ends the
-        ' handler before the labs, nurse and summary stores are read. CDec reads the text with the
-        ' current culture's decimal separator.
-        If Label82.Text <> "N/A" Then
+        ' "N/A" and blank skip this block, so Label82 (hormone Lines(56)) must otherwise hold a
+        ' number. Any other text makes CDec throw, which ends the handler before the labs, nurse
+        ' and summary stores are read. CDec reads the text with the current culture's decimal
+        ' separator.
+        If Label82.Text <> "" And Label82.Text <> "N/A" Then
             ' The value goes through NumericUpDown3 on Form6's default instance, so that control's
             ' Minimum and Maximum bound what can be shown; a number outside them throws
             ' ArgumentOutOfRangeException here. The bands below compare that Decimal, not the
@@ -2811,11 +2811,11 @@ Partial Public Class Form52
             End If
 
         End If
-        ' Same "N/A"-only rule as Label82: a blank Label91 (hormone Lines(59)) throws in CDec, and
-        ' the value must fit Form6.NumericUpDown4's range. The colours run the other way from
+        ' Same rule as Label82: a blank or "N/A" Label91 (hormone Lines(59)) is skipped, and a
+        ' value must fit Form6.NumericUpDown4's range. The colours run the other way from
         ' Label82's: below 4.1 is maroon and above 15.9 is orange. For example, 3.0 turns maroon,
         ' 10.0 stays green and 16.5 turns orange.
-        If Label91.Text <> "N/A" Then
+        If Label91.Text <> "" And Label91.Text <> "N/A" Then
             Form6.NumericUpDown4.Value = CDec(Label91.Text)
             Label91.ForeColor = Color.Green
             If Form6.NumericUpDown4.Value < 4.1 Then
@@ -2832,7 +2832,7 @@ Partial Public Class Form52
             End If
 
 
-            ' This runs only when Label91 is not "N/A". Label89 (hormone Lines(60)) goes through
+            ' This runs only when Label91 is neither blank nor "N/A". Label89 (hormone Lines(60)) goes through
             ' Form6.NumericUpDown2 the same way: blank or "N/A" stays on screen, and any other text
             ' comes back in the Decimal's formatting.
             If Label89.Text <> "" And Label89.Text <> "N/A" Then
@@ -2842,10 +2842,10 @@ Partial Public Class Form52
 
         End If
         ' CheckBox3 is not set by any of the loaded files, so whether Label97 is parsed depends on
-        ' that checkbox's state when the button is pressed. When it is checked, Label97 (hormone
-        ' Lines(62)) must hold a number within Form6.NumericUpDown5's range; "N/A" or blank throws
-        ' in CDec.
-        If CheckBox3.Checked = True Then
+        ' that checkbox's state when the button is pressed. When it is checked, a Label97 (hormone
+        ' Lines(62)) other than "N/A" or blank must hold a number within Form6.NumericUpDown5's
+        ' range.
+        If CheckBox3.Checked = True And Label97.Text <> "" And Label97.Text <> "N/A" Then
             Form6.NumericUpDown5.Value = CDec(Label97.Text)
             Label97.ForeColor = Color.Green
 

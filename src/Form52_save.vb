@@ -196,7 +196,8 @@ Partial Public Class Form52
 
     ''' <summary>
     ''' One line for each named control, in order: a check box or radio button as "1" or "0", a
-    ''' spinner or date picker as its value, any other control as its text.
+    ''' spinner or date picker as its value, any other control as its text with its line breaks
+    ''' as spaces.
     ''' </summary>
     Private Function SavedLines(order As String) As List(Of String)
         Dim lines As New List(Of String)
@@ -211,7 +212,7 @@ Partial Public Class Form52
             ElseIf TypeOf c Is DateTimePicker Then
                 lines.Add(CStr(CType(c, DateTimePicker).Value))
             Else
-                lines.Add(c.Text)
+                lines.Add(c.Text.Replace(vbLf, " "))
             End If
         Next
         Return lines

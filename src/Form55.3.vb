@@ -45,8 +45,8 @@ Partial Public Class Form55
 
     ''' <summary>
     ''' Replaces each template tag with the matching field value, one tag kind after another.
-    ''' startIndex is not reset between kinds, so a tag is only searched for past the last tag
-    ''' replaced before it.
+    ''' startIndex is reset for each kind, so every tag of a kind is searched from the start of
+    ''' the text.
     ''' </summary>
     Private Sub Button19_Click(sender As Object, e As EventArgs)
 
@@ -75,6 +75,7 @@ Partial Public Class Form55
 
         End While
 
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("**date**")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -90,6 +91,7 @@ Partial Public Class Form55
         End While
 
         ' From here on the tags include their parentheses, so the brackets are replaced too.
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(**NAME**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -103,6 +105,7 @@ Partial Public Class Form55
 
         End While
 
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(**AGE**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -116,6 +119,7 @@ Partial Public Class Form55
 
         End While
 
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(**G**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -130,6 +134,7 @@ Partial Public Class Form55
         End While
 
 
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(**P**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -144,6 +149,7 @@ Partial Public Class Form55
         End While
 
 
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(**COMPLAINT**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -158,6 +164,7 @@ Partial Public Class Form55
         End While
 
         ' This tag is marked with percent signs, not asterisks.
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(%%DURATION%%)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White
@@ -171,6 +178,7 @@ Partial Public Class Form55
 
         End While
 
+        startIndex = 0
         endIndex = RichTextBox2.Text.LastIndexOf("(**HPI**)")
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionBackColor = Color.White

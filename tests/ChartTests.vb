@@ -282,6 +282,7 @@ Public Class ChartTests
         captions.RichTextBox2.Text = "Long agonist"
         captions.Button1.PerformClick()
         Assert.Equal("Long agonist", c.RadioButton22.Text)
+        c.RichTextBox1.Text = "first" & vbLf & "second"
         App.Forms.Form15.TextBox1.Text = "Previous"
         Raise(c.Button21, "Click")
         Assert.Equal("", App.Forms.Form15.TextBox1.Text)
@@ -289,6 +290,7 @@ Public Class ChartTests
         Using reopened As New Form52()
             Raise(reopened, "Load")
             Assert.Equal("Long agonist", reopened.RadioButton22.Text)
+            Assert.Equal("first second", reopened.RichTextBox1.Text)
         End Using
     End Sub
 

@@ -56,6 +56,36 @@ Public Class PrescriptionTests
     End Sub
 
     <Fact>
+    Public Sub AddButtonAddsOneEntryForEachChosenRegimen()
+        Dim form = PickCondition("Abnormal uterine bleeding", "Chronic uterine bleeding")
+        form.Local.SelectedItem = Haemostop
+        form.International.SelectedItem = Dicynone
+        form.Button1.PerformClick()
+        Assert.Equal({"Haemostop 500mg", "Dicynone 500mg"}, form.mylist.Items.Cast(Of String))
+
+        form.mylist.Items.Clear()
+        form.infect.PerformClick()
+        form.General_item.SelectedItem = "Candidasis"
+        form.General_list.SelectedItem = "Uncomplicated candidasis"
+        Raise(form.General_list, "DoubleClick")
+        form.Local.SelectedItem = "Monicure (Miconazole) 200mg vaginal suppository daily for 3 days"
+        form.Button1.PerformClick()
+        Assert.Equal({"Monicure v. supp"}, form.mylist.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
+    Public Sub FavouriteAddsItsOwnDrug()
+        Dim form = App.Forms.Form1
+        form.Show()
+        form.mylist.Items.Clear()
+        form.fav.Items.Clear()
+        form.fav.Items.Add("Prometrium (Micronized Progesterone) 200 mg cap X 2 oral daily for 7 days")
+        form.fav.SelectedIndex = 0
+        Raise(form.PictureBox35, "Click")
+        Assert.Equal({"Prometrium 200mg(5)"}, form.mylist.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub RxPadWritesTheLinesOfTwoDrugs()
         Dim form = PickCondition("Abnormal uterine bleeding", "Chronic uterine bleeding")
         form.Local.SelectedItem = Haemostop

@@ -113,6 +113,32 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub BlankHormoneValuesAndNotesOfSeveralLinesLetTheRestOpen()
+        Dim chart = OpenChart("Ida Record", "7007")
+        chart.cycle.Value = 1
+        chart.Label82.Text = ""
+        chart.Label91.Text = ""
+        chart.Label97.Text = "N/A"
+        chart.RichTextBox30.Text = "grade A" & vbLf & "expanded"
+        chart.ComboBox2.Text = "Negative" ' sums line 6
+        chart.Button53.PerformClick()
+        chart.CheckBox3.Checked = True
+        Try
+            For Each open In {chart.Button54, chart.Button46}
+                chart.RichTextBox30.Text = ""
+                chart.ComboBox2.Text = ""
+                chart.ListBox1.Items.Add("Cycle1")
+                chart.ListBox1.SelectedItem = "Cycle1"
+                Assert.Equal("", Answered(Sub() open.PerformClick()))
+                Assert.Equal("grade A expanded", chart.RichTextBox30.Text)
+                Assert.Equal("Negative", chart.ComboBox2.Text)
+            Next
+        Finally
+            chart.CheckBox3.Checked = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NurseNotesKeepTheirLinesAcrossReopening()
         Dim chart = OpenChart("Gail Record", "7005")
         chart.Label82.Text = "N/A"
@@ -132,7 +158,7 @@ Public Class RecordTests
     Public Sub CycleNeverSavedOpensEmpty()
         Dim chart = OpenChart("Hana Record", "7006")
         Fill(chart, True)
-        chart.Button54.PerformClick()
+        Assert.Equal("Warning;", Answered(Sub() chart.Button54.PerformClick()))
         Assert.False(chart.RadioButton19.Checked)
         Assert.Same(chart.gray.Image, chart.HMG7.Image)
         Assert.Equal("", chart.HMGD7.Text)
