@@ -11,9 +11,9 @@ Partial Public Class Form52
 
         ' Any runtime error jumps to "there", which names it in a message and ends the tick.
         ' Typical causes are a missing file, a file with too few lines, a failed CDbl/CDec/CDate,
-        ' or a value outside a control's Minimum/Maximum. Everything assigned before the error keeps its new value,
-        ' and everything after keeps the previous tick's value. A bad ultrasound file therefore
-        ' also stops the hormone, lab and summary loads.
+        ' or a value outside a control's Minimum/Maximum. Everything assigned before the error
+        ' keeps its new value, and everything after keeps the previous tick's value. A bad
+        ' ultrasound file therefore also stops the hormone, lab and summary loads.
         On Error GoTo there
         ' Clearing first means that if LoadFile fails, the control shows nothing rather than the
         ' record loaded on an earlier tick.
@@ -1156,8 +1156,7 @@ Partial Public Class Form52
         If System.IO.File.Exists(summary) Then labs.LoadFile(summary)
 
 
-        ' Needed so that a successful run does not fall into the error label. Although the handler
-        ' is empty, keeping them apart leaves room for failure-only steps.
+        ' Needed so that a successful run does not fall into the error label and its message.
         Exit Sub
 ' Errors arrive here and are named in a message, so a partly loaded screen is not taken for the
 ' saved cycle. Timer4 is not touched, so the next tick tries the full load again from the start.

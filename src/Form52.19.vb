@@ -2832,9 +2832,9 @@ Partial Public Class Form52
             End If
 
 
-            ' This runs only when Label91 is neither blank nor "N/A". Label89 (hormone Lines(60)) goes through
-            ' Form6.NumericUpDown2 the same way: blank or "N/A" stays on screen, and any other text
-            ' comes back in the Decimal's formatting.
+            ' This runs only when Label91 is neither blank nor "N/A". Label89 (hormone Lines(60))
+            ' goes through Form6.NumericUpDown2 the same way: blank or "N/A" stays on screen, and
+            ' any other text comes back in the Decimal's formatting.
             If Label89.Text <> "" And Label89.Text <> "N/A" Then
                 Form6.NumericUpDown2.Value = CDec(Label89.Text)
                 Label89.Text = Form6.NumericUpDown2.Value

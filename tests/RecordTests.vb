@@ -123,12 +123,12 @@ Public Class RecordTests
         chart.ComboBox2.Text = "Negative" ' sums line 6
         chart.Button53.PerformClick()
         chart.CheckBox3.Checked = True
+        chart.ListBox1.Items.Add("Cycle1")
+        chart.ListBox1.SelectedItem = "Cycle1"
         Try
             For Each open In {chart.Button54, chart.Button46}
                 chart.RichTextBox30.Text = ""
                 chart.ComboBox2.Text = ""
-                chart.ListBox1.Items.Add("Cycle1")
-                chart.ListBox1.SelectedItem = "Cycle1"
                 Assert.Equal("", Answered(Sub() open.PerformClick()))
                 Assert.Equal("grade A expanded", chart.RichTextBox30.Text)
                 Assert.Equal("Negative", chart.ComboBox2.Text)
